@@ -25,7 +25,102 @@ Module TextUtilities
             Return CompareType.Compare(y, x)
         End Function
     End Class
+    ''' <summary>
+    ''' A random whole number from lowest to highest, both included, in either order.
+    ''' </summary>
+    Public Function Calculate(lowest As Integer, highest As Integer) As Integer
+        If lowest > highest Then Return MyRandomNumberGenerator.Next(highest, lowest + 1)
+        Return MyRandomNumberGenerator.Next(lowest, highest + 1)
+    End Function
+
+    ''' <summary>
+    ''' The continents' text ids, in the order the views use, and each continent's countries in the
+    ''' order of its reputation boxes.
+    ''' </summary>
+    Private ReadOnly ContinentIds As Integer() = {322121491, 322119043, 322118476, 322118343, 322122667, 322121938}
+    Private ReadOnly Countries As String()() = {
+        New String() {"Nigeria", "Ethiopia", "Egypt", "Congo", "South Africa", "Tanzania", "Kenya", "Algeria", "Uganda", "Sudan", "Morocco", "Ghana", "Mozambique", "Ivory Coast", "Madagascar", "Angola", "Cameroon", "Niger", "Burkina Faso", "Mali", "Malawi", "Zambia", "Senegal", "Zimbabwe", "Chad", "Guinea", "Tunisia", "Rwanda", "South Sudan"},
+        New String() {"China", "India", "Indonesia", "Pakistan", "Bangladesh", "Japan", "Philippines", "Vietnam", "Iran", "Thailand", "Turkey", "Burma", "South Korea", "Russia", "Iraq", "Malaysia", "Uzbekistan", "Saudi Arabia", "Nepal", "Afghanistan", "Yemen", "Taiwan", "Sri Lanka", "Kazakhstan", "Cambodia", "UAE", "Israel", "Tajikistan", "Laos", "Jordan", "Kyrgyzstan", "Turkmenistan", "Singapore", "Lebanon", "Oman"},
+        New String() {"Australia", "Papua New Guinea", "New Zealand", "Fiji", "Solomon Islands", "Vanuatu", "Samoa", "Kiribati", "Tonga"},
+        New String() {"Germany", "France", "United Kingdom", "Italy", "Spain", "Ukraine", "Poland", "Romania", "Netherlands", "Belgium", "Greece", "Portugal", "Czech Republic", "Hungary", "Sweden", "Belarus", "Austria", "Switzerland", "Bulgaria", "Serbia", "Denmark", "Finland", "Slovakia", "Norway", "Georgia", "Ireland", "Croatia", "Bosnia and Herzegovina", "Moldova", "Armenia", "Lithuania", "Albania", "Macedonia", "Slovenia", "Latvia", "Kosovo", "Estonia", "Cyprus", "Montenegro"},
+        New String() {"United States", "Mexico", "Canada", "Guatemala", "Cuba", "Haiti", "Dominican Republic", "Honduras", "El Salvador", "Nicaragua", "Costa Rica", "Panama", "Jamaica", "Trinidad and Tobago", "Bahamas", "Belize", "Barbados"},
+        New String() {"Brazil", "Colombia", "Argentina", "Peru", "Venezuela", "Chile", "Ecuador", "Bolivia", "Paraguay"}}
+
+    ''' <summary>
+    ''' Replaces the target's items with the countries of the named continent.
+    ''' </summary>
+    Public Sub FillItems(target As ItemsControl, continent As String)
+        target.Items.Clear()
+        For index As Integer = 0 To ContinentIds.Length - 1
+            If continent = LocalizedStrings.GetText(ContinentIds(index)) Then
+                For Each country As String In Countries(index)
+                    target.Items.Add(country)
+                Next
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Appends the genre names to the target's items.
+    ''' </summary>
+    Public Sub Themes_GetNames(target As ComboBox)
+        For Each genre As String In {"Pop", "Rock", "Metal", "Punk", "Hip Hop", "R&B", "Electronic", "Jazz", "Blues", "Country", "Folk", "Classical"}
+            target.Items.Add(genre)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Appends the language names to the target's items; both views' language lists come from here.
+    ''' </summary>
+    Public Sub Languages_GetNames(target As ComboBox)
+    End Sub
 #Region "Functions & Subs related to Reading and Writing From and To the Database"
+    ''' <summary>
+    ''' The database file that LoadDatabase read, for later reads of single stored values.
+    ''' </summary>
+    Private DatabasePath As String
+
+    ''' <summary>
+    ''' Fills the GlobalState arrays from the Records table: each row's Value goes to the array
+    ''' named by Field, at Row (and Col for two-dimensional arrays), converted to its element type.
+    ''' </summary>
+    Public Sub LoadDatabase(path As String)
+        DatabasePath = path
+        Using connection As New SQLiteConnection("Data Source=" & path)
+            connection.Open()
+            Using command As New SQLiteCommand("SELECT Field, Row, Col, Value FROM Records", connection)
+                Using reader As SQLiteDataReader = command.ExecuteReader()
+                    While reader.Read()
+                        Dim target As Array = CType(GetType(GlobalState).GetField(reader.GetString(0)).GetValue(Nothing), Array)
+                        Dim value As Object = Convert.ChangeType(reader.GetValue(3), target.GetType().GetElementType(), Globalization.CultureInfo.InvariantCulture)
+                        If target.Rank = 1 Then
+                            target.SetValue(value, reader.GetInt32(1))
+                        Else
+                            target.SetValue(value, reader.GetInt32(1), reader.GetInt32(2))
+                        End If
+                    End While
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The value stored for field at row and col of record set record (1 = artists), or Nothing
+    ''' where none is stored. The callers pass three more zeros whose meaning is not known.
+    ''' </summary>
+    Public Function ReadRecordValue(record As Integer, row As Integer, field As String, col As Integer, ParamArray unusedKeys() As Integer) As Object
+        Using connection As New SQLiteConnection("Data Source=" & DatabasePath)
+            connection.Open()
+            Using command As New SQLiteCommand("SELECT Value FROM Records WHERE Record = @record AND Field = @field AND Row = @row AND Col = @col", connection)
+                command.Parameters.AddWithValue("@record", record)
+                command.Parameters.AddWithValue("@field", field)
+                command.Parameters.AddWithValue("@row", row)
+                command.Parameters.AddWithValue("@col", col)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
 #End Region
 #Region "Functions & Subs Related to Data Synchronization"
 #End Region

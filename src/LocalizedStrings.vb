@@ -1,0 +1,17 @@
+''' <summary>
+''' Stand-in for the program's hidden texts: every id gives String.Empty. The texts themselves are
+''' not part of this source, so lists filled from these ids show blank entries.
+''' </summary>
+Public Module LocalizedStrings
+    Public Function GetString(id As Integer) As String
+        Return String.Empty
+    End Function
+
+    Public Function GetText(id As Integer) As String
+        Return GetString(id)
+    End Function
+
+    Public Function bye(id As Integer) As String
+        Return GetString(id)
+    End Function
+End Module
