@@ -6,7 +6,7 @@ Partial Public NotInheritable Class User_artists
     Inherits UserControl
 
     ''' <summary>
-    ''' Rebuilds GetSlider13 from the catalogue in GlobalState and updates ARTIST_count. With
+    ''' Rebuilds _artistsList from the catalogue in GlobalState and updates _totalArtistsLabel. With
     ''' listAll set, every artist is listed. Otherwise either the name search or the group, state,
     ''' country and mood range filters narrow the rows, and then the same ordering rules apply.
     ''' </summary>
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class User_artists
             If IsLoaded = True Then
                 ' The list is rebuilt from scratch on every call, so items from an earlier refresh
                 ' never carry over.
-                GetSlider13.Items.Clear()
+                _artistsList.Items.Clear()
 
                 ' This reads catalogue indices 0 through 2000, so every GlobalState list used here
                 ' must hold at least 2001 entries. A shorter list throws, and the Catch then ends
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class User_artists
                         artistCount = 0
                         For x = 0 To 2000
                             If artistNames(x) <> String.Empty Then
-                                GetSlider13.Items.Add(artistNames(x))
+                                _artistsList.Items.Add(artistNames(x))
                                 artistCount += 1
                             End If
                         Next
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class User_artists
                         ' reading backwards adds "B" and then "A".
                         For x = 2000 To 0 Step -1
                             If artistNames(x) <> String.Empty Then
-                                GetSlider13.Items.Add(artistNames(x))
+                                _artistsList.Items.Add(artistNames(x))
                                 artistCount += 1
                             End If
                         Next
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class User_artists
                         ' rows skipped.
                         For x = 0 To 2000
                             If artistNames(x) <> String.Empty Then
-                                GetSlider13.Items.Add(artistNames(x))
+                                _artistsList.Items.Add(artistNames(x))
                                 artistCount += 1
                             End If
                         Next
@@ -144,10 +144,10 @@ Partial Public NotInheritable Class User_artists
                             If GlobalState.TextList10(x) <> String.Empty Then
                                 searchKey = GlobalState.TextList10(x).ToUpper + LocalizedStrings.bye(322123214) + GlobalState.TextList11(x).ToUpper
                                 ' searchText only decides whether this pass runs; the text that is
-                                ' matched comes from DatePickerSlot09. Both sides are uppercased,
+                                ' matched comes from _nameSearchTextBox. Both sides are uppercased,
                                 ' so the match ignores case and can occur anywhere in the name.
                                 ' For example, "ab" keeps "Abba".
-                                If Not searchKey.Contains(DatePickerSlot09.Text.ToUpper) Then
+                                If Not searchKey.Contains(_nameSearchTextBox.Text.ToUpper) Then
                                     For y = 0 To 2000
                                         ' This rebuilds the same uppercase name as the key, then
                                         ' clears the first slot that matches. With a duplicate
@@ -167,14 +167,14 @@ Partial Public NotInheritable Class User_artists
 
                     Else
                         'order by Group
-                        If CStr(ActionButton5.SelectedItem) <> String.Empty Then
+                        If CStr(_filterGenderComboBox.SelectedItem) <> String.Empty Then
                             ' This branch is reached only with a group selected; with no
                             ' selection, CStr gives a value that compares equal to String.Empty
                             ' and the pass is skipped. The group, state and country passes are
                             ' cumulative and only ever remove rows. Blanking the name is what
                             ' drops the row; the other fields are cleared with it.
                             For y = 0 To 2000
-                                If Not artistNames(y) = String.Empty And Not artistGroups(y) = CStr(ActionButton5.SelectedItem) Then
+                                If Not artistNames(y) = String.Empty And Not artistGroups(y) = CStr(_filterGenderComboBox.SelectedItem) Then
                                     artistNames(y) = String.Empty
                                     artistGroups(y) = String.Empty
                                     artistStates(y) = String.Empty
@@ -202,11 +202,11 @@ Partial Public NotInheritable Class User_artists
                             Next
                         End If
 
-                        If CStr(ActionButton6.SelectedItem) <> String.Empty Then
+                        If CStr(_filterGenreComboBox.SelectedItem) <> String.Empty Then
                             ' The state filter follows the same rule as the group filter and
                             ' narrows whatever the group pass left.
                             For y = 0 To 2000
-                                If Not artistNames(y) = String.Empty And Not artistStates(y) = CStr(ActionButton6.SelectedItem) Then
+                                If Not artistNames(y) = String.Empty And Not artistStates(y) = CStr(_filterGenreComboBox.SelectedItem) Then
                                     artistNames(y) = String.Empty
                                     artistGroups(y) = String.Empty
                                     artistStates(y) = String.Empty
@@ -234,11 +234,11 @@ Partial Public NotInheritable Class User_artists
                             Next
                         End If
 
-                        If CStr(IntegerUpDownSlot17.SelectedItem) <> String.Empty Then
+                        If CStr(_filterContinentComboBox.SelectedItem) <> String.Empty Then
                             ' The country filter follows the same rule and narrows whatever the
                             ' group and state passes left.
                             For y = 0 To 2000
-                                If Not artistNames(y) = String.Empty And Not artistCountries(y) = CStr(IntegerUpDownSlot17.SelectedItem) Then
+                                If Not artistNames(y) = String.Empty And Not artistCountries(y) = CStr(_filterContinentComboBox.SelectedItem) Then
                                     artistNames(y) = String.Empty
                                     artistGroups(y) = String.Empty
                                     artistStates(y) = String.Empty
@@ -266,11 +266,11 @@ Partial Public NotInheritable Class User_artists
                             Next
                         End If
 
-                        If CStr(IntegerUpDownSlot19.SelectedItem) <> String.Empty Then
+                        If CStr(_filterAbility1ComboBox.SelectedItem) <> String.Empty Then
                             ' The selected mood name chooses one of the 19 score columns. A name
                             ' that matches no Case leaves the list unfiltered. The low bound is
-                            ' read from StatusLabel15 and the high bound from StatusLabel17.
-                            Select Case CStr(IntegerUpDownSlot19.SelectedItem)
+                            ' read from _filterAbility1AUpDown and the high bound from _filterAbility1BUpDown.
+                            Select Case CStr(_filterAbility1ComboBox.SelectedItem)
                                 Case LocalizedStrings.bye(321919805)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
@@ -284,7 +284,7 @@ Partial Public NotInheritable Class User_artists
                                             ' the list empty, because it was cleared at the start
                                             ' and nothing has been added yet, and leaves the count
                                             ' label unchanged.
-                                            If mood01(y) >= CInt(StatusLabel15.Text) And mood01(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood01(y) >= CInt(_filterAbility1AUpDown.Text) And mood01(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919784)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood02(y) >= CInt(StatusLabel15.Text) And mood02(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood02(y) >= CInt(_filterAbility1AUpDown.Text) And mood02(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919768)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood03(y) >= CInt(StatusLabel15.Text) And mood03(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood03(y) >= CInt(_filterAbility1AUpDown.Text) And mood03(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -317,7 +317,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919754)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood04(y) >= CInt(StatusLabel15.Text) And mood04(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood04(y) >= CInt(_filterAbility1AUpDown.Text) And mood04(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919748)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood05(y) >= CInt(StatusLabel15.Text) And mood05(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood05(y) >= CInt(_filterAbility1AUpDown.Text) And mood05(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919991)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood06(y) >= CInt(StatusLabel15.Text) And mood06(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood06(y) >= CInt(_filterAbility1AUpDown.Text) And mood06(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -350,7 +350,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919960)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood07(y) >= CInt(StatusLabel15.Text) And mood07(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood07(y) >= CInt(_filterAbility1AUpDown.Text) And mood07(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919945)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood08(y) >= CInt(StatusLabel15.Text) And mood08(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood08(y) >= CInt(_filterAbility1AUpDown.Text) And mood08(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -372,7 +372,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919923)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood09(y) >= CInt(StatusLabel15.Text) And mood09(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood09(y) >= CInt(_filterAbility1AUpDown.Text) And mood09(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919906)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood10(y) >= CInt(StatusLabel15.Text) And mood10(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood10(y) >= CInt(_filterAbility1AUpDown.Text) And mood10(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919891)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood11(y) >= CInt(StatusLabel15.Text) And mood11(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood11(y) >= CInt(_filterAbility1AUpDown.Text) And mood11(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -405,7 +405,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919885)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood12(y) >= CInt(StatusLabel15.Text) And mood12(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood12(y) >= CInt(_filterAbility1AUpDown.Text) And mood12(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919615)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood13(y) >= CInt(StatusLabel15.Text) And mood13(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood13(y) >= CInt(_filterAbility1AUpDown.Text) And mood13(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919595)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood14(y) >= CInt(StatusLabel15.Text) And mood14(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood14(y) >= CInt(_filterAbility1AUpDown.Text) And mood14(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919580)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood15(y) >= CInt(StatusLabel15.Text) And mood15(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood15(y) >= CInt(_filterAbility1AUpDown.Text) And mood15(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -449,7 +449,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919567)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood16(y) >= CInt(StatusLabel15.Text) And mood16(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood16(y) >= CInt(_filterAbility1AUpDown.Text) And mood16(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919538)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood17(y) >= CInt(StatusLabel15.Text) And mood17(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood17(y) >= CInt(_filterAbility1AUpDown.Text) And mood17(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919532)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood18(y) >= CInt(StatusLabel15.Text) And mood18(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood18(y) >= CInt(_filterAbility1AUpDown.Text) And mood18(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -482,7 +482,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919517)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood19(y) >= CInt(StatusLabel15.Text) And mood19(y) <= CInt(StatusLabel17.Text) Then
+                                            If mood19(y) >= CInt(_filterAbility1AUpDown.Text) And mood19(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -492,15 +492,15 @@ Partial Public NotInheritable Class User_artists
                             End Select
                         End If
 
-                        If CStr(IntegerUpDownSlot19.SelectedItem) <> String.Empty Then
-                            ' This second range uses StatusLabel19 as the low bound and
-                            ' StatusLabel21 as the high bound. It runs on what the first range
+                        If CStr(_filterAbility2ComboBox.SelectedItem) <> String.Empty Then
+                            ' This second range uses _filterAbility2AUpDown as the low bound and
+                            ' _filterAbility2BUpDown as the high bound. It runs on what the first range
                             ' left, so a name stays only if it passes both ranges.
-                            Select Case CStr(IntegerUpDownSlot27.SelectedItem)
+                            Select Case CStr(_filterAbility2ComboBox.SelectedItem)
                                 Case LocalizedStrings.bye(321919805)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood01(y) >= CInt(StatusLabel19.Text) And mood01(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood01(y) >= CInt(_filterAbility2AUpDown.Text) And mood01(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -511,7 +511,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919784)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood02(y) >= CInt(StatusLabel19.Text) And mood02(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood02(y) >= CInt(_filterAbility2AUpDown.Text) And mood02(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -522,7 +522,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919768)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood03(y) >= CInt(StatusLabel19.Text) And mood03(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood03(y) >= CInt(_filterAbility2AUpDown.Text) And mood03(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -533,7 +533,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919754)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood04(y) >= CInt(StatusLabel19.Text) And mood04(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood04(y) >= CInt(_filterAbility2AUpDown.Text) And mood04(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -544,7 +544,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919748)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood05(y) >= CInt(StatusLabel19.Text) And mood05(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood05(y) >= CInt(_filterAbility2AUpDown.Text) And mood05(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -555,7 +555,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919991)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood06(y) >= CInt(StatusLabel19.Text) And mood06(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood06(y) >= CInt(_filterAbility2AUpDown.Text) And mood06(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -566,7 +566,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919960)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood07(y) >= CInt(StatusLabel19.Text) And mood07(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood07(y) >= CInt(_filterAbility2AUpDown.Text) And mood07(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -577,7 +577,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919945)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood08(y) >= CInt(StatusLabel19.Text) And mood08(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood08(y) >= CInt(_filterAbility2AUpDown.Text) And mood08(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -588,7 +588,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919923)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood09(y) >= CInt(StatusLabel19.Text) And mood09(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood09(y) >= CInt(_filterAbility2AUpDown.Text) And mood09(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -599,7 +599,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919906)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood10(y) >= CInt(StatusLabel19.Text) And mood10(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood10(y) >= CInt(_filterAbility2AUpDown.Text) And mood10(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -610,7 +610,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919891)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood11(y) >= CInt(StatusLabel19.Text) And mood11(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood11(y) >= CInt(_filterAbility2AUpDown.Text) And mood11(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -621,7 +621,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919885)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood12(y) >= CInt(StatusLabel19.Text) And mood12(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood12(y) >= CInt(_filterAbility2AUpDown.Text) And mood12(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -632,7 +632,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919615)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood13(y) >= CInt(StatusLabel19.Text) And mood13(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood13(y) >= CInt(_filterAbility2AUpDown.Text) And mood13(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -643,7 +643,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919595)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood14(y) >= CInt(StatusLabel19.Text) And mood14(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood14(y) >= CInt(_filterAbility2AUpDown.Text) And mood14(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -654,7 +654,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919580)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood15(y) >= CInt(StatusLabel19.Text) And mood15(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood15(y) >= CInt(_filterAbility2AUpDown.Text) And mood15(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -665,7 +665,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919567)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood16(y) >= CInt(StatusLabel19.Text) And mood16(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood16(y) >= CInt(_filterAbility2AUpDown.Text) And mood16(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -676,7 +676,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919538)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood17(y) >= CInt(StatusLabel19.Text) And mood17(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood17(y) >= CInt(_filterAbility2AUpDown.Text) And mood17(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -687,7 +687,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919532)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood18(y) >= CInt(StatusLabel19.Text) And mood18(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood18(y) >= CInt(_filterAbility2AUpDown.Text) And mood18(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -698,7 +698,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919517)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood19(y) >= CInt(StatusLabel19.Text) And mood19(y) <= CInt(StatusLabel21.Text) Then
+                                            If mood19(y) >= CInt(_filterAbility2AUpDown.Text) And mood19(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -719,7 +719,7 @@ Partial Public NotInheritable Class User_artists
                         artistCount = 0
                         For x = 0 To 2000
                             If artistNames(x) <> String.Empty Then
-                                GetSlider13.Items.Add(artistNames(x))
+                                _artistsList.Items.Add(artistNames(x))
                                 artistCount += 1
                             End If
                         Next
@@ -728,7 +728,7 @@ Partial Public NotInheritable Class User_artists
                         Array.Sort(artistNames)
                         For x = 2000 To 0 Step -1
                             If artistNames(x) <> String.Empty Then
-                                GetSlider13.Items.Add(artistNames(x))
+                                _artistsList.Items.Add(artistNames(x))
                                 artistCount += 1
                             End If
                         Next
@@ -736,7 +736,7 @@ Partial Public NotInheritable Class User_artists
                     ElseIf Not _isDirty And Not _isLocationFilterSet Then
                         For x = 0 To 2000
                             If artistNames(x) <> String.Empty Then
-                                GetSlider13.Items.Add(artistNames(x))
+                                _artistsList.Items.Add(artistNames(x))
                                 artistCount += 1
                             End If
                         Next
@@ -747,7 +747,7 @@ Partial Public NotInheritable Class User_artists
 
             ' The label shows a fixed prefix followed by artistCount. That count includes only the
             ' items actually added to the list.
-            ARTIST_count.Content = LocalizedStrings.bye(321919502) & artistCount
+            _totalArtistsLabel.Content = LocalizedStrings.bye(321919502) & artistCount
 
         Catch ex As Exception
 

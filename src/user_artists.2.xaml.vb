@@ -159,13 +159,13 @@ Partial Public NotInheritable Class User_artists
                             ' The text stored is the key of record e, not of the matched row, so e
                             ' must be a valid index into TextList10 and TextList11.
                             GlobalState.TextList35(intQ) = GlobalState.TextList10(e) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(e)
-                            ' SelectedDate is Nothing when no date is picked, and that clears the
-                            ' stored date.
-                            GlobalState.StampList11(intQ) = DatePickerSlot09().SelectedDate
+                            ' With no date picked, GetValueOrDefault gives Nothing, and that clears
+                            ' the stored date.
+                            GlobalState.StampList11(intQ) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
 
                             ' Index -1 (nothing picked) and 0 both store False, and 1 stores True.
                             ' Any higher index leaves the existing flag unchanged.
-                            Select Case ComboBoxSlot11().SelectedIndex
+                            Select Case _marriedComboBox().SelectedIndex
                                 Case -1
                                     GlobalState.FlagList36(intQ) = False
                                 Case 0
@@ -193,9 +193,9 @@ Partial Public NotInheritable Class User_artists
                                 bSelectedIndex = True
 
                                 GlobalState.TextList78(intQ) = GlobalState.TextList10(e) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(e)
-                                GlobalState.StampList28(intQ) = DatePickerSlot09().SelectedDate
+                                GlobalState.StampList28(intQ) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
 
-                                Select Case ComboBoxSlot11().SelectedIndex
+                                Select Case _marriedComboBox().SelectedIndex
                                     Case -1
                                         GlobalState.FlagList68(intQ) = False
                                     Case 0
@@ -224,9 +224,9 @@ Partial Public NotInheritable Class User_artists
                                 bSelectedIndex = True
 
                                 GlobalState.TextList62(intQ) = GlobalState.TextList10(e) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(e)
-                                GlobalState.StampList26(intQ) = DatePickerSlot09().SelectedDate
+                                GlobalState.StampList26(intQ) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
 
-                                Select Case ComboBoxSlot11().SelectedIndex
+                                Select Case _marriedComboBox().SelectedIndex
                                     Case -1
                                         GlobalState.FlagList67(intQ) = False
                                     Case 0
@@ -255,9 +255,9 @@ Partial Public NotInheritable Class User_artists
                                 bSelectedIndex = True
 
                                 GlobalState.TextList161(intQ) = GlobalState.TextList10(e) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(e)
-                                GlobalState.StampList38(intQ) = DatePickerSlot09().SelectedDate
+                                GlobalState.StampList38(intQ) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
 
-                                Select Case ComboBoxSlot11().SelectedIndex
+                                Select Case _marriedComboBox().SelectedIndex
                                     Case -1
                                         GlobalState.FlagList73(intQ) = False
                                     Case 0
