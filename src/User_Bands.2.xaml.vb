@@ -4,9 +4,13 @@ Imports System.Threading
 Partial Public NotInheritable Class User_Bands
     Inherits System.Windows.Controls.UserControl
 	
-	Dim SlotTextsOne() As String : Dim SlotTextsTwo() As String : Dim SlotTextsThree() As String
+	Dim SlotTextsOne(6) As String : Dim SlotTextsTwo(6) As String : Dim SlotTextsThree(6) As String
+
+	Public Sub New()
+		InitializeComponent()
+	End Sub
 	
-	Private Sub OnNewItemClick(sender As Object, e As System.Windows.RoutedEventArgs)
+	Private Sub OnNewItemClick(sender As Object, e As System.Windows.RoutedEventArgs) Handles bNewBand.Click
 		' The culture change stays on this thread after the handler returns.
 		Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR", True)
 		Thread.CurrentThread.CurrentUICulture = New CultureInfo("fr-FR", True)
@@ -15,95 +19,95 @@ Partial Public NotInheritable Class User_Bands
 		Try
 		' One combo item is not counted, so 50 items still allow a new band (49 < 50) and 51 items
 		' refuse it.
-		If Me.BandsCombo.Items.Count -1 < 50 Then 
+		If Me.lBands.Items.Count -1 < 50 Then 
 			Bands_Available_1()
-			Me.BandHelpText.Visibility = Windows.Visibility.Visible
-			Me.BandMembersBorder.Visibility = Windows.Visibility.Collapsed
-			BandCanvas37.Visibility = Windows.Visibility.Collapsed
-			BandCanvas74.Visibility = Windows.Visibility.Collapsed
-			BandValueCombo1.Visibility = Windows.Visibility.Collapsed
-			CanvasSlot32.Visibility = Windows.Visibility.Collapsed
-			CanvasSlot28.Visibility = Windows.Visibility.Collapsed
-			BandValueCombo2.Visibility = Windows.Visibility.Collapsed
-			BandCombo51.Visibility = Windows.Visibility.Collapsed
-			BandCanvas14.Visibility = Windows.Visibility.Collapsed
-			BandsCombo.Text = String.Empty
-			BandsCombo.SelectedIndex = 0
-			BandList77.SelectedIndex = 0
-			BandValueCombo3.SelectedIndex = 1
-			BandValueCombo4.SelectedIndex = -1
-			BandValueCombo2.SelectedIndex = -1
-			BandValueCombo1.SelectedIndex = 0
-			BandLong43.Text = "0°"
-			BandLong65.Text = "0°"
-			BandLong68.Text = "0°"
-			BandValueUpDown1.Text = "0°"
-			BandValueUpDown2.Text = "0°"
-			BandValueUpDown3.Text = "0°"
-			BandValueUpDown4.Text = "0°"
-			BandValueUpDown5.Text = "0°"
-			BandValueUpDown6.Text = "0°"
-			BandValueUpDown7.Text = "0°"
-			BandValueUpDown8.Text = "0°"
-			BandValueUpDown9.Text = "0°"
-			BandValueUpDown10.Text = "0°"
-			BandValueUpDown11.Text = "0°"
-			BandValueUpDown12.Text = "0°"
-			BandValueUpDown13.Text = "0°"
-			BandValueUpDown14.Text = "0°"
-			BandLong45.Text = "0°"
-			BandValueUpDown15.Text = "0°"
-			BandCheckBox1.IsChecked = False
-			BandCheckBox2.IsChecked = False
+			Me.bandHelpText.Visibility = Windows.Visibility.Visible
+			Me.bBandMembers.Visibility = Windows.Visibility.Collapsed
+			cContracts.Visibility = Windows.Visibility.Collapsed
+			CBandMembers.Visibility = Windows.Visibility.Collapsed
+			cArt_Africa.Visibility = Windows.Visibility.Collapsed
+			cArt_Asia.Visibility = Windows.Visibility.Collapsed
+			cArt_Australasia.Visibility = Windows.Visibility.Collapsed
+			cArt_Europe.Visibility = Windows.Visibility.Collapsed
+			cArt_NAmerica.Visibility = Windows.Visibility.Collapsed
+			cArt_SAmerica.Visibility = Windows.Visibility.Collapsed
+			txtBandName.Text = String.Empty
+			cboContinent.SelectedIndex = 0
+			cboCountry.SelectedIndex = 0
+			cboLanguage1.SelectedIndex = 1
+			cboLanguage2.SelectedIndex = -1
+			cboLanguage3.SelectedIndex = -1
+			cboGenre.SelectedIndex = 0
+			ILive.Text = "0°"
+			IRecording.Text = "0°"
+			iAbility.Text = "0°"
+			iDancing.Text = "0°"
+			iLearning.Text = "0°"
+			iResponsibility.Text = "0°"
+			iConfidence.Text = "0°"
+			iProfessionalism.Text = "0°"
+			iPatience.Text = "0°"
+			iCreativity.Text = "0°"
+			iFashion.Text = "0°"
+			iEgotism.Text = "0°"
+			iGreed.Text = "0°"
+			iRebelliousness.Text = "0°"
+			iCharisma.Text = "0°"
+			iAdaptability.Text = "0°"
+			iVisual.Text = "0°"
+			iCurrentRating.Text = "0°"
+			iPotentialRating.Text = "0°"
+			chkSuperstar.IsChecked = False
+			chk1HitWonder.IsChecked = False
 			Band_Main_Lock(sender, e) 
 			Band_TTT_Lock(sender, e) 
 			Band_End_2_Start(sender, e)
 			Bands_End_3_Start(sender, e)
 			Band_No_Change(sender, e) 
 			Band_Values_Change(sender, e)
-			BandInteger39.Text = "00000"
-			BandValueUpDown16.Text = "00000"
-			BandInteger47.Text = "00000"
-			BandLong45.Text = "00000"
-			BandInteger49.Text = "00000"
-			BandLong43.Text = "00000"
-			BandInteger56.Text = "00000"
-			BandInteger58.Text = "00000"
-			BandInteger61.Text = "00000"
-			BandValueUpDown15.Text = "00000"
-			BandInteger63.Text = "00000"
-			BandCombo70.SelectedIndex = -1
-			BandCombo51.SelectedIndex = -1
-			BandInteger39.Text = "00000"
-			BandValueUpDown16.Text = "00000"
+			iAlbums.Text = "00000"
+			iAlbumsRemaining.Text = "00000"
+			iRoyalty.Text = "00000"
+			iSignon.Text = "00000"
+			iTourRate.Text = "00000"
+			iAdvance.Text = "00000"
+			i360_Albums.Text = "00000"
+			i360_AlbumsRemaining.Text = "00000"
+			i360_Royalty.Text = "00000"
+			i360_Lumpsum.Text = "00000"
+			i360_TourRate.Text = "00000"
+			cbo360Labels.SelectedIndex = -1
+			cboNormal_Labels.SelectedIndex = -1
+			iAlbums.Text = "00000"
+			iAlbumsRemaining.Text = "00000"
 			' The last assignment wins, so these four show "0°" while the five fields below end
 			' empty.
-			BandInteger47.Text = "0°"
-			BandLong45.Text = "0°"
-			BandInteger49.Text = "0°"
-			BandLong43.Text = "0°"
-			BandInteger39.IsEnabled = True
-			BandValueUpDown16.IsEnabled = True
-			BandInteger47.IsEnabled = True
-			BandLong45.IsEnabled = True
-			BandInteger49.IsEnabled = True
-			BandLong43.IsEnabled = True
-			BandCombo51.IsEnabled = True
-			BandButton53.IsEnabled = True
-			BandInteger56.IsEnabled = False
-			BandInteger58.IsEnabled = False
-			BandInteger61.IsEnabled = False
-			BandValueUpDown15.IsEnabled = False
-			BandInteger63.IsEnabled = False
-			BandCombo70.IsEnabled = False
-			BandButton71.IsEnabled = False
-			BandInteger56.Text = String.Empty
-			BandInteger58.Text = String.Empty
-			BandInteger61.Text = String.Empty
-			BandValueUpDown15.Text = String.Empty
-			BandInteger63.Text = String.Empty
-			' Each of the three arrays must already hold at least six elements, or the reset stops
-			' here.
+			iRoyalty.Text = "0°"
+			iSignon.Text = "0°"
+			iTourRate.Text = "0°"
+			iAdvance.Text = "0°"
+			iAlbums.IsEnabled = True
+			iAlbumsRemaining.IsEnabled = True
+			iRoyalty.IsEnabled = True
+			iSignon.IsEnabled = True
+			iTourRate.IsEnabled = True
+			iAdvance.IsEnabled = True
+			cboNormal_Labels.IsEnabled = True
+			bClearlabels1.IsEnabled = True
+			i360_Albums.IsEnabled = False
+			i360_AlbumsRemaining.IsEnabled = False
+			i360_Royalty.IsEnabled = False
+			i360_Lumpsum.IsEnabled = False
+			i360_TourRate.IsEnabled = False
+			cbo360Labels.IsEnabled = False
+			bClearlabels2.IsEnabled = False
+			i360_Albums.Text = String.Empty
+			i360_AlbumsRemaining.Text = String.Empty
+			i360_Royalty.Text = String.Empty
+			i360_Lumpsum.Text = String.Empty
+			i360_TourRate.Text = String.Empty
+			' Each of the three arrays holds indexes 0 to 6; the reset empties 0 to 5, and index 6
+			' keeps its text.
 			SlotTextsOne(0) = String.Empty
 			SlotTextsOne(1) = String.Empty
 			SlotTextsOne(2) = String.Empty
@@ -122,16 +126,16 @@ Partial Public NotInheritable Class User_Bands
 			SlotTextsThree(3) = String.Empty
 			SlotTextsThree(4) = String.Empty
 			SlotTextsThree(5) = String.Empty
-			BandValueUpDown17.Text = "00000"
-			BandValueUpDown18.Text = "00000"
+			iFacebook.Text = "00000"
+			iTwitter.Text = "00000"
 			PopulateBandList()
-			' Emptied after PopulateBandList, so BandList77 ends with no items.
-			BandList77.Items.Clear()
+			' Emptied after PopulateBandList, so lMembertype ends with no items.
+			lMembertype.Items.Clear()
 			' The placeholder is added last and selected, so it counts toward the limit on the
 			' next click.
-			BandsCombo.Items.Add("New Band")
-			BandsCombo.SelectedItem = BandsCombo.Items(BandsCombo.Items.Count - 1)
-			BandsCombo.Focus()
+			lBands.Items.Add("New Band")
+			lBands.SelectedItem = lBands.Items(lBands.Items.Count - 1)
+			lBands.Focus()
 			Bands_Available_1()
 		Else
             MsgBox("No more than 50 bands allowed.")

@@ -5,12 +5,12 @@ Imports System.Windows
 Partial Public NotInheritable Class User_Bands
     Inherits System.Windows.Controls.UserControl
 
-    Private Sub RemoveSelectedBand(ByVal sender As Object, ByVal e As RoutedEventArgs)
+    Private Sub RemoveSelectedBand(ByVal sender As Object, ByVal e As RoutedEventArgs) Handles bDeleteBand.Click
         ' The thread culture is set on every entry. It governs how CInt and control text parse and
         ' format numbers on this thread, and the True argument keeps the user's overrides of that
         ' culture's settings.
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
-        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
+        Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
+        Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         Dim j As Integer = 0
         Dim y As Integer = 0
         Dim i As Integer = 0
@@ -19,15 +19,15 @@ Partial Public NotInheritable Class User_Bands
         Try
             ' When the selection equals this fixed entry, only that entry is dropped from the
             ' combo. No band slot or member record is touched.
-            If CStr(BandNameCombo.SelectedItem) = LocalizedStrings.GetString(321937960) Then
-                BandNameCombo.Items.Remove(BandNameCombo.Items.Item(BandNameCombo.SelectedIndex))
+            If CStr(lBands.SelectedItem) = LocalizedStrings.GetString(321937960) Then
+                lBands.Items.Remove(lBands.Items.Item(lBands.SelectedIndex))
                 Exit Sub
             End If
             ' Band slots are scanned from 50 down to 0. The first slot whose name equals the
             ' selection is cleared and the method then exits, so if two slots hold the same name
             ' only the higher one is removed.
             For j = 50 To 0 Step -1
-                If GlobalState.TextList36(j) = CStr(BandNameCombo.SelectedItem) Then
+                If GlobalState.TextList36(j) = CStr(lBands.SelectedItem) Then
                     ' Member slots are visited from 2000 down to 0. Every member that points at
                     ' this band gets its band fields reset.
                     For y = 2000 To 0 Step -1
@@ -302,96 +302,96 @@ Partial Public NotInheritable Class User_Bands
 
                     ' The entry is removed by SelectedIndex, so this must run before SelectedIndex
                     ' is reset below. Afterwards, index 0 selects whichever entry is now first.
-                    BandNameCombo.Items.Remove(BandNameCombo.Items.Item(BandNameCombo.SelectedIndex))
-                    BandNameCombo.Text = String.Empty
+                    lBands.Items.Remove(lBands.Items.Item(lBands.SelectedIndex))
+                    txtBandName.Text = String.Empty
                     ' Changing a selection here can raise that control's SelectionChanged event
                     ' while the reset is still in progress.
-                    BandNameCombo.SelectedIndex = 0
-                    BandList77.SelectedIndex = 0
-                    BandCombo1.SelectedIndex = 0
-                    BandCombo2.SelectedIndex = -1
-                    BandCombo3.SelectedIndex = -1
-                    BandCombo4.SelectedIndex = 0
+                    cboContinent.SelectedIndex = 0
+                    cboCountry.SelectedIndex = 0
+                    cboLanguage1.SelectedIndex = 0
+                    cboLanguage2.SelectedIndex = -1
+                    cboLanguage3.SelectedIndex = -1
+                    cboGenre.SelectedIndex = 0
                     ' Several of these controls are assigned again further down, and the last
-                    ' assignment is what shows. BandLong43 and BandLong45 end with string
-                    ' 321938021, BandInteger47 with 321937979 and BandInteger49 with 321937971.
-                    ' BandUpDown15 and BandInteger56, 58, 61 and 63 end empty.
-                    BandLong43.Text = LocalizedStrings.GetString(321938021)
-                    BandLong65.Text = LocalizedStrings.GetString(321938021)
-                    BandLong68.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown1.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown2.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown3.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown4.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown5.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown6.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown7.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown8.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown9.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown10.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown11.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown12.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown13.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown14.Text = LocalizedStrings.GetString(321938021)
-                    BandLong45.Text = LocalizedStrings.GetString(321938021)
-                    BandUpDown15.Text = LocalizedStrings.GetString(321938021)
-                    BandCheck1.IsChecked = False
-                    BandCheck2.IsChecked = False
-                    ResetBandOption1(sender, e)
-                    ResetBandOption2(sender, e)
-                    ResetBandOption3(sender, e)
-                    ResetBandOption4(sender, e)
-                    ResetBandOption5(sender, e)
-                    ResetBandOption6(sender, e)
-                    BandInteger39.Text = LocalizedStrings.GetString(321937994)
-                    BandUpDown16.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger47.Text = LocalizedStrings.GetString(321937994)
-                    BandLong45.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger49.Text = LocalizedStrings.GetString(321937994)
-                    BandLong43.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger56.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger58.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger61.Text = LocalizedStrings.GetString(321937994)
-                    BandUpDown15.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger63.Text = LocalizedStrings.GetString(321937994)
-                    BandCombo70.SelectedIndex = -1
-                    BandCombo51.SelectedIndex = -1
-                    BandInteger39.Text = LocalizedStrings.GetString(321937994)
-                    BandUpDown16.Text = LocalizedStrings.GetString(321937994)
-                    BandInteger47.Text = LocalizedStrings.GetString(321937979)
-                    BandLong45.Text = LocalizedStrings.GetString(321938021)
-                    BandInteger49.Text = LocalizedStrings.GetString(321937971)
-                    BandLong43.Text = LocalizedStrings.GetString(321938021)
+                    ' assignment is what shows. iAdvance and iSignon end with string
+                    ' 321938021, iRoyalty with 321937979 and iTourRate with 321937971. i360_Lumpsum,
+                    ' i360_Albums, i360_AlbumsRemaining, i360_Royalty and i360_TourRate end empty.
+                    ILive.Text = LocalizedStrings.GetString(321938021)
+                    IRecording.Text = LocalizedStrings.GetString(321938021)
+                    iAbility.Text = LocalizedStrings.GetString(321938021)
+                    iDancing.Text = LocalizedStrings.GetString(321938021)
+                    iLearning.Text = LocalizedStrings.GetString(321938021)
+                    iResponsibility.Text = LocalizedStrings.GetString(321938021)
+                    iConfidence.Text = LocalizedStrings.GetString(321938021)
+                    iProfessionalism.Text = LocalizedStrings.GetString(321938021)
+                    iPatience.Text = LocalizedStrings.GetString(321938021)
+                    iCreativity.Text = LocalizedStrings.GetString(321938021)
+                    iFashion.Text = LocalizedStrings.GetString(321938021)
+                    iEgotism.Text = LocalizedStrings.GetString(321938021)
+                    iGreed.Text = LocalizedStrings.GetString(321938021)
+                    iRebelliousness.Text = LocalizedStrings.GetString(321938021)
+                    iCharisma.Text = LocalizedStrings.GetString(321938021)
+                    iAdaptability.Text = LocalizedStrings.GetString(321938021)
+                    iVisual.Text = LocalizedStrings.GetString(321938021)
+                    iCurrentRating.Text = LocalizedStrings.GetString(321938021)
+                    iPotentialRating.Text = LocalizedStrings.GetString(321938021)
+                    chkSuperstar.IsChecked = False
+                    chk1HitWonder.IsChecked = False
+                    Band_Main_Lock(sender, e)
+                    Band_TTT_Lock(sender, e)
+                    Band_End_2_Start(sender, e)
+                    Bands_End_3_Start(sender, e)
+                    Band_No_Change(sender, e)
+                    Band_Values_Change(sender, e)
+                    iAlbums.Text = LocalizedStrings.GetString(321937994)
+                    iAlbumsRemaining.Text = LocalizedStrings.GetString(321937994)
+                    iRoyalty.Text = LocalizedStrings.GetString(321937994)
+                    iSignon.Text = LocalizedStrings.GetString(321937994)
+                    iTourRate.Text = LocalizedStrings.GetString(321937994)
+                    iAdvance.Text = LocalizedStrings.GetString(321937994)
+                    i360_Albums.Text = LocalizedStrings.GetString(321937994)
+                    i360_AlbumsRemaining.Text = LocalizedStrings.GetString(321937994)
+                    i360_Royalty.Text = LocalizedStrings.GetString(321937994)
+                    i360_Lumpsum.Text = LocalizedStrings.GetString(321937994)
+                    i360_TourRate.Text = LocalizedStrings.GetString(321937994)
+                    cbo360Labels.SelectedIndex = -1
+                    cboNormal_Labels.SelectedIndex = -1
+                    iAlbums.Text = LocalizedStrings.GetString(321937994)
+                    iAlbumsRemaining.Text = LocalizedStrings.GetString(321937994)
+                    iRoyalty.Text = LocalizedStrings.GetString(321937979)
+                    iSignon.Text = LocalizedStrings.GetString(321938021)
+                    iTourRate.Text = LocalizedStrings.GetString(321937971)
+                    iAdvance.Text = LocalizedStrings.GetString(321938021)
                     ' The first group stays editable while the second is disabled and emptied.
                     ' This is the state the panel shows when no band is selected.
-                    BandInteger39.IsEnabled = True
-                    BandUpDown16.IsEnabled = True
-                    BandInteger47.IsEnabled = True
-                    BandLong45.IsEnabled = True
-                    BandInteger49.IsEnabled = True
-                    BandLong43.IsEnabled = True
-                    BandCombo51.IsEnabled = True
-                    BandButton53.IsEnabled = True
-                    BandInteger56.IsEnabled = False
-                    BandInteger58.IsEnabled = False
-                    BandInteger61.IsEnabled = False
-                    BandUpDown15.IsEnabled = False
-                    BandInteger63.IsEnabled = False
-                    BandCombo70.IsEnabled = False
-                    BandButton71.IsEnabled = False
-                    BandInteger56.Text = String.Empty
-                    BandInteger58.Text = String.Empty
-                    BandInteger61.Text = String.Empty
-                    BandUpDown15.Text = String.Empty
-                    BandInteger63.Text = String.Empty
-                    BandUpDown17.Text = LocalizedStrings.GetString(321937994)
-                    BandUpDown18.Text = LocalizedStrings.GetString(321937994)
+                    iAlbums.IsEnabled = True
+                    iAlbumsRemaining.IsEnabled = True
+                    iRoyalty.IsEnabled = True
+                    iSignon.IsEnabled = True
+                    iTourRate.IsEnabled = True
+                    iAdvance.IsEnabled = True
+                    cboNormal_Labels.IsEnabled = True
+                    bClearlabels1.IsEnabled = True
+                    i360_Albums.IsEnabled = False
+                    i360_AlbumsRemaining.IsEnabled = False
+                    i360_Royalty.IsEnabled = False
+                    i360_Lumpsum.IsEnabled = False
+                    i360_TourRate.IsEnabled = False
+                    cbo360Labels.IsEnabled = False
+                    bClearlabels2.IsEnabled = False
+                    i360_Albums.Text = String.Empty
+                    i360_AlbumsRemaining.Text = String.Empty
+                    i360_Royalty.Text = String.Empty
+                    i360_Lumpsum.Text = String.Empty
+                    i360_TourRate.Text = String.Empty
+                    iFacebook.Text = LocalizedStrings.GetString(321937994)
+                    iTwitter.Text = LocalizedStrings.GetString(321937994)
                     ' The list is emptied, the filter combo is rebuilt, the window is redrawn with
                     ' True, and the first filter entry is selected, in that order.
-                    BandList77.Items.Clear()
+                    lMembertype.Items.Clear()
                     PopulateBandList()
                     mappedBandsWindow(True, String.Empty)
-                    BandCombo76.SelectedIndex = 0
+                    cboBandType.SelectedIndex = 0
                     Exit Sub
                 End If
             Next
@@ -409,38 +409,38 @@ Partial Public NotInheritable Class User_Bands
     ''' the combo always ends with exactly these 20 entries.
     ''' </summary>
     Private Sub PopulateBandList()
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
-        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
-        BandCombo76.Items.Clear()
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321940132))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321940106))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939826))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939802))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939785))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939772))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939747))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939734))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939941))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939901))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939580))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939520))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939479))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939689))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939661))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321939602))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321941345))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321941311))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321941291))
-        BandCombo76.Items.Add(LocalizedStrings.GetString(321941488))
+        Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
+        Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
+        cboBandType.Items.Clear()
+        cboBandType.Items.Add(LocalizedStrings.GetString(321940132))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321940106))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939826))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939802))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939785))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939772))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939747))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939734))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939941))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939901))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939580))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939520))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939479))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939689))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939661))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321939602))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321941345))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321941311))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321941291))
+        cboBandType.Items.Add(LocalizedStrings.GetString(321941488))
     End Sub
 
     ''' <summary>
     ''' Switches the panel to show all bands. State flags are reset, the member controls are hidden
     ''' and the help text is shown.
     ''' </summary>
-    Private Sub ShowBandPanel(ByVal sender As Object, ByVal e As RoutedEventArgs)
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
-        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
+    Private Sub ShowBandPanel(ByVal sender As Object, ByVal e As RoutedEventArgs) Handles Me.Loaded
+        Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
+        Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         ' This runs before the window is redrawn, so the redraw below sees whatever it sets up.
         mappedBands()
         _isDirty = True
@@ -448,15 +448,61 @@ Partial Public NotInheritable Class User_Bands
         _isEditMode = False
         ' _isDirty was just set to True, so the window is always drawn with True here.
         mappedBandsWindow(_isDirty, String.Empty)
-        GetAvailableMembersCombo().Visibility = Visibility.Collapsed
-        GetBandMembersBorder().Visibility = Visibility.Collapsed
-        GetBandHelpText().Visibility = Visibility.Visible
+        availableMembersCombo().Visibility = Visibility.Collapsed
+        bBandMembers().Visibility = Visibility.Collapsed
+        bandHelpText().Visibility = Visibility.Visible
         ' The filter combo is hidden but still refilled below, so it already holds its 20 entries
         ' when it is shown again.
-        BandCombo76.Visibility = Visibility.Collapsed
+        cboBandType.Visibility = Visibility.Collapsed
         PopulateBandList()
         ' _isLoading is cleared only after the refill, so its earlier value stays in force during
         ' every change made above.
         _isLoading = False
+    End Sub
+
+    Private Sub Bands_Available_1()
+        If Me.IsLoaded Then
+            cboNormal_Labels.Items.Clear()
+            cbo360Labels.Items.Clear()
+            For n As Integer = 0 To 39
+                If GlobalState.TextList97(n) <> String.Empty Then
+                    cboNormal_Labels.Items.Add(GlobalState.TextList97(n))
+                    cbo360Labels.Items.Add(GlobalState.TextList97(n))
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub mappedBands()
+        cboContinent.Items.Clear()
+        cboContinent.Items.Add(LocalizedStrings.GetText(322121491))
+        cboContinent.Items.Add(LocalizedStrings.GetText(322119043))
+        cboContinent.Items.Add(LocalizedStrings.GetText(322118476))
+        cboContinent.Items.Add(LocalizedStrings.GetText(322118343))
+        cboContinent.Items.Add(LocalizedStrings.GetText(322122667))
+        cboContinent.Items.Add(LocalizedStrings.GetText(322121938))
+        cboGenre.Items.Clear()
+        TextUtilities.Themes_GetNames(cboGenre)
+        cboLanguage1.Items.Clear()
+        cboLanguage1.Items.Add(String.Empty)
+        TextUtilities.Languages_GetNames(cboLanguage1)
+        cboLanguage2.Items.Clear()
+        cboLanguage2.Items.Add(String.Empty)
+        TextUtilities.Languages_GetNames(cboLanguage2)
+        cboLanguage3.Items.Clear()
+        cboLanguage3.Items.Add(String.Empty)
+        TextUtilities.Languages_GetNames(cboLanguage3)
+        Bands_Available_1()
+    End Sub
+
+    Private Sub mappedBandsWindow(listAll As Boolean, searchText As String)
+        If Me.IsLoaded Then
+            lBands.Items.Clear()
+            For n As Integer = 0 To 50
+                If GlobalState.TextList36(n) <> String.Empty AndAlso (listAll OrElse GlobalState.TextList36(n).ToUpper().Contains(searchText.ToUpper())) Then
+                    lBands.Items.Add(GlobalState.TextList36(n))
+                End If
+            Next
+        End If
     End Sub
 End Class

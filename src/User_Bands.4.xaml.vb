@@ -4,11 +4,11 @@ Partial Public NotInheritable Class User_Bands
     Inherits UserControl
 
     ''' <summary>
-    ''' Fills the panel for the band picked in BandNameCombo. It looks the name up in the first 51
+    ''' Fills the panel for the band picked in lBands. It looks the name up in the first 51
     ''' entries of TextList36 and copies that row from the stored lists and tables into the
     ''' controls, switching field groups on or off by the band's mode.
     ''' </summary>
-    Private Sub OnBandSelectionChanged(ByVal sender As Object, ByVal e As SelectionChangedEventArgs)
+    Private Sub OnBandSelectionChanged(ByVal sender As Object, ByVal e As SelectionChangedEventArgs) Handles lBands.SelectionChanged
         ' Sets the culture before any stored value is turned into control text, so number-to-text
         ' conversions below follow it. The second argument keeps the user's overrides of that
         ' culture.
@@ -21,322 +21,322 @@ Partial Public NotInheritable Class User_Bands
         Try
             ' Nothing is changed when no item is selected (index -1) or the selected item is empty
             ' text; the panel keeps what it already shows.
-            If BandNameCombo.SelectedIndex > -1 AndAlso Not CStr(BandNameCombo.SelectedItem) = String.Empty Then
+            If lBands.SelectedIndex > -1 AndAlso Not CStr(lBands.SelectedItem) = String.Empty Then
                 ResetBandView()
                 ' Every numeric field first gets the same placeholder text. If no stored band name
                 ' matches, the loop below fills nothing and these placeholders remain instead of
                 ' the previous band's values.
-                Table15UpDown00.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown01.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown02.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown03.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown04.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown05.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown06.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown07.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown08.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown09.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown10.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown11.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown12.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown13.Text = LocalizedStrings.GetText(321938021)
-                Table15UpDown14.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot1.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot3.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot5.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot7.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot9.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot11.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot13.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot15.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot17.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot19.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot21.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot23.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot25.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot27.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot36.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot38.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot40.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot42.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot44.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot46.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot48.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot50.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot52.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot54.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot56.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot58.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot60.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot62.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot64.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot66.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot68.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot70.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot72.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot74.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot76.Text = LocalizedStrings.GetText(321938021)
-                SetUpDownSlot78.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot01.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot03.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot05.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot07.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot09.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot11.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot13.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot15.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot17.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot19.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot21.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot23.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot25.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot32.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot34.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot36.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot38.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot40.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot42.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot44.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot46.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot48.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot55.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot57.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot59.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot61.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot63.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot65.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot67.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot69.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot71.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot73.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot75.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot77.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot79.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot81.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot83.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot85.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot87.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot89.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot91.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot93.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot95.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot97.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot99.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot101.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot103.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot105.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot107.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot109.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot111.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot113.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot115.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot117.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot119.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot121.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot123.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot125.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot127.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot129.Text = LocalizedStrings.GetText(321938021)
-                UpDownSlot131.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown00.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown01.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown02.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown03.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown04.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown05.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown06.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown07.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown08.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown09.Text = LocalizedStrings.GetText(321938021)
-                Table19UpDown10.Text = LocalizedStrings.GetText(321938021)
-                BandInteger01.Text = LocalizedStrings.GetText(321938021)
-                BandInteger03.Text = LocalizedStrings.GetText(321938021)
-                BandInteger05.Text = LocalizedStrings.GetText(321938021)
-                BandInteger07.Text = LocalizedStrings.GetText(321938021)
-                BandInteger09.Text = LocalizedStrings.GetText(321938021)
-                BandInteger11.Text = LocalizedStrings.GetText(321938021)
-                BandInteger18.Text = LocalizedStrings.GetText(321938021)
-                BandInteger20.Text = LocalizedStrings.GetText(321938021)
-                BandInteger22.Text = LocalizedStrings.GetText(321938021)
-                BandInteger24.Text = LocalizedStrings.GetText(321938021)
-                BandInteger26.Text = LocalizedStrings.GetText(321938021)
-                BandInteger28.Text = LocalizedStrings.GetText(321938021)
-                BandInteger30.Text = LocalizedStrings.GetText(321938021)
-                BandInteger32.Text = LocalizedStrings.GetText(321938021)
-                BandInteger34.Text = LocalizedStrings.GetText(321938021)
+                iNigeria.Text = LocalizedStrings.GetText(321938021)
+                iEthiopia.Text = LocalizedStrings.GetText(321938021)
+                iEgypt.Text = LocalizedStrings.GetText(321938021)
+                iCongo.Text = LocalizedStrings.GetText(321938021)
+                iSouthAfrica.Text = LocalizedStrings.GetText(321938021)
+                iTanzania.Text = LocalizedStrings.GetText(321938021)
+                iKenya.Text = LocalizedStrings.GetText(321938021)
+                iAlgeria.Text = LocalizedStrings.GetText(321938021)
+                iUganda.Text = LocalizedStrings.GetText(321938021)
+                iSudan.Text = LocalizedStrings.GetText(321938021)
+                iMorocco.Text = LocalizedStrings.GetText(321938021)
+                iGhana.Text = LocalizedStrings.GetText(321938021)
+                iMozambique.Text = LocalizedStrings.GetText(321938021)
+                iIvoryCoast.Text = LocalizedStrings.GetText(321938021)
+                iMadagascar.Text = LocalizedStrings.GetText(321938021)
+                iAngola.Text = LocalizedStrings.GetText(321938021)
+                iCameroon.Text = LocalizedStrings.GetText(321938021)
+                iNiger.Text = LocalizedStrings.GetText(321938021)
+                iBurkinaFaso.Text = LocalizedStrings.GetText(321938021)
+                iMali.Text = LocalizedStrings.GetText(321938021)
+                iMalawi.Text = LocalizedStrings.GetText(321938021)
+                iZambia.Text = LocalizedStrings.GetText(321938021)
+                iSenegal.Text = LocalizedStrings.GetText(321938021)
+                iZimbabwe.Text = LocalizedStrings.GetText(321938021)
+                iChad.Text = LocalizedStrings.GetText(321938021)
+                iGuinea.Text = LocalizedStrings.GetText(321938021)
+                iTunisia.Text = LocalizedStrings.GetText(321938021)
+                iRwanda.Text = LocalizedStrings.GetText(321938021)
+                iSouthSudan.Text = LocalizedStrings.GetText(321938021)
+                iChina.Text = LocalizedStrings.GetText(321938021)
+                iIndia.Text = LocalizedStrings.GetText(321938021)
+                iIndonesia.Text = LocalizedStrings.GetText(321938021)
+                iPakistan.Text = LocalizedStrings.GetText(321938021)
+                iBangladesh.Text = LocalizedStrings.GetText(321938021)
+                iJapan.Text = LocalizedStrings.GetText(321938021)
+                iPhilippines.Text = LocalizedStrings.GetText(321938021)
+                iVietnam.Text = LocalizedStrings.GetText(321938021)
+                iIran.Text = LocalizedStrings.GetText(321938021)
+                iThailand.Text = LocalizedStrings.GetText(321938021)
+                iTurkey.Text = LocalizedStrings.GetText(321938021)
+                iBurma.Text = LocalizedStrings.GetText(321938021)
+                iSouthKorea.Text = LocalizedStrings.GetText(321938021)
+                iRussia.Text = LocalizedStrings.GetText(321938021)
+                iIraq.Text = LocalizedStrings.GetText(321938021)
+                iMalaysia.Text = LocalizedStrings.GetText(321938021)
+                iUzbekistan.Text = LocalizedStrings.GetText(321938021)
+                iSaudiArabia.Text = LocalizedStrings.GetText(321938021)
+                iNepal.Text = LocalizedStrings.GetText(321938021)
+                iAfghanistan.Text = LocalizedStrings.GetText(321938021)
+                iYemen.Text = LocalizedStrings.GetText(321938021)
+                iTaiwan.Text = LocalizedStrings.GetText(321938021)
+                iSriLanka.Text = LocalizedStrings.GetText(321938021)
+                iKazakhstan.Text = LocalizedStrings.GetText(321938021)
+                iCambodia.Text = LocalizedStrings.GetText(321938021)
+                iUAE.Text = LocalizedStrings.GetText(321938021)
+                iIsrael.Text = LocalizedStrings.GetText(321938021)
+                iTajikistan.Text = LocalizedStrings.GetText(321938021)
+                iLaos.Text = LocalizedStrings.GetText(321938021)
+                iJordan.Text = LocalizedStrings.GetText(321938021)
+                iKyrgyzstan.Text = LocalizedStrings.GetText(321938021)
+                iTurkmenistan.Text = LocalizedStrings.GetText(321938021)
+                iSingapore.Text = LocalizedStrings.GetText(321938021)
+                iLebanon.Text = LocalizedStrings.GetText(321938021)
+                iOman.Text = LocalizedStrings.GetText(321938021)
+                iAustralia.Text = LocalizedStrings.GetText(321938021)
+                iPapuaNewGuinea.Text = LocalizedStrings.GetText(321938021)
+                iNewZealand.Text = LocalizedStrings.GetText(321938021)
+                iFiji.Text = LocalizedStrings.GetText(321938021)
+                iSolomonIslands.Text = LocalizedStrings.GetText(321938021)
+                iVanuatu.Text = LocalizedStrings.GetText(321938021)
+                iSamoa.Text = LocalizedStrings.GetText(321938021)
+                iKiribati.Text = LocalizedStrings.GetText(321938021)
+                iTonga.Text = LocalizedStrings.GetText(321938021)
+                iGermany.Text = LocalizedStrings.GetText(321938021)
+                iFrance.Text = LocalizedStrings.GetText(321938021)
+                iUnitedKingdom.Text = LocalizedStrings.GetText(321938021)
+                iItaly.Text = LocalizedStrings.GetText(321938021)
+                iSpain.Text = LocalizedStrings.GetText(321938021)
+                iUkraine.Text = LocalizedStrings.GetText(321938021)
+                iPoland.Text = LocalizedStrings.GetText(321938021)
+                iRomania.Text = LocalizedStrings.GetText(321938021)
+                iNetherlands.Text = LocalizedStrings.GetText(321938021)
+                iBelgium.Text = LocalizedStrings.GetText(321938021)
+                iGreece.Text = LocalizedStrings.GetText(321938021)
+                iPortugal.Text = LocalizedStrings.GetText(321938021)
+                iCzechRepublic.Text = LocalizedStrings.GetText(321938021)
+                iHungary.Text = LocalizedStrings.GetText(321938021)
+                iSweden.Text = LocalizedStrings.GetText(321938021)
+                iBelarus.Text = LocalizedStrings.GetText(321938021)
+                iAustria.Text = LocalizedStrings.GetText(321938021)
+                iSwitzerland.Text = LocalizedStrings.GetText(321938021)
+                iBulgaria.Text = LocalizedStrings.GetText(321938021)
+                iSerbia.Text = LocalizedStrings.GetText(321938021)
+                iDenmark.Text = LocalizedStrings.GetText(321938021)
+                iFinland.Text = LocalizedStrings.GetText(321938021)
+                iSlovakia.Text = LocalizedStrings.GetText(321938021)
+                iNorway.Text = LocalizedStrings.GetText(321938021)
+                iGeorgia.Text = LocalizedStrings.GetText(321938021)
+                iIreland.Text = LocalizedStrings.GetText(321938021)
+                iCroatia.Text = LocalizedStrings.GetText(321938021)
+                iBosniaandHerzegovina.Text = LocalizedStrings.GetText(321938021)
+                iMoldova.Text = LocalizedStrings.GetText(321938021)
+                iArmenia.Text = LocalizedStrings.GetText(321938021)
+                iLithuania.Text = LocalizedStrings.GetText(321938021)
+                iAlbania.Text = LocalizedStrings.GetText(321938021)
+                iMacedonia.Text = LocalizedStrings.GetText(321938021)
+                iSlovenia.Text = LocalizedStrings.GetText(321938021)
+                iLatvia.Text = LocalizedStrings.GetText(321938021)
+                iKosovo.Text = LocalizedStrings.GetText(321938021)
+                iEstonia.Text = LocalizedStrings.GetText(321938021)
+                iCyprus.Text = LocalizedStrings.GetText(321938021)
+                iMontenegro.Text = LocalizedStrings.GetText(321938021)
+                iUnitedStates.Text = LocalizedStrings.GetText(321938021)
+                iMexico.Text = LocalizedStrings.GetText(321938021)
+                iCanada.Text = LocalizedStrings.GetText(321938021)
+                iGuatemala.Text = LocalizedStrings.GetText(321938021)
+                iCuba.Text = LocalizedStrings.GetText(321938021)
+                iHaiti.Text = LocalizedStrings.GetText(321938021)
+                iDominicanRepublic.Text = LocalizedStrings.GetText(321938021)
+                iHonduras.Text = LocalizedStrings.GetText(321938021)
+                iElSalvador.Text = LocalizedStrings.GetText(321938021)
+                iNicaragua.Text = LocalizedStrings.GetText(321938021)
+                iCostaRica.Text = LocalizedStrings.GetText(321938021)
+                iPanama.Text = LocalizedStrings.GetText(321938021)
+                iJamaica.Text = LocalizedStrings.GetText(321938021)
+                iTrinidadandTobago.Text = LocalizedStrings.GetText(321938021)
+                iBahamas.Text = LocalizedStrings.GetText(321938021)
+                iBelize.Text = LocalizedStrings.GetText(321938021)
+                iBarbados.Text = LocalizedStrings.GetText(321938021)
+                iBrazil.Text = LocalizedStrings.GetText(321938021)
+                iColombia.Text = LocalizedStrings.GetText(321938021)
+                iArgentina.Text = LocalizedStrings.GetText(321938021)
+                iPeru.Text = LocalizedStrings.GetText(321938021)
+                iVenezuela.Text = LocalizedStrings.GetText(321938021)
+                iChile.Text = LocalizedStrings.GetText(321938021)
+                iEcuador.Text = LocalizedStrings.GetText(321938021)
+                iBolivia.Text = LocalizedStrings.GetText(321938021)
+                iParaguay.Text = LocalizedStrings.GetText(321938021)
 
                 ' Only rows 0 to 50 are searched. The first row whose name equals the selection
                 ' wins, because the loop ends with Exit For after filling. A duplicate name
                 ' further down is never shown.
                 For i = 0 To 50
-                    If Not GlobalState.TextList36(i) = CStr(BandNameCombo.SelectedItem) Then Continue For
+                    If Not GlobalState.TextList36(i) = CStr(lBands.SelectedItem) Then Continue For
                     ' _rowCount and i hold the same row here; the tables are read through
                     ' _rowCount and the lists through i.
                     _rowCount = i
-                    ' NumberTable19 columns 0 to 10 go to Table19UpDown00 to 10, and columns 11 to
-                    ' 16 to the odd BandInteger01 to 11.
-                    Table19UpDown00.Text = GlobalState.NumberTable19(_rowCount, 0)
-                    Table19UpDown01.Text = GlobalState.NumberTable19(_rowCount, 1)
-                    Table19UpDown02.Text = GlobalState.NumberTable19(_rowCount, 2)
-                    Table19UpDown03.Text = GlobalState.NumberTable19(_rowCount, 3)
-                    Table19UpDown04.Text = GlobalState.NumberTable19(_rowCount, 4)
-                    Table19UpDown05.Text = GlobalState.NumberTable19(_rowCount, 5)
-                    Table19UpDown06.Text = GlobalState.NumberTable19(_rowCount, 6)
-                    Table19UpDown07.Text = GlobalState.NumberTable19(_rowCount, 7)
-                    Table19UpDown08.Text = GlobalState.NumberTable19(_rowCount, 8)
-                    Table19UpDown09.Text = GlobalState.NumberTable19(_rowCount, 9)
-                    Table19UpDown10.Text = GlobalState.NumberTable19(_rowCount, 10)
-                    BandInteger01.Text = GlobalState.NumberTable19(_rowCount, 11)
-                    BandInteger03.Text = GlobalState.NumberTable19(_rowCount, 12)
-                    BandInteger05.Text = GlobalState.NumberTable19(_rowCount, 13)
-                    BandInteger07.Text = GlobalState.NumberTable19(_rowCount, 14)
-                    BandInteger09.Text = GlobalState.NumberTable19(_rowCount, 15)
-                    BandInteger11.Text = GlobalState.NumberTable19(_rowCount, 16)
-                    ' NumberTable20 column c goes to BandInteger(18 + 2c). For example, column 8
-                    ' goes to BandInteger34.
-                    BandInteger18.Text = GlobalState.NumberTable20(_rowCount, 0)
-                    BandInteger20.Text = GlobalState.NumberTable20(_rowCount, 1)
-                    BandInteger22.Text = GlobalState.NumberTable20(_rowCount, 2)
-                    BandInteger24.Text = GlobalState.NumberTable20(_rowCount, 3)
-                    BandInteger26.Text = GlobalState.NumberTable20(_rowCount, 4)
-                    BandInteger28.Text = GlobalState.NumberTable20(_rowCount, 5)
-                    BandInteger30.Text = GlobalState.NumberTable20(_rowCount, 6)
-                    BandInteger32.Text = GlobalState.NumberTable20(_rowCount, 7)
-                    BandInteger34.Text = GlobalState.NumberTable20(_rowCount, 8)
-                    ' NumberTable18 column c goes to UpDownSlot(55 + 2c). For example, column 38
-                    ' goes to UpDownSlot131. Adding a column means adding a control two numbers
-                    ' higher.
-                    UpDownSlot55.Text = GlobalState.NumberTable18(_rowCount, 0)
-                    UpDownSlot57.Text = GlobalState.NumberTable18(_rowCount, 1)
-                    UpDownSlot59.Text = GlobalState.NumberTable18(_rowCount, 2)
-                    UpDownSlot61.Text = GlobalState.NumberTable18(_rowCount, 3)
-                    UpDownSlot63.Text = GlobalState.NumberTable18(_rowCount, 4)
-                    UpDownSlot65.Text = GlobalState.NumberTable18(_rowCount, 5)
-                    UpDownSlot67.Text = GlobalState.NumberTable18(_rowCount, 6)
-                    UpDownSlot69.Text = GlobalState.NumberTable18(_rowCount, 7)
-                    UpDownSlot71.Text = GlobalState.NumberTable18(_rowCount, 8)
-                    UpDownSlot73.Text = GlobalState.NumberTable18(_rowCount, 9)
-                    UpDownSlot75.Text = GlobalState.NumberTable18(_rowCount, 10)
-                    UpDownSlot77.Text = GlobalState.NumberTable18(_rowCount, 11)
-                    UpDownSlot79.Text = GlobalState.NumberTable18(_rowCount, 12)
-                    UpDownSlot81.Text = GlobalState.NumberTable18(_rowCount, 13)
-                    UpDownSlot83.Text = GlobalState.NumberTable18(_rowCount, 14)
-                    UpDownSlot85.Text = GlobalState.NumberTable18(_rowCount, 15)
-                    UpDownSlot87.Text = GlobalState.NumberTable18(_rowCount, 16)
-                    UpDownSlot89.Text = GlobalState.NumberTable18(_rowCount, 17)
-                    UpDownSlot91.Text = GlobalState.NumberTable18(_rowCount, 18)
-                    UpDownSlot93.Text = GlobalState.NumberTable18(_rowCount, 19)
-                    UpDownSlot95.Text = GlobalState.NumberTable18(_rowCount, 20)
-                    UpDownSlot97.Text = GlobalState.NumberTable18(_rowCount, 21)
-                    UpDownSlot99.Text = GlobalState.NumberTable18(_rowCount, 22)
-                    UpDownSlot101.Text = GlobalState.NumberTable18(_rowCount, 23)
-                    UpDownSlot103.Text = GlobalState.NumberTable18(_rowCount, 24)
-                    UpDownSlot105.Text = GlobalState.NumberTable18(_rowCount, 25)
-                    UpDownSlot107.Text = GlobalState.NumberTable18(_rowCount, 26)
-                    UpDownSlot109.Text = GlobalState.NumberTable18(_rowCount, 27)
-                    UpDownSlot111.Text = GlobalState.NumberTable18(_rowCount, 28)
-                    UpDownSlot113.Text = GlobalState.NumberTable18(_rowCount, 29)
-                    UpDownSlot115.Text = GlobalState.NumberTable18(_rowCount, 30)
-                    UpDownSlot117.Text = GlobalState.NumberTable18(_rowCount, 31)
-                    UpDownSlot119.Text = GlobalState.NumberTable18(_rowCount, 32)
-                    UpDownSlot121.Text = GlobalState.NumberTable18(_rowCount, 33)
-                    UpDownSlot123.Text = GlobalState.NumberTable18(_rowCount, 34)
-                    UpDownSlot125.Text = GlobalState.NumberTable18(_rowCount, 35)
-                    UpDownSlot127.Text = GlobalState.NumberTable18(_rowCount, 36)
-                    UpDownSlot129.Text = GlobalState.NumberTable18(_rowCount, 37)
-                    UpDownSlot131.Text = GlobalState.NumberTable18(_rowCount, 38)
-                    ' NumberTable17 column c goes to UpDownSlot(32 + 2c), so columns 0 to 8 cover
-                    ' UpDownSlot32 to 48.
-                    UpDownSlot32.Text = GlobalState.NumberTable17(_rowCount, 0)
-                    UpDownSlot34.Text = GlobalState.NumberTable17(_rowCount, 1)
-                    UpDownSlot36.Text = GlobalState.NumberTable17(_rowCount, 2)
-                    UpDownSlot38.Text = GlobalState.NumberTable17(_rowCount, 3)
-                    UpDownSlot40.Text = GlobalState.NumberTable17(_rowCount, 4)
-                    UpDownSlot42.Text = GlobalState.NumberTable17(_rowCount, 5)
-                    UpDownSlot44.Text = GlobalState.NumberTable17(_rowCount, 6)
-                    UpDownSlot46.Text = GlobalState.NumberTable17(_rowCount, 7)
-                    UpDownSlot48.Text = GlobalState.NumberTable17(_rowCount, 8)
+                    ' NumberTable19 columns 0 to 16 go to iUnitedStates to iBarbados, one box per column
+                    ' in the order below.
+                    iUnitedStates.Text = GlobalState.NumberTable19(_rowCount, 0)
+                    iMexico.Text = GlobalState.NumberTable19(_rowCount, 1)
+                    iCanada.Text = GlobalState.NumberTable19(_rowCount, 2)
+                    iGuatemala.Text = GlobalState.NumberTable19(_rowCount, 3)
+                    iCuba.Text = GlobalState.NumberTable19(_rowCount, 4)
+                    iHaiti.Text = GlobalState.NumberTable19(_rowCount, 5)
+                    iDominicanRepublic.Text = GlobalState.NumberTable19(_rowCount, 6)
+                    iHonduras.Text = GlobalState.NumberTable19(_rowCount, 7)
+                    iElSalvador.Text = GlobalState.NumberTable19(_rowCount, 8)
+                    iNicaragua.Text = GlobalState.NumberTable19(_rowCount, 9)
+                    iCostaRica.Text = GlobalState.NumberTable19(_rowCount, 10)
+                    iPanama.Text = GlobalState.NumberTable19(_rowCount, 11)
+                    iJamaica.Text = GlobalState.NumberTable19(_rowCount, 12)
+                    iTrinidadandTobago.Text = GlobalState.NumberTable19(_rowCount, 13)
+                    iBahamas.Text = GlobalState.NumberTable19(_rowCount, 14)
+                    iBelize.Text = GlobalState.NumberTable19(_rowCount, 15)
+                    iBarbados.Text = GlobalState.NumberTable19(_rowCount, 16)
+                    ' NumberTable20 column c goes to the c-th South American box. For example, column 8
+                    ' goes to iParaguay.
+                    iBrazil.Text = GlobalState.NumberTable20(_rowCount, 0)
+                    iColombia.Text = GlobalState.NumberTable20(_rowCount, 1)
+                    iArgentina.Text = GlobalState.NumberTable20(_rowCount, 2)
+                    iPeru.Text = GlobalState.NumberTable20(_rowCount, 3)
+                    iVenezuela.Text = GlobalState.NumberTable20(_rowCount, 4)
+                    iChile.Text = GlobalState.NumberTable20(_rowCount, 5)
+                    iEcuador.Text = GlobalState.NumberTable20(_rowCount, 6)
+                    iBolivia.Text = GlobalState.NumberTable20(_rowCount, 7)
+                    iParaguay.Text = GlobalState.NumberTable20(_rowCount, 8)
+                    ' NumberTable18 column c goes to the c-th European box. For example, column 38
+                    ' goes to iMontenegro. Adding a column means adding a box after the last one
+                    ' here.
+                    iGermany.Text = GlobalState.NumberTable18(_rowCount, 0)
+                    iFrance.Text = GlobalState.NumberTable18(_rowCount, 1)
+                    iUnitedKingdom.Text = GlobalState.NumberTable18(_rowCount, 2)
+                    iItaly.Text = GlobalState.NumberTable18(_rowCount, 3)
+                    iSpain.Text = GlobalState.NumberTable18(_rowCount, 4)
+                    iUkraine.Text = GlobalState.NumberTable18(_rowCount, 5)
+                    iPoland.Text = GlobalState.NumberTable18(_rowCount, 6)
+                    iRomania.Text = GlobalState.NumberTable18(_rowCount, 7)
+                    iNetherlands.Text = GlobalState.NumberTable18(_rowCount, 8)
+                    iBelgium.Text = GlobalState.NumberTable18(_rowCount, 9)
+                    iGreece.Text = GlobalState.NumberTable18(_rowCount, 10)
+                    iPortugal.Text = GlobalState.NumberTable18(_rowCount, 11)
+                    iCzechRepublic.Text = GlobalState.NumberTable18(_rowCount, 12)
+                    iHungary.Text = GlobalState.NumberTable18(_rowCount, 13)
+                    iSweden.Text = GlobalState.NumberTable18(_rowCount, 14)
+                    iBelarus.Text = GlobalState.NumberTable18(_rowCount, 15)
+                    iAustria.Text = GlobalState.NumberTable18(_rowCount, 16)
+                    iSwitzerland.Text = GlobalState.NumberTable18(_rowCount, 17)
+                    iBulgaria.Text = GlobalState.NumberTable18(_rowCount, 18)
+                    iSerbia.Text = GlobalState.NumberTable18(_rowCount, 19)
+                    iDenmark.Text = GlobalState.NumberTable18(_rowCount, 20)
+                    iFinland.Text = GlobalState.NumberTable18(_rowCount, 21)
+                    iSlovakia.Text = GlobalState.NumberTable18(_rowCount, 22)
+                    iNorway.Text = GlobalState.NumberTable18(_rowCount, 23)
+                    iGeorgia.Text = GlobalState.NumberTable18(_rowCount, 24)
+                    iIreland.Text = GlobalState.NumberTable18(_rowCount, 25)
+                    iCroatia.Text = GlobalState.NumberTable18(_rowCount, 26)
+                    iBosniaandHerzegovina.Text = GlobalState.NumberTable18(_rowCount, 27)
+                    iMoldova.Text = GlobalState.NumberTable18(_rowCount, 28)
+                    iArmenia.Text = GlobalState.NumberTable18(_rowCount, 29)
+                    iLithuania.Text = GlobalState.NumberTable18(_rowCount, 30)
+                    iAlbania.Text = GlobalState.NumberTable18(_rowCount, 31)
+                    iMacedonia.Text = GlobalState.NumberTable18(_rowCount, 32)
+                    iSlovenia.Text = GlobalState.NumberTable18(_rowCount, 33)
+                    iLatvia.Text = GlobalState.NumberTable18(_rowCount, 34)
+                    iKosovo.Text = GlobalState.NumberTable18(_rowCount, 35)
+                    iEstonia.Text = GlobalState.NumberTable18(_rowCount, 36)
+                    iCyprus.Text = GlobalState.NumberTable18(_rowCount, 37)
+                    iMontenegro.Text = GlobalState.NumberTable18(_rowCount, 38)
+                    ' NumberTable17 column c goes to the c-th box of Oceania, so columns 0 to 8 cover
+                    ' iAustralia to iTonga.
+                    iAustralia.Text = GlobalState.NumberTable17(_rowCount, 0)
+                    iPapuaNewGuinea.Text = GlobalState.NumberTable17(_rowCount, 1)
+                    iNewZealand.Text = GlobalState.NumberTable17(_rowCount, 2)
+                    iFiji.Text = GlobalState.NumberTable17(_rowCount, 3)
+                    iSolomonIslands.Text = GlobalState.NumberTable17(_rowCount, 4)
+                    iVanuatu.Text = GlobalState.NumberTable17(_rowCount, 5)
+                    iSamoa.Text = GlobalState.NumberTable17(_rowCount, 6)
+                    iKiribati.Text = GlobalState.NumberTable17(_rowCount, 7)
+                    iTonga.Text = GlobalState.NumberTable17(_rowCount, 8)
 
-                    ' NumberTable16 columns 0 to 21 go to SetUpDownSlot(36 + 2c), ending at
-                    ' SetUpDownSlot78. Columns 22 to 34 continue in UpDownSlot(1 + 2(c - 22)), so
-                    ' column 34 goes to UpDownSlot25.
-                    SetUpDownSlot36.Text = GlobalState.NumberTable16(_rowCount, 0)
-                    SetUpDownSlot38.Text = GlobalState.NumberTable16(_rowCount, 1)
-                    SetUpDownSlot40.Text = GlobalState.NumberTable16(_rowCount, 2)
-                    SetUpDownSlot42.Text = GlobalState.NumberTable16(_rowCount, 3)
-                    SetUpDownSlot44.Text = GlobalState.NumberTable16(_rowCount, 4)
-                    SetUpDownSlot46.Text = GlobalState.NumberTable16(_rowCount, 5)
-                    SetUpDownSlot48.Text = GlobalState.NumberTable16(_rowCount, 6)
-                    SetUpDownSlot50.Text = GlobalState.NumberTable16(_rowCount, 7)
-                    SetUpDownSlot52.Text = GlobalState.NumberTable16(_rowCount, 8)
-                    SetUpDownSlot54.Text = GlobalState.NumberTable16(_rowCount, 9)
-                    SetUpDownSlot56.Text = GlobalState.NumberTable16(_rowCount, 10)
-                    SetUpDownSlot58.Text = GlobalState.NumberTable16(_rowCount, 11)
-                    SetUpDownSlot60.Text = GlobalState.NumberTable16(_rowCount, 12)
-                    SetUpDownSlot62.Text = GlobalState.NumberTable16(_rowCount, 13)
-                    SetUpDownSlot64.Text = GlobalState.NumberTable16(_rowCount, 14)
-                    SetUpDownSlot66.Text = GlobalState.NumberTable16(_rowCount, 15)
-                    SetUpDownSlot68.Text = GlobalState.NumberTable16(_rowCount, 16)
-                    SetUpDownSlot70.Text = GlobalState.NumberTable16(_rowCount, 17)
-                    SetUpDownSlot72.Text = GlobalState.NumberTable16(_rowCount, 18)
-                    SetUpDownSlot74.Text = GlobalState.NumberTable16(_rowCount, 19)
-                    SetUpDownSlot76.Text = GlobalState.NumberTable16(_rowCount, 20)
-                    SetUpDownSlot78.Text = GlobalState.NumberTable16(_rowCount, 21)
-                    UpDownSlot01.Text = GlobalState.NumberTable16(_rowCount, 22)
-                    UpDownSlot03.Text = GlobalState.NumberTable16(_rowCount, 23)
-                    UpDownSlot05.Text = GlobalState.NumberTable16(_rowCount, 24)
-                    UpDownSlot07.Text = GlobalState.NumberTable16(_rowCount, 25)
-                    UpDownSlot09.Text = GlobalState.NumberTable16(_rowCount, 26)
-                    UpDownSlot11.Text = GlobalState.NumberTable16(_rowCount, 27)
-                    UpDownSlot13.Text = GlobalState.NumberTable16(_rowCount, 28)
-                    UpDownSlot15.Text = GlobalState.NumberTable16(_rowCount, 29)
-                    UpDownSlot17.Text = GlobalState.NumberTable16(_rowCount, 30)
-                    UpDownSlot19.Text = GlobalState.NumberTable16(_rowCount, 31)
-                    UpDownSlot21.Text = GlobalState.NumberTable16(_rowCount, 32)
-                    UpDownSlot23.Text = GlobalState.NumberTable16(_rowCount, 33)
-                    UpDownSlot25.Text = GlobalState.NumberTable16(_rowCount, 34)
+                    ' NumberTable16 columns 0 to 21 go to iChina to iTaiwan. Columns 22 to 34 continue
+                    ' with iSriLanka to iOman, so
+                    ' column 34 goes to iOman.
+                    iChina.Text = GlobalState.NumberTable16(_rowCount, 0)
+                    iIndia.Text = GlobalState.NumberTable16(_rowCount, 1)
+                    iIndonesia.Text = GlobalState.NumberTable16(_rowCount, 2)
+                    iPakistan.Text = GlobalState.NumberTable16(_rowCount, 3)
+                    iBangladesh.Text = GlobalState.NumberTable16(_rowCount, 4)
+                    iJapan.Text = GlobalState.NumberTable16(_rowCount, 5)
+                    iPhilippines.Text = GlobalState.NumberTable16(_rowCount, 6)
+                    iVietnam.Text = GlobalState.NumberTable16(_rowCount, 7)
+                    iIran.Text = GlobalState.NumberTable16(_rowCount, 8)
+                    iThailand.Text = GlobalState.NumberTable16(_rowCount, 9)
+                    iTurkey.Text = GlobalState.NumberTable16(_rowCount, 10)
+                    iBurma.Text = GlobalState.NumberTable16(_rowCount, 11)
+                    iSouthKorea.Text = GlobalState.NumberTable16(_rowCount, 12)
+                    iRussia.Text = GlobalState.NumberTable16(_rowCount, 13)
+                    iIraq.Text = GlobalState.NumberTable16(_rowCount, 14)
+                    iMalaysia.Text = GlobalState.NumberTable16(_rowCount, 15)
+                    iUzbekistan.Text = GlobalState.NumberTable16(_rowCount, 16)
+                    iSaudiArabia.Text = GlobalState.NumberTable16(_rowCount, 17)
+                    iNepal.Text = GlobalState.NumberTable16(_rowCount, 18)
+                    iAfghanistan.Text = GlobalState.NumberTable16(_rowCount, 19)
+                    iYemen.Text = GlobalState.NumberTable16(_rowCount, 20)
+                    iTaiwan.Text = GlobalState.NumberTable16(_rowCount, 21)
+                    iSriLanka.Text = GlobalState.NumberTable16(_rowCount, 22)
+                    iKazakhstan.Text = GlobalState.NumberTable16(_rowCount, 23)
+                    iCambodia.Text = GlobalState.NumberTable16(_rowCount, 24)
+                    iUAE.Text = GlobalState.NumberTable16(_rowCount, 25)
+                    iIsrael.Text = GlobalState.NumberTable16(_rowCount, 26)
+                    iTajikistan.Text = GlobalState.NumberTable16(_rowCount, 27)
+                    iLaos.Text = GlobalState.NumberTable16(_rowCount, 28)
+                    iJordan.Text = GlobalState.NumberTable16(_rowCount, 29)
+                    iKyrgyzstan.Text = GlobalState.NumberTable16(_rowCount, 30)
+                    iTurkmenistan.Text = GlobalState.NumberTable16(_rowCount, 31)
+                    iSingapore.Text = GlobalState.NumberTable16(_rowCount, 32)
+                    iLebanon.Text = GlobalState.NumberTable16(_rowCount, 33)
+                    iOman.Text = GlobalState.NumberTable16(_rowCount, 34)
 
-                    ' NumberTable15 columns 0 to 14 go to Table15UpDown00 to 14. Columns 15 to 28
-                    ' go to SetUpDownSlot(1 + 2(c - 15)), so column 28 goes to SetUpDownSlot27.
-                    Table15UpDown00.Text = GlobalState.NumberTable15(_rowCount, 0)
-                    Table15UpDown01.Text = GlobalState.NumberTable15(_rowCount, 1)
-                    Table15UpDown02.Text = GlobalState.NumberTable15(_rowCount, 2)
-                    Table15UpDown03.Text = GlobalState.NumberTable15(_rowCount, 3)
-                    Table15UpDown04.Text = GlobalState.NumberTable15(_rowCount, 4)
-                    Table15UpDown05.Text = GlobalState.NumberTable15(_rowCount, 5)
-                    Table15UpDown06.Text = GlobalState.NumberTable15(_rowCount, 6)
-                    Table15UpDown07.Text = GlobalState.NumberTable15(_rowCount, 7)
-                    Table15UpDown08.Text = GlobalState.NumberTable15(_rowCount, 8)
-                    Table15UpDown09.Text = GlobalState.NumberTable15(_rowCount, 9)
-                    Table15UpDown10.Text = GlobalState.NumberTable15(_rowCount, 10)
-                    Table15UpDown11.Text = GlobalState.NumberTable15(_rowCount, 11)
-                    Table15UpDown12.Text = GlobalState.NumberTable15(_rowCount, 12)
-                    Table15UpDown13.Text = GlobalState.NumberTable15(_rowCount, 13)
-                    Table15UpDown14.Text = GlobalState.NumberTable15(_rowCount, 14)
-                    SetUpDownSlot1.Text = GlobalState.NumberTable15(_rowCount, 15)
-                    SetUpDownSlot3.Text = GlobalState.NumberTable15(_rowCount, 16)
-                    SetUpDownSlot5.Text = GlobalState.NumberTable15(_rowCount, 17)
-                    SetUpDownSlot7.Text = GlobalState.NumberTable15(_rowCount, 18)
-                    SetUpDownSlot9.Text = GlobalState.NumberTable15(_rowCount, 19)
-                    SetUpDownSlot11.Text = GlobalState.NumberTable15(_rowCount, 20)
-                    SetUpDownSlot13.Text = GlobalState.NumberTable15(_rowCount, 21)
-                    SetUpDownSlot15.Text = GlobalState.NumberTable15(_rowCount, 22)
-                    SetUpDownSlot17.Text = GlobalState.NumberTable15(_rowCount, 23)
-                    SetUpDownSlot19.Text = GlobalState.NumberTable15(_rowCount, 24)
-                    SetUpDownSlot21.Text = GlobalState.NumberTable15(_rowCount, 25)
-                    SetUpDownSlot23.Text = GlobalState.NumberTable15(_rowCount, 26)
-                    SetUpDownSlot25.Text = GlobalState.NumberTable15(_rowCount, 27)
-                    SetUpDownSlot27.Text = GlobalState.NumberTable15(_rowCount, 28)
+                    ' NumberTable15 columns 0 to 14 go to iNigeria to iMadagascar. Columns 15 to 28
+                    ' go to iAngola to iSouthSudan, so column 28 goes to iSouthSudan.
+                    iNigeria.Text = GlobalState.NumberTable15(_rowCount, 0)
+                    iEthiopia.Text = GlobalState.NumberTable15(_rowCount, 1)
+                    iEgypt.Text = GlobalState.NumberTable15(_rowCount, 2)
+                    iCongo.Text = GlobalState.NumberTable15(_rowCount, 3)
+                    iSouthAfrica.Text = GlobalState.NumberTable15(_rowCount, 4)
+                    iTanzania.Text = GlobalState.NumberTable15(_rowCount, 5)
+                    iKenya.Text = GlobalState.NumberTable15(_rowCount, 6)
+                    iAlgeria.Text = GlobalState.NumberTable15(_rowCount, 7)
+                    iUganda.Text = GlobalState.NumberTable15(_rowCount, 8)
+                    iSudan.Text = GlobalState.NumberTable15(_rowCount, 9)
+                    iMorocco.Text = GlobalState.NumberTable15(_rowCount, 10)
+                    iGhana.Text = GlobalState.NumberTable15(_rowCount, 11)
+                    iMozambique.Text = GlobalState.NumberTable15(_rowCount, 12)
+                    iIvoryCoast.Text = GlobalState.NumberTable15(_rowCount, 13)
+                    iMadagascar.Text = GlobalState.NumberTable15(_rowCount, 14)
+                    iAngola.Text = GlobalState.NumberTable15(_rowCount, 15)
+                    iCameroon.Text = GlobalState.NumberTable15(_rowCount, 16)
+                    iNiger.Text = GlobalState.NumberTable15(_rowCount, 17)
+                    iBurkinaFaso.Text = GlobalState.NumberTable15(_rowCount, 18)
+                    iMali.Text = GlobalState.NumberTable15(_rowCount, 19)
+                    iMalawi.Text = GlobalState.NumberTable15(_rowCount, 20)
+                    iZambia.Text = GlobalState.NumberTable15(_rowCount, 21)
+                    iSenegal.Text = GlobalState.NumberTable15(_rowCount, 22)
+                    iZimbabwe.Text = GlobalState.NumberTable15(_rowCount, 23)
+                    iChad.Text = GlobalState.NumberTable15(_rowCount, 24)
+                    iGuinea.Text = GlobalState.NumberTable15(_rowCount, 25)
+                    iTunisia.Text = GlobalState.NumberTable15(_rowCount, 26)
+                    iRwanda.Text = GlobalState.NumberTable15(_rowCount, 27)
+                    iSouthSudan.Text = GlobalState.NumberTable15(_rowCount, 28)
                     ' Logo lookup. It scans entries 0 to 300 of TextList3 for the name in
                     ' TextList40 of this band, skipping empty entries. Both sides are upper-cased
                     ' and then proper-cased, so the match ignores letter case. The picture path
-                    ' comes from TextList4 at the same index. When nothing matches, BandImage is
+                    ' comes from TextList4 at the same index. When nothing matches, iCountry is
                     ' not touched here.
                     For n = 0 To 300
                         If Not GlobalState.TextList3(n) = String.Empty AndAlso StrConv(GlobalState.TextList3(n).ToUpper(), VbStrConv.ProperCase) = StrConv(GlobalState.TextList40(i).ToUpper(), VbStrConv.ProperCase) Then
                             If GlobalState.TextList40(i) = Nothing Then
-                                BandImage.Source = Nothing
-                                BandImage.Visibility = Windows.Visibility.Collapsed
+                                iCountry.Source = Nothing
+                                iCountry.Visibility = Windows.Visibility.Collapsed
                             Else
                                 ' UriSource only takes effect between BeginInit and EndInit. imgB
                                 ' is created once per call, and the Exit For below keeps BeginInit
@@ -349,22 +349,22 @@ Partial Public NotInheritable Class User_Bands
                                 imgB.EndInit()
                                 ' Fill stretches the picture to the control's size without keeping
                                 ' its aspect ratio.
-                                BandImage.Stretch = Windows.Media.Stretch.Fill
-                                BandImage.Source = imgB
-                                BandImage.ToolTip = GlobalState.TextList40(i)
-                                BandImage.Visibility = Windows.Visibility.Visible
+                                iCountry.Stretch = Windows.Media.Stretch.Fill
+                                iCountry.Source = imgB
+                                iCountry.ToolTip = GlobalState.TextList40(i)
+                                iCountry.Visibility = Windows.Visibility.Visible
                             End If
                             Exit For
                         End If
                     Next
                     PopulateBandList()
-                    BandList77.Items.Clear()
+                    lMembertype.Items.Clear()
                     ' _isLoading stays True while lists and selections are set below, so other
                     ' code can tell these changes come from loading. It is set back to False only
                     ' at the end of a matched row.
                     _isLoading = True
                     ' Slots 0 to 5 of the three text arrays are cleared. Then a band whose
-                    ' BandCombo76 entry does not match keeps none of the previous band's slot
+                    ' cboBandType entry does not match keeps none of the previous band's slot
                     ' texts.
                     SlotTextsOne(0) = String.Empty
                     SlotTextsOne(1) = String.Empty
@@ -386,199 +386,199 @@ Partial Public NotInheritable Class User_Bands
                     SlotTextsThree(5) = String.Empty
                     ' Remembers which stored row the panel is showing.
                     _pendingIndex = i
-                    BandNameCombo.Text = GlobalState.TextList36(i)
-                    ' BandLong43, BandLong65 and BandLong68 get their list values here, but the
-                    ' mode block below may replace them. With FlagList46 False, BandLong43 becomes
-                    ' WideList54. With True, BandLong43 is emptied and BandLong65 and BandLong68
-                    ' become WideList60 and WideList61.
-                    BandLong43.Text = GlobalState.NumberList93(i)
-                    BandLong65.Text = GlobalState.NumberList94(i)
-                    BandLong68.Text = GlobalState.NumberList95(i)
-                    NumberUpDown96.Text = GlobalState.NumberList96(i)
-                    NumberUpDown97.Text = GlobalState.NumberList97(i)
-                    NumberUpDown98.Text = GlobalState.NumberList98(i)
-                    NumberUpDown99.Text = GlobalState.NumberList99(i)
-                    NumberUpDown100.Text = GlobalState.NumberList100(i)
-                    NumberUpDown101.Text = GlobalState.NumberList101(i)
-                    NumberUpDown102.Text = GlobalState.NumberList102(i)
-                    NumberUpDown103.Text = GlobalState.NumberList103(i)
-                    NumberUpDown104.Text = GlobalState.NumberList104(i)
-                    NumberUpDown105.Text = GlobalState.NumberList105(i)
-                    NumberUpDown106.Text = GlobalState.NumberList106(i)
-                    NumberUpDown107.Text = GlobalState.NumberList107(i)
-                    NumberUpDown108.Text = GlobalState.NumberList108(i)
-                    NumberUpDown109.Text = GlobalState.NumberList109(i)
+                    txtBandName.Text = GlobalState.TextList36(i)
+                    ' ILive, IRecording and iAbility get their list values here. They are not the
+                    ' contract boxes of the mode block below: with FlagList46 False, iAdvance becomes
+                    ' WideList54. With True, iAdvance is emptied and i360_AlbumMarketing and
+                    ' i360_TourMarketing become WideList60 and WideList61.
+                    ILive.Text = GlobalState.NumberList93(i)
+                    IRecording.Text = GlobalState.NumberList94(i)
+                    iAbility.Text = GlobalState.NumberList95(i)
+                    iDancing.Text = GlobalState.NumberList96(i)
+                    iLearning.Text = GlobalState.NumberList97(i)
+                    iResponsibility.Text = GlobalState.NumberList98(i)
+                    iConfidence.Text = GlobalState.NumberList99(i)
+                    iProfessionalism.Text = GlobalState.NumberList100(i)
+                    iPatience.Text = GlobalState.NumberList101(i)
+                    iCreativity.Text = GlobalState.NumberList102(i)
+                    iFashion.Text = GlobalState.NumberList103(i)
+                    iEgotism.Text = GlobalState.NumberList104(i)
+                    iGreed.Text = GlobalState.NumberList105(i)
+                    iRebelliousness.Text = GlobalState.NumberList106(i)
+                    iCharisma.Text = GlobalState.NumberList107(i)
+                    iAdaptability.Text = GlobalState.NumberList108(i)
+                    iVisual.Text = GlobalState.NumberList109(i)
 
                     Select Case GlobalState.TextList39(i)
                         Case LocalizedStrings.GetText(322121491)
-                            BandNameCombo.SelectedIndex = 0
+                            cboContinent.SelectedIndex = 0
                         Case LocalizedStrings.GetText(322119043)
-                            BandNameCombo.SelectedIndex = 1
+                            cboContinent.SelectedIndex = 1
                         Case LocalizedStrings.GetText(322118476)
-                            BandNameCombo.SelectedIndex = 2
+                            cboContinent.SelectedIndex = 2
                         Case LocalizedStrings.GetText(322118343)
-                            BandNameCombo.SelectedIndex = 3
+                            cboContinent.SelectedIndex = 3
                         Case LocalizedStrings.GetText(322122667)
-                            BandNameCombo.SelectedIndex = 4
+                            cboContinent.SelectedIndex = 4
                         Case LocalizedStrings.GetText(322121938)
-                            BandNameCombo.SelectedIndex = 5
+                            cboContinent.SelectedIndex = 5
                     End Select
-                    BandList77.Items.Clear()
-                    ' BandList77 is refilled from the band's TextList39 text before its stored
+                    cboCountry.Items.Clear()
+                    ' cboCountry is refilled from the band's TextList39 text before its stored
                     ' entry is looked up. So the selection is searched only among the items valid
                     ' for that text.
-                    TextUtilities.FillItems(BandList77, GlobalState.TextList39(i))
+                    TextUtilities.FillItems(cboCountry, GlobalState.TextList39(i))
                     ' Selects the item equal to TextList40; if none is equal, the list stays
                     ' without a selection.
-                    For n = 0 To BandList77.Items.Count - 1
-                        If CType(BandList77.Items(n), String) = GlobalState.TextList40(i) Then
-                            BandList77.SelectedIndex = n
+                    For n = 0 To cboCountry.Items.Count - 1
+                        If CType(cboCountry.Items(n), String) = GlobalState.TextList40(i) Then
+                            cboCountry.SelectedIndex = n
                             Exit For
                         End If
                     Next
                     ' An empty stored option selects the first entry. A non-empty option with no
                     ' matching item leaves the combo's current selection as it was. The same rule
-                    ' holds for OptionCombo1 and OptionCombo2.
+                    ' holds for cboLanguage2 and cboLanguage3.
                     If Not GlobalState.TextTable17(i, 0) = String.Empty Then
-                        For n = 0 To OptionCombo0.Items.Count - 1
-                            If CType(OptionCombo0.Items(n), String) = GlobalState.TextTable17(i, 0) Then
-                                OptionCombo0.SelectedIndex = n
+                        For n = 0 To cboLanguage1.Items.Count - 1
+                            If CType(cboLanguage1.Items(n), String) = GlobalState.TextTable17(i, 0) Then
+                                cboLanguage1.SelectedIndex = n
                                 Exit For
                             End If
                         Next
                     Else
-                        OptionCombo0.SelectedIndex = 0
+                        cboLanguage1.SelectedIndex = 0
                     End If
                     If Not GlobalState.TextTable17(i, 1) = String.Empty Then
-                        For n = 0 To OptionCombo1.Items.Count - 1
-                            If CType(OptionCombo1.Items(n), String) = GlobalState.TextTable17(i, 1) Then
-                                OptionCombo1.SelectedIndex = n
+                        For n = 0 To cboLanguage2.Items.Count - 1
+                            If CType(cboLanguage2.Items(n), String) = GlobalState.TextTable17(i, 1) Then
+                                cboLanguage2.SelectedIndex = n
                                 Exit For
                             End If
                         Next
                     Else
-                        OptionCombo1.SelectedIndex = 0
+                        cboLanguage2.SelectedIndex = 0
                     End If
                     If Not GlobalState.TextTable17(i, 2) = String.Empty Then
-                        For n = 0 To OptionCombo2.Items.Count - 1
-                            If CType(OptionCombo2.Items(n), String) = GlobalState.TextTable17(i, 2) Then
-                                OptionCombo2.SelectedIndex = n
+                        For n = 0 To cboLanguage3.Items.Count - 1
+                            If CType(cboLanguage3.Items(n), String) = GlobalState.TextTable17(i, 2) Then
+                                cboLanguage3.SelectedIndex = n
                                 Exit For
                             End If
                         Next
                     Else
-                        OptionCombo2.SelectedIndex = 0
+                        cboLanguage3.SelectedIndex = 0
                     End If
-                    ' Unlike the option combos, ChoiceCombo has no fallback for an empty or
+                    ' Unlike the option combos, cboGenre has no fallback for an empty or
                     ' unknown value; its selection simply stays unchanged.
-                    For n = 0 To ChoiceCombo.Items.Count - 1
-                        If CType(ChoiceCombo.Items(n), String) = GlobalState.TextList37(i) Then
-                            ChoiceCombo.SelectedIndex = n
+                    For n = 0 To cboGenre.Items.Count - 1
+                        If CType(cboGenre.Items(n), String) = GlobalState.TextList37(i) Then
+                            cboGenre.SelectedIndex = n
                             Exit For
                         End If
                     Next
                     If GlobalState.FlagList50(i) = True Then
-                        Flag50CheckBox.IsChecked = True
+                        chkSuperstar.IsChecked = True
                     ElseIf GlobalState.FlagList50(i) = False Then
-                        Flag50CheckBox.IsChecked = False
+                        chkSuperstar.IsChecked = False
                     End If
                     If GlobalState.FlagList51(i) = True Then
-                        Flag51CheckBox.IsChecked = True
+                        chk1HitWonder.IsChecked = True
                     ElseIf GlobalState.FlagList51(i) = False Then
-                        Flag51CheckBox.IsChecked = False
+                        chk1HitWonder.IsChecked = False
                     End If
-                    ' Whenever FlagList46 is True or False, the mode block below overwrites both
-                    ' of these fields: one gets an alternative value and the other is emptied.
-                    BandLong45.Text = GlobalState.NumberList160(i)
-                    ChoiceUpDown.Text = GlobalState.NumberList161(i)
+                    ' The mode block below does not touch these two fields; it fills iSignon and
+                    ' i360_Lumpsum.
+                    iCurrentRating.Text = GlobalState.NumberList160(i)
+                    iPotentialRating.Text = GlobalState.NumberList161(i)
                     If GlobalState.FlagList46(i) = True Then
-                        Flag46CheckBox.IsChecked = True
+                        chkEnable360.IsChecked = True
                     ElseIf GlobalState.FlagList46(i) = False Then
-                        Flag46CheckBox.IsChecked = False
+                        chkEnable360.IsChecked = False
                     End If
                     ' FlagList46 picks which of two field groups is live. When False, the group of
-                    ' BandInteger56, 58, 61 and 63, ChoiceUpDown, BandCombo70 and BandButton71 is
-                    ' disabled and emptied. The group of BandInteger39, 41, 47 and 49 and
-                    ' BandLong43 and 45 then gets the values. When True, the groups swap. This
-                    ' block only disables controls; nothing here enables the other group again.
+                    ' i360_Albums, i360_AlbumsRemaining, i360_Royalty, i360_TourRate, i360_Lumpsum,
+                    ' cbo360Labels and bClearlabels2 is disabled and emptied. The group of iAlbums,
+                    ' iAlbumsRemaining, iRoyalty, iTourRate, iAdvance and iSignon then gets the values.
+                    ' When True, the groups swap. This block only disables controls; nothing here enables the other group again.
                     If GlobalState.FlagList46(i) = False Then
-                        BandInteger56.IsEnabled = False
-                        BandInteger58.IsEnabled = False
-                        BandInteger61.IsEnabled = False
-                        ChoiceUpDown.IsEnabled = False
-                        BandInteger63.IsEnabled = False
-                        BandCombo70.IsEnabled = False
-                        BandButton71.IsEnabled = False
-                        BandInteger56.Text = String.Empty
-                        BandInteger58.Text = String.Empty
-                        BandInteger61.Text = String.Empty
-                        ChoiceUpDown.Text = String.Empty
-                        BandInteger63.Text = String.Empty
-                        ' NumberList139 and NumberList140 feed BandInteger39 and 41 in this mode
-                        ' and BandInteger56 and 58 in the other. The same stored value always
+                        i360_Albums.IsEnabled = False
+                        i360_AlbumsRemaining.IsEnabled = False
+                        i360_Royalty.IsEnabled = False
+                        i360_Lumpsum.IsEnabled = False
+                        i360_TourRate.IsEnabled = False
+                        cbo360Labels.IsEnabled = False
+                        bClearlabels2.IsEnabled = False
+                        i360_Albums.Text = String.Empty
+                        i360_AlbumsRemaining.Text = String.Empty
+                        i360_Royalty.Text = String.Empty
+                        i360_Lumpsum.Text = String.Empty
+                        i360_TourRate.Text = String.Empty
+                        ' NumberList139 and NumberList140 feed iAlbums and iAlbumsRemaining in this
+                        ' mode and i360_Albums and i360_AlbumsRemaining in the other. The same stored value always
                         ' appears in whichever pair is enabled.
-                        BandInteger39.Text = GlobalState.NumberList139(i)
-                        BandInteger41.Text = GlobalState.NumberList140(i)
-                        BandInteger47.Text = GlobalState.NumberList141(i)
-                        ' In this mode BandLong45 shows WideList55 and BandLong43 shows
-                        ' WideList54, replacing the NumberList160 and NumberList93 values set
+                        iAlbums.Text = GlobalState.NumberList139(i)
+                        iAlbumsRemaining.Text = GlobalState.NumberList140(i)
+                        iRoyalty.Text = GlobalState.NumberList141(i)
+                        ' In this mode iSignon shows WideList55 and iAdvance shows WideList54;
+                        ' iCurrentRating and ILive keep the NumberList160 and NumberList93 values set
                         ' earlier.
-                        BandLong45.Text = GlobalState.WideList55(i)
-                        BandInteger49.Text = GlobalState.NumberList143(i)
-                        BandLong43.Text = GlobalState.WideList54(i)
+                        iSignon.Text = GlobalState.WideList55(i)
+                        iTourRate.Text = GlobalState.NumberList143(i)
+                        iAdvance.Text = GlobalState.WideList54(i)
                     ElseIf GlobalState.FlagList46(i) = True Then
-                        BandInteger39.Text = String.Empty
-                        BandInteger41.Text = String.Empty
-                        BandInteger47.Text = String.Empty
-                        BandLong45.Text = String.Empty
-                        BandInteger49.Text = String.Empty
-                        BandLong43.Text = String.Empty
-                        BandInteger39.IsEnabled = False
-                        BandInteger41.IsEnabled = False
-                        BandInteger47.IsEnabled = False
-                        BandLong45.IsEnabled = False
-                        BandInteger49.IsEnabled = False
-                        BandLong43.IsEnabled = False
-                        BandCombo51.IsEnabled = False
-                        BandButton53.IsEnabled = False
-                        BandInteger56.Text = GlobalState.NumberList139(i)
-                        BandInteger58.Text = GlobalState.NumberList140(i)
-                        BandInteger61.Text = GlobalState.NumberList147(i)
-                        ' In this mode ChoiceUpDown shows WideList59 instead of the NumberList161
-                        ' value set earlier.
-                        ChoiceUpDown.Text = GlobalState.WideList59(i)
-                        BandInteger63.Text = GlobalState.NumberList146(i)
-                        BandLong65.Text = GlobalState.WideList60(i)
-                        BandLong68.Text = GlobalState.WideList61(i)
+                        iAlbums.Text = String.Empty
+                        iAlbumsRemaining.Text = String.Empty
+                        iRoyalty.Text = String.Empty
+                        iSignon.Text = String.Empty
+                        iTourRate.Text = String.Empty
+                        iAdvance.Text = String.Empty
+                        iAlbums.IsEnabled = False
+                        iAlbumsRemaining.IsEnabled = False
+                        iRoyalty.IsEnabled = False
+                        iSignon.IsEnabled = False
+                        iTourRate.IsEnabled = False
+                        iAdvance.IsEnabled = False
+                        cboNormal_Labels.IsEnabled = False
+                        bClearlabels1.IsEnabled = False
+                        i360_Albums.Text = GlobalState.NumberList139(i)
+                        i360_AlbumsRemaining.Text = GlobalState.NumberList140(i)
+                        i360_Royalty.Text = GlobalState.NumberList147(i)
+                        ' In this mode i360_Lumpsum shows WideList59; iPotentialRating keeps the
+                        ' NumberList161 value set earlier.
+                        i360_Lumpsum.Text = GlobalState.WideList59(i)
+                        i360_TourRate.Text = GlobalState.NumberList146(i)
+                        i360_AlbumMarketing.Text = GlobalState.WideList60(i)
+                        i360_TourMarketing.Text = GlobalState.WideList61(i)
                     End If
                     ' When FlagList40 is True, TextList38 is selected in the combo of the group
-                    ' that is enabled: BandCombo70 for FlagList46 True, BandCombo51 otherwise.
+                    ' that is enabled: cbo360Labels for FlagList46 True, cboNormal_Labels otherwise.
                     ' When FlagList40 is False, both combos are left with no selection.
                     If GlobalState.FlagList40(i) = True Then
                         If GlobalState.FlagList46(i) = True Then
-                            For n = 0 To BandCombo70.Items.Count - 1
-                                If CType(BandCombo70.Items(n), String) = GlobalState.TextList38(i) Then
-                                    BandCombo70.SelectedIndex = n
+                            For n = 0 To cbo360Labels.Items.Count - 1
+                                If CType(cbo360Labels.Items(n), String) = GlobalState.TextList38(i) Then
+                                    cbo360Labels.SelectedIndex = n
                                     Exit For
                                 End If
                             Next
                         ElseIf Not GlobalState.FlagList46(i) = True Then
-                            For n = 0 To BandCombo51.Items.Count - 1
-                                If CType(BandCombo51.Items(n), String) = GlobalState.TextList38(i) Then
-                                    BandCombo51.SelectedIndex = n
+                            For n = 0 To cboNormal_Labels.Items.Count - 1
+                                If CType(cboNormal_Labels.Items(n), String) = GlobalState.TextList38(i) Then
+                                    cboNormal_Labels.SelectedIndex = n
                                     Exit For
                                 End If
                             Next
                         End If
                     ElseIf GlobalState.FlagList40(i) = False Then
-                        BandCombo70.SelectedIndex = -1
-                        BandCombo51.SelectedIndex = -1
+                        cbo360Labels.SelectedIndex = -1
+                        cboNormal_Labels.SelectedIndex = -1
                     End If
-                    ' Slot texts are loaded only when TextList41 equals an item of BandCombo76.
+                    ' Slot texts are loaded only when TextList41 equals an item of cboBandType.
                     ' SlotTextsOne and SlotTextsThree both get columns 0 to 6 of TextTable12, and
                     ' SlotTextsTwo gets columns 0 to 5 of TextTable13.
-                    For n = 0 To BandCombo76.Items.Count - 1
-                        If CType(BandCombo76.Items(n), String) = GlobalState.TextList41(i) Then
+                    For n = 0 To cboBandType.Items.Count - 1
+                        If CType(cboBandType.Items(n), String) = GlobalState.TextList41(i) Then
                             SlotTextsThree(0) = GlobalState.TextTable12(i, 0)
                             SlotTextsThree(1) = GlobalState.TextTable12(i, 1)
                             SlotTextsThree(2) = GlobalState.TextTable12(i, 2)
@@ -601,7 +601,7 @@ Partial Public NotInheritable Class User_Bands
                             SlotTextsTwo(5) = GlobalState.TextTable13(i, 5)
                             ' The arrays are filled before the selection changes, so code that
                             ' reacts to this selection change already sees this band's texts.
-                            BandCombo76.SelectedIndex = n
+                            cboBandType.SelectedIndex = n
                             Exit For
                         End If
                     Next
@@ -621,10 +621,53 @@ Partial Public NotInheritable Class User_Bands
             x = 0
             y = 0
             z = 0
-            ' This only drops the local reference; BandImage.Source still holds the picture if one
+            ' This only drops the local reference; iCountry.Source still holds the picture if one
             ' was assigned.
             imgB = Nothing
         End Try
+    End Sub
+
+    Private Sub ResetBandView()
+        iAlbums.IsEnabled = True
+        iAlbumsRemaining.IsEnabled = True
+        iRoyalty.IsEnabled = True
+        iSignon.IsEnabled = True
+        iTourRate.IsEnabled = True
+        iAdvance.IsEnabled = True
+        cboNormal_Labels.IsEnabled = True
+        bClearlabels1.IsEnabled = True
+        i360_Albums.IsEnabled = True
+        i360_AlbumsRemaining.IsEnabled = True
+        i360_Royalty.IsEnabled = True
+        i360_Lumpsum.IsEnabled = True
+        i360_TourRate.IsEnabled = True
+        i360_AlbumMarketing.IsEnabled = True
+        i360_TourMarketing.IsEnabled = True
+        cbo360Labels.IsEnabled = True
+        bClearlabels2.IsEnabled = True
+        iAlbums.Text = String.Empty
+        iAlbumsRemaining.Text = String.Empty
+        iRoyalty.Text = String.Empty
+        iSignon.Text = String.Empty
+        iTourRate.Text = String.Empty
+        iAdvance.Text = String.Empty
+        i360_Albums.Text = String.Empty
+        i360_AlbumsRemaining.Text = String.Empty
+        i360_Royalty.Text = String.Empty
+        i360_Lumpsum.Text = String.Empty
+        i360_TourRate.Text = String.Empty
+        i360_AlbumMarketing.Text = String.Empty
+        i360_TourMarketing.Text = String.Empty
+        cboNormal_Labels.SelectedIndex = -1
+        cbo360Labels.SelectedIndex = -1
+        cboGenre.SelectedIndex = -1
+        cboCountry.Items.Clear()
+        iCountry.Source = Nothing
+        iCountry.Visibility = Windows.Visibility.Collapsed
+        cboBandType.SelectedIndex = -1
+        lMembertype.Items.Clear()
+        chkSuperstar.IsChecked = False
+        chk1HitWonder.IsChecked = False
     End Sub
 
 End Class

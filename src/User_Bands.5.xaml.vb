@@ -9,7 +9,7 @@ Partial Public NotInheritable Class User_Bands
 
 #Region "Reset Data on User_Bands"
 
-    Private Sub ConfirmAndResetInputs(ByVal e As Object, ByVal [as] As RoutedEventArgs)
+    Private Sub ConfirmAndResetInputs(ByVal e As Object, ByVal [as] As RoutedEventArgs) Handles chkEnable360.Unchecked
         ' Both cultures are set on the UI thread before the message and title are read, and they
         ' stay set on this thread after the handler returns.
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(bye(322118496), True)
@@ -33,46 +33,46 @@ Partial Public NotInheritable Class User_Bands
             ClickBut = vb.MsgBox(TopMsg, ChooseIcon, TopTitle)
             ' Any answer other than Yes changes nothing.
             If ClickBut = vb.MsgBoxResult.Yes Then
-                BandInteger39.Text = String.Empty
-                Txt_OTG_gt222.Text = String.Empty
-                BandInteger47.Text = String.Empty
-                BandLong45.Text = String.Empty
-                BandInteger49.Text = String.Empty
-                BandLong43.Text = String.Empty
-                BandInteger39.IsEnabled = True
-                Txt_OTG_gt222.IsEnabled = True
-                BandInteger47.IsEnabled = True
-                BandLong45.IsEnabled = True
-                BandInteger49.IsEnabled = True
-                BandLong43.IsEnabled = True
+                iAlbums.Text = String.Empty
+                iAlbumsRemaining.Text = String.Empty
+                iRoyalty.Text = String.Empty
+                iSignon.Text = String.Empty
+                iTourRate.Text = String.Empty
+                iAdvance.Text = String.Empty
+                iAlbums.IsEnabled = True
+                iAlbumsRemaining.IsEnabled = True
+                iRoyalty.IsEnabled = True
+                iSignon.IsEnabled = True
+                iTourRate.IsEnabled = True
+                iAdvance.IsEnabled = True
                 ' The combo and button in this group are only re-enabled and keep their current
                 ' contents.
-                BandCombo51.IsEnabled = True
-                BandButton53.IsEnabled = True
+                cboNormal_Labels.IsEnabled = True
+                bClearlabels1.IsEnabled = True
                 ' The second group is disabled before it is cleared, so no edit can go in between
                 ' the two steps.
-                BandInteger56.IsEnabled = False
-                BandInteger58.IsEnabled = False
-                BandInteger61.IsEnabled = False
-                Txt_CoRd_Up_gt2m_gt430.IsEnabled = False
-                BandInteger63.IsEnabled = False
-                BandLong65.IsEnabled = False
-                BandLong68.IsEnabled = False
-                ' BandCombo70 and BandButton71 are disabled here but, unlike the inputs, are not
+                i360_Albums.IsEnabled = False
+                i360_AlbumsRemaining.IsEnabled = False
+                i360_Royalty.IsEnabled = False
+                i360_Lumpsum.IsEnabled = False
+                i360_TourRate.IsEnabled = False
+                i360_AlbumMarketing.IsEnabled = False
+                i360_TourMarketing.IsEnabled = False
+                ' cbo360Labels and bClearlabels2 are disabled here but, unlike the inputs, are not
                 ' cleared.
-                BandCombo70.IsEnabled = False
-                BandButton71.IsEnabled = False
-                BandInteger56.Text = String.Empty
-                BandInteger58.Text = String.Empty
-                BandInteger61.Text = String.Empty
-                Txt_CoRd_Up_gt2m_gt430.Text = String.Empty
-                BandInteger63.Text = String.Empty
-                BandLong65.Text = String.Empty
-                BandLong68.Text = String.Empty
+                cbo360Labels.IsEnabled = False
+                bClearlabels2.IsEnabled = False
+                i360_Albums.Text = String.Empty
+                i360_AlbumsRemaining.Text = String.Empty
+                i360_Royalty.Text = String.Empty
+                i360_Lumpsum.Text = String.Empty
+                i360_TourRate.Text = String.Empty
+                i360_AlbumMarketing.Text = String.Empty
+                i360_TourMarketing.Text = String.Empty
 
-                ' Focus comes last because a disabled control cannot take focus, and BandInteger39
+                ' Focus comes last because a disabled control cannot take focus, and iAlbums
                 ' is only enabled a few lines above.
-                BandInteger39.Focus()
+                iAlbums.Focus()
             End If
         Catch ex As Exception
         Finally
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class User_Bands
     End Sub
 
 
-    Private Sub ShowFirstSliderValues(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double))
+    Private Sub ShowFirstSliderValues(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles sAfricaSlider.ValueChanged
         Try
             ' ValueChanged can fire while the view is still being built. Until Loaded, no field is
             ' updated, so the slider's starting value is not copied by this handler.
@@ -92,89 +92,260 @@ Partial Public NotInheritable Class User_Bands
                 ' CInt rounds to the nearest integer and breaks ties to the even one, so 2.5 gives
                 ' "2" and 3.5 gives "4". A value outside the Int32 range throws here, before any
                 ' field is written.
-                FirstSliderUpDown01.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown02.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown03.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown04.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown05.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown06.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown07.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown08.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown09.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown10.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown11.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown12.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown13.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown14.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown15.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot1.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot3.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown16.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot7.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot9.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown17.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot13.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot15.Text = CStr(CInt(SetSliderSlot28.Value))
-                FirstSliderUpDown18.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot19.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot21.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot23.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot25.Text = CStr(CInt(SetSliderSlot28.Value))
-                SetUpDownSlot27.Text = CStr(CInt(SetSliderSlot28.Value))
+                iNigeria.Text = CStr(CInt(sAfricaSlider.Value))
+                iEthiopia.Text = CStr(CInt(sAfricaSlider.Value))
+                iEgypt.Text = CStr(CInt(sAfricaSlider.Value))
+                iCongo.Text = CStr(CInt(sAfricaSlider.Value))
+                iSouthAfrica.Text = CStr(CInt(sAfricaSlider.Value))
+                iTanzania.Text = CStr(CInt(sAfricaSlider.Value))
+                iKenya.Text = CStr(CInt(sAfricaSlider.Value))
+                iAlgeria.Text = CStr(CInt(sAfricaSlider.Value))
+                iUganda.Text = CStr(CInt(sAfricaSlider.Value))
+                iSudan.Text = CStr(CInt(sAfricaSlider.Value))
+                iMorocco.Text = CStr(CInt(sAfricaSlider.Value))
+                iGhana.Text = CStr(CInt(sAfricaSlider.Value))
+                iMozambique.Text = CStr(CInt(sAfricaSlider.Value))
+                iIvoryCoast.Text = CStr(CInt(sAfricaSlider.Value))
+                iMadagascar.Text = CStr(CInt(sAfricaSlider.Value))
+                iAngola.Text = CStr(CInt(sAfricaSlider.Value))
+                iCameroon.Text = CStr(CInt(sAfricaSlider.Value))
+                iNiger.Text = CStr(CInt(sAfricaSlider.Value))
+                iBurkinaFaso.Text = CStr(CInt(sAfricaSlider.Value))
+                iMali.Text = CStr(CInt(sAfricaSlider.Value))
+                iMalawi.Text = CStr(CInt(sAfricaSlider.Value))
+                iZambia.Text = CStr(CInt(sAfricaSlider.Value))
+                iSenegal.Text = CStr(CInt(sAfricaSlider.Value))
+                iZimbabwe.Text = CStr(CInt(sAfricaSlider.Value))
+                iChad.Text = CStr(CInt(sAfricaSlider.Value))
+                iGuinea.Text = CStr(CInt(sAfricaSlider.Value))
+                iTunisia.Text = CStr(CInt(sAfricaSlider.Value))
+                iRwanda.Text = CStr(CInt(sAfricaSlider.Value))
+                iSouthSudan.Text = CStr(CInt(sAfricaSlider.Value))
             End If
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub ShowSecondSliderValues(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double))
+    Private Sub ShowSecondSliderValues(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles SAsiaSlider.ValueChanged
         Try
             ' This handler follows the same Loaded rule as the first slider, so nothing is copied
             ' before the view is loaded.
             If Me.IsLoaded = True Then
                 ' The same rounding applies here. Every field gets the same rounded value, so 7.6
                 ' writes "8" into each one.
-                SecondSliderUpDown01.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot38.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot40.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot42.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot44.Text = CStr(CInt(SliderSlot26.Value))
-                SecondSliderUpDown02.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot48.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot50.Text = CStr(CInt(SliderSlot26.Value))
-                SecondSliderUpDown03.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot54.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot56.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot58.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot60.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot62.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot64.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot66.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot68.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot70.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot72.Text = CStr(CInt(SliderSlot26.Value))
-                SecondSliderUpDown04.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot76.Text = CStr(CInt(SliderSlot26.Value))
-                SetUpDownSlot78.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot01.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot03.Text = CStr(CInt(SliderSlot26.Value))
-                SecondSliderUpDown05.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot07.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot09.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot11.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot13.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot15.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot17.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot19.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot21.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot23.Text = CStr(CInt(SliderSlot26.Value))
-                UpDownSlot25.Text = CStr(CInt(SliderSlot26.Value))
+                iChina.Text = CStr(CInt(SAsiaSlider.Value))
+                iIndia.Text = CStr(CInt(SAsiaSlider.Value))
+                iIndonesia.Text = CStr(CInt(SAsiaSlider.Value))
+                iPakistan.Text = CStr(CInt(SAsiaSlider.Value))
+                iBangladesh.Text = CStr(CInt(SAsiaSlider.Value))
+                iJapan.Text = CStr(CInt(SAsiaSlider.Value))
+                iPhilippines.Text = CStr(CInt(SAsiaSlider.Value))
+                iVietnam.Text = CStr(CInt(SAsiaSlider.Value))
+                iIran.Text = CStr(CInt(SAsiaSlider.Value))
+                iThailand.Text = CStr(CInt(SAsiaSlider.Value))
+                iTurkey.Text = CStr(CInt(SAsiaSlider.Value))
+                iBurma.Text = CStr(CInt(SAsiaSlider.Value))
+                iSouthKorea.Text = CStr(CInt(SAsiaSlider.Value))
+                iRussia.Text = CStr(CInt(SAsiaSlider.Value))
+                iIraq.Text = CStr(CInt(SAsiaSlider.Value))
+                iMalaysia.Text = CStr(CInt(SAsiaSlider.Value))
+                iUzbekistan.Text = CStr(CInt(SAsiaSlider.Value))
+                iSaudiArabia.Text = CStr(CInt(SAsiaSlider.Value))
+                iNepal.Text = CStr(CInt(SAsiaSlider.Value))
+                iAfghanistan.Text = CStr(CInt(SAsiaSlider.Value))
+                iYemen.Text = CStr(CInt(SAsiaSlider.Value))
+                iTaiwan.Text = CStr(CInt(SAsiaSlider.Value))
+                iSriLanka.Text = CStr(CInt(SAsiaSlider.Value))
+                iKazakhstan.Text = CStr(CInt(SAsiaSlider.Value))
+                iCambodia.Text = CStr(CInt(SAsiaSlider.Value))
+                iUAE.Text = CStr(CInt(SAsiaSlider.Value))
+                iIsrael.Text = CStr(CInt(SAsiaSlider.Value))
+                iTajikistan.Text = CStr(CInt(SAsiaSlider.Value))
+                iLaos.Text = CStr(CInt(SAsiaSlider.Value))
+                iJordan.Text = CStr(CInt(SAsiaSlider.Value))
+                iKyrgyzstan.Text = CStr(CInt(SAsiaSlider.Value))
+                iTurkmenistan.Text = CStr(CInt(SAsiaSlider.Value))
+                iSingapore.Text = CStr(CInt(SAsiaSlider.Value))
+                iLebanon.Text = CStr(CInt(SAsiaSlider.Value))
+                iOman.Text = CStr(CInt(SAsiaSlider.Value))
             End If
         Catch ex As Exception
 
         End Try
     End Sub
 
+    Private Sub Band_Main_Lock(sender As Object, e As RoutedEventArgs) Handles bAfricaMin.Click
+        iNigeria.Text = LocalizedStrings.GetString(321938021)
+        iEthiopia.Text = LocalizedStrings.GetString(321938021)
+        iEgypt.Text = LocalizedStrings.GetString(321938021)
+        iCongo.Text = LocalizedStrings.GetString(321938021)
+        iSouthAfrica.Text = LocalizedStrings.GetString(321938021)
+        iTanzania.Text = LocalizedStrings.GetString(321938021)
+        iKenya.Text = LocalizedStrings.GetString(321938021)
+        iAlgeria.Text = LocalizedStrings.GetString(321938021)
+        iUganda.Text = LocalizedStrings.GetString(321938021)
+        iSudan.Text = LocalizedStrings.GetString(321938021)
+        iMorocco.Text = LocalizedStrings.GetString(321938021)
+        iGhana.Text = LocalizedStrings.GetString(321938021)
+        iMozambique.Text = LocalizedStrings.GetString(321938021)
+        iIvoryCoast.Text = LocalizedStrings.GetString(321938021)
+        iMadagascar.Text = LocalizedStrings.GetString(321938021)
+        iAngola.Text = LocalizedStrings.GetString(321938021)
+        iCameroon.Text = LocalizedStrings.GetString(321938021)
+        iNiger.Text = LocalizedStrings.GetString(321938021)
+        iBurkinaFaso.Text = LocalizedStrings.GetString(321938021)
+        iMali.Text = LocalizedStrings.GetString(321938021)
+        iMalawi.Text = LocalizedStrings.GetString(321938021)
+        iZambia.Text = LocalizedStrings.GetString(321938021)
+        iSenegal.Text = LocalizedStrings.GetString(321938021)
+        iZimbabwe.Text = LocalizedStrings.GetString(321938021)
+        iChad.Text = LocalizedStrings.GetString(321938021)
+        iGuinea.Text = LocalizedStrings.GetString(321938021)
+        iTunisia.Text = LocalizedStrings.GetString(321938021)
+        iRwanda.Text = LocalizedStrings.GetString(321938021)
+        iSouthSudan.Text = LocalizedStrings.GetString(321938021)
+    End Sub
+
+    Private Sub Band_TTT_Lock(sender As Object, e As RoutedEventArgs) Handles bAsiaMin.Click
+        iChina.Text = LocalizedStrings.GetString(321938021)
+        iIndia.Text = LocalizedStrings.GetString(321938021)
+        iIndonesia.Text = LocalizedStrings.GetString(321938021)
+        iPakistan.Text = LocalizedStrings.GetString(321938021)
+        iBangladesh.Text = LocalizedStrings.GetString(321938021)
+        iJapan.Text = LocalizedStrings.GetString(321938021)
+        iPhilippines.Text = LocalizedStrings.GetString(321938021)
+        iVietnam.Text = LocalizedStrings.GetString(321938021)
+        iIran.Text = LocalizedStrings.GetString(321938021)
+        iThailand.Text = LocalizedStrings.GetString(321938021)
+        iTurkey.Text = LocalizedStrings.GetString(321938021)
+        iBurma.Text = LocalizedStrings.GetString(321938021)
+        iSouthKorea.Text = LocalizedStrings.GetString(321938021)
+        iRussia.Text = LocalizedStrings.GetString(321938021)
+        iIraq.Text = LocalizedStrings.GetString(321938021)
+        iMalaysia.Text = LocalizedStrings.GetString(321938021)
+        iUzbekistan.Text = LocalizedStrings.GetString(321938021)
+        iSaudiArabia.Text = LocalizedStrings.GetString(321938021)
+        iNepal.Text = LocalizedStrings.GetString(321938021)
+        iAfghanistan.Text = LocalizedStrings.GetString(321938021)
+        iYemen.Text = LocalizedStrings.GetString(321938021)
+        iTaiwan.Text = LocalizedStrings.GetString(321938021)
+        iSriLanka.Text = LocalizedStrings.GetString(321938021)
+        iKazakhstan.Text = LocalizedStrings.GetString(321938021)
+        iCambodia.Text = LocalizedStrings.GetString(321938021)
+        iUAE.Text = LocalizedStrings.GetString(321938021)
+        iIsrael.Text = LocalizedStrings.GetString(321938021)
+        iTajikistan.Text = LocalizedStrings.GetString(321938021)
+        iLaos.Text = LocalizedStrings.GetString(321938021)
+        iJordan.Text = LocalizedStrings.GetString(321938021)
+        iKyrgyzstan.Text = LocalizedStrings.GetString(321938021)
+        iTurkmenistan.Text = LocalizedStrings.GetString(321938021)
+        iSingapore.Text = LocalizedStrings.GetString(321938021)
+        iLebanon.Text = LocalizedStrings.GetString(321938021)
+        iOman.Text = LocalizedStrings.GetString(321938021)
+    End Sub
+
+    Private Sub Band_End_2_Start(sender As Object, e As RoutedEventArgs) Handles bOceaniaMin.Click
+        iAustralia.Text = LocalizedStrings.GetString(321938021)
+        iPapuaNewGuinea.Text = LocalizedStrings.GetString(321938021)
+        iNewZealand.Text = LocalizedStrings.GetString(321938021)
+        iFiji.Text = LocalizedStrings.GetString(321938021)
+        iSolomonIslands.Text = LocalizedStrings.GetString(321938021)
+        iVanuatu.Text = LocalizedStrings.GetString(321938021)
+        iSamoa.Text = LocalizedStrings.GetString(321938021)
+        iKiribati.Text = LocalizedStrings.GetString(321938021)
+        iTonga.Text = LocalizedStrings.GetString(321938021)
+    End Sub
+
+    Private Sub Bands_End_3_Start(sender As Object, e As RoutedEventArgs) Handles bEuropeMin.Click
+        iGermany.Text = LocalizedStrings.GetString(321938021)
+        iFrance.Text = LocalizedStrings.GetString(321938021)
+        iUnitedKingdom.Text = LocalizedStrings.GetString(321938021)
+        iItaly.Text = LocalizedStrings.GetString(321938021)
+        iSpain.Text = LocalizedStrings.GetString(321938021)
+        iUkraine.Text = LocalizedStrings.GetString(321938021)
+        iPoland.Text = LocalizedStrings.GetString(321938021)
+        iRomania.Text = LocalizedStrings.GetString(321938021)
+        iNetherlands.Text = LocalizedStrings.GetString(321938021)
+        iBelgium.Text = LocalizedStrings.GetString(321938021)
+        iGreece.Text = LocalizedStrings.GetString(321938021)
+        iPortugal.Text = LocalizedStrings.GetString(321938021)
+        iCzechRepublic.Text = LocalizedStrings.GetString(321938021)
+        iHungary.Text = LocalizedStrings.GetString(321938021)
+        iSweden.Text = LocalizedStrings.GetString(321938021)
+        iBelarus.Text = LocalizedStrings.GetString(321938021)
+        iAustria.Text = LocalizedStrings.GetString(321938021)
+        iSwitzerland.Text = LocalizedStrings.GetString(321938021)
+        iBulgaria.Text = LocalizedStrings.GetString(321938021)
+        iSerbia.Text = LocalizedStrings.GetString(321938021)
+        iDenmark.Text = LocalizedStrings.GetString(321938021)
+        iFinland.Text = LocalizedStrings.GetString(321938021)
+        iSlovakia.Text = LocalizedStrings.GetString(321938021)
+        iNorway.Text = LocalizedStrings.GetString(321938021)
+        iGeorgia.Text = LocalizedStrings.GetString(321938021)
+        iIreland.Text = LocalizedStrings.GetString(321938021)
+        iCroatia.Text = LocalizedStrings.GetString(321938021)
+        iBosniaandHerzegovina.Text = LocalizedStrings.GetString(321938021)
+        iMoldova.Text = LocalizedStrings.GetString(321938021)
+        iArmenia.Text = LocalizedStrings.GetString(321938021)
+        iLithuania.Text = LocalizedStrings.GetString(321938021)
+        iAlbania.Text = LocalizedStrings.GetString(321938021)
+        iMacedonia.Text = LocalizedStrings.GetString(321938021)
+        iSlovenia.Text = LocalizedStrings.GetString(321938021)
+        iLatvia.Text = LocalizedStrings.GetString(321938021)
+        iKosovo.Text = LocalizedStrings.GetString(321938021)
+        iEstonia.Text = LocalizedStrings.GetString(321938021)
+        iCyprus.Text = LocalizedStrings.GetString(321938021)
+        iMontenegro.Text = LocalizedStrings.GetString(321938021)
+    End Sub
+
+    Private Sub Band_No_Change(sender As Object, e As RoutedEventArgs) Handles bNAmericaMin.Click
+        iUnitedStates.Text = LocalizedStrings.GetString(321938021)
+        iMexico.Text = LocalizedStrings.GetString(321938021)
+        iCanada.Text = LocalizedStrings.GetString(321938021)
+        iGuatemala.Text = LocalizedStrings.GetString(321938021)
+        iCuba.Text = LocalizedStrings.GetString(321938021)
+        iHaiti.Text = LocalizedStrings.GetString(321938021)
+        iDominicanRepublic.Text = LocalizedStrings.GetString(321938021)
+        iHonduras.Text = LocalizedStrings.GetString(321938021)
+        iElSalvador.Text = LocalizedStrings.GetString(321938021)
+        iNicaragua.Text = LocalizedStrings.GetString(321938021)
+        iCostaRica.Text = LocalizedStrings.GetString(321938021)
+        iPanama.Text = LocalizedStrings.GetString(321938021)
+        iJamaica.Text = LocalizedStrings.GetString(321938021)
+        iTrinidadandTobago.Text = LocalizedStrings.GetString(321938021)
+        iBahamas.Text = LocalizedStrings.GetString(321938021)
+        iBelize.Text = LocalizedStrings.GetString(321938021)
+        iBarbados.Text = LocalizedStrings.GetString(321938021)
+    End Sub
+
+    Private Sub Band_Values_Change(sender As Object, e As RoutedEventArgs) Handles bSAmericaMin.Click
+        iBrazil.Text = LocalizedStrings.GetString(321938021)
+        iColombia.Text = LocalizedStrings.GetString(321938021)
+        iArgentina.Text = LocalizedStrings.GetString(321938021)
+        iPeru.Text = LocalizedStrings.GetString(321938021)
+        iVenezuela.Text = LocalizedStrings.GetString(321938021)
+        iChile.Text = LocalizedStrings.GetString(321938021)
+        iEcuador.Text = LocalizedStrings.GetString(321938021)
+        iBolivia.Text = LocalizedStrings.GetString(321938021)
+        iParaguay.Text = LocalizedStrings.GetString(321938021)
+    End Sub
+
 #End Region
 
+    Private Sub ShowPanel(sender As Object, e As RoutedEventArgs) Handles bPersonal.Click, bReputation.Click, bContract.Click, bMembers.Click
+        CPersonal.Visibility = If(sender Is bPersonal, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cReputation.Visibility = If(sender Is bReputation, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cContracts.Visibility = If(sender Is bContract, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        CBandMembers.Visibility = If(sender Is bMembers, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+    End Sub
+
+    Private Sub ShowContinent(sender As Object, e As RoutedEventArgs) Handles bArt_Africa.Click, bArt_Asia.Click, bArt_Australasia.Click, bArt_Europe.Click, bArt_NAmerica.Click, bArt_SAmerica.Click
+        cArt_Africa.Visibility = If(sender Is bArt_Africa, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cArt_Asia.Visibility = If(sender Is bArt_Asia, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cArt_Australasia.Visibility = If(sender Is bArt_Australasia, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cArt_Europe.Visibility = If(sender Is bArt_Europe, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cArt_NAmerica.Visibility = If(sender Is bArt_NAmerica, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+        cArt_SAmerica.Visibility = If(sender Is bArt_SAmerica, Windows.Visibility.Visible, Windows.Visibility.Collapsed)
+    End Sub
 End Class
