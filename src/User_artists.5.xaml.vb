@@ -578,8 +578,8 @@ Partial Public NotInheritable Class User_artists
                             _enable360CheckBox.IsChecked = False
                         End If
                         ' FlagList14 chooses which group of controls holds NumberList56 and
-                        ' NumberList57. When it is False, the Part02 to Part04 and Range controls
-                        ' are disabled and blanked, and the values go to Part06,
+                        ' NumberList57. When it is False, the _i360AlbumsUpDown to _i360TourRateUpDown controls
+                        ' are disabled and blanked, and the values go to _albumsUpDown,
                         ' _albumsRemainingUpDown and the related fields. When it is True, it is the
                         ' other way round.
                         If GlobalState.FlagList14(artistIndex) = False Then

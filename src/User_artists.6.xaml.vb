@@ -363,7 +363,9 @@ Partial Public NotInheritable Class User_artists
     End Sub
 
     Private Sub ApplyFilter_Click(sender As Object, e As RoutedEventArgs) Handles _applyFilterButton.Click
-        ' An empty search text makes PopulateArtistList run the combo and range filters.
+        ' An empty search text makes PopulateArtistList run the combo and range filters; the box is
+        ' emptied too, so that ABC and ZYX keep the filter.
+        _nameSearchTextBox.Text = String.Empty
         _isFilterApplied = False
         PopulateArtistList(False, String.Empty, _isDirty, _isLocationFilterSet)
     End Sub
@@ -392,7 +394,13 @@ Partial Public NotInheritable Class User_artists
         PopulateArtistList(_isFilterApplied, _nameSearchTextBox.Text, _isDirty, _isLocationFilterSet)
     End Sub
 
+    ' True when the selected list item is the artist at _loadCounter, by LoadSelectedArtist's key.
+    Private Function IsLoadedArtistSelected() As Boolean
+        Return GlobalState.TextList10(_loadCounter) <> String.Empty AndAlso GlobalState.TextList10(_loadCounter) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(_loadCounter) = CStr(_artistsList.SelectedItem)
+    End Function
+
     Private Sub EndRelationship_Click(sender As Object, e As RoutedEventArgs) Handles _endRelationshipButton.Click
+        If Not IsLoadedArtistSelected() Then Return
         ReleaseEntry(_loadCounter, GlobalState.TextList35(_loadCounter))
         GlobalState.TextList35(_loadCounter) = String.Empty
         GlobalState.StampList11(_loadCounter) = Nothing
@@ -403,6 +411,7 @@ Partial Public NotInheritable Class User_artists
     End Sub
 
     Private Sub Save_Click(sender As Object, e As RoutedEventArgs) Handles _saveButton.Click
+        If Not IsLoadedArtistSelected() Then Return
         ' The old partner is released first when the partner changed.
         If GlobalState.TextList35(_loadCounter) <> CStr(_relationshipComboBox.SelectedItem) Then
             ReleaseEntry(_loadCounter, GlobalState.TextList35(_loadCounter))
