@@ -36,4 +36,11 @@ INSERT INTO Records VALUES
  (2, 'TextList39', 0, 0, 'Europe'), (2, 'TextList40', 0, 0, 'Italy'), (2, 'NumberList93', 0, 0, 70),
  (2, 'NumberTable18', 0, 3, 55),
  (2, 'TextList36', 1, 0, 'Night Owls'), (2, 'TextList37', 1, 0, 'Pop'), (2, 'TextList38', 1, 0, 'Sunset Sound'),
- (2, 'TextList39', 1, 0, 'Europe'), (2, 'TextList40', 1, 0, 'Germany'), (2, 'NumberList93', 1, 0, 55);
+ (2, 'TextList39', 1, 0, 'Europe'), (2, 'TextList40', 1, 0, 'Germany'), (2, 'NumberList93', 1, 0, 55),
+ (2, 'FlagList40', 0, 0, 1), (2, 'FlagList40', 1, 0, 1);
+
+-- Night Owls has a 360 contract: albums, albums remaining, royalty, lump sum, tour rate, marketing
+INSERT INTO Records VALUES
+ (2, 'FlagList46', 1, 0, 1), (2, 'NumberList139', 1, 0, 3), (2, 'NumberList140', 1, 0, 2),
+ (2, 'NumberList147', 1, 0, 15), (2, 'WideList59', 1, 0, 400000), (2, 'NumberList146', 1, 0, 20),
+ (2, 'WideList60', 1, 0, 75000), (2, 'WideList61', 1, 0, 50000);

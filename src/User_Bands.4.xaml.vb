@@ -469,7 +469,7 @@ Partial Public NotInheritable Class User_Bands
                     Else
                         cboLanguage3.SelectedIndex = 0
                     End If
-                    ' Unlike the option combos, cboGenre has no fallback for an empty or
+                    ' Unlike the language combos, cboGenre has no fallback for an empty or
                     ' unknown value; its selection simply stays unchanged.
                     For n = 0 To cboGenre.Items.Count - 1
                         If CType(cboGenre.Items(n), String) = GlobalState.TextList37(i) Then
@@ -645,22 +645,10 @@ Partial Public NotInheritable Class User_Bands
         i360_TourMarketing.IsEnabled = True
         cbo360Labels.IsEnabled = True
         bClearlabels2.IsEnabled = True
-        iAlbums.Text = String.Empty
-        iAlbumsRemaining.Text = String.Empty
-        iRoyalty.Text = String.Empty
-        iSignon.Text = String.Empty
-        iTourRate.Text = String.Empty
-        iAdvance.Text = String.Empty
-        i360_Albums.Text = String.Empty
-        i360_AlbumsRemaining.Text = String.Empty
-        i360_Royalty.Text = String.Empty
-        i360_Lumpsum.Text = String.Empty
-        i360_TourRate.Text = String.Empty
         i360_AlbumMarketing.Text = String.Empty
         i360_TourMarketing.Text = String.Empty
         cboNormal_Labels.SelectedIndex = -1
         cbo360Labels.SelectedIndex = -1
-        cboGenre.SelectedIndex = -1
         cboCountry.Items.Clear()
         iCountry.Source = Nothing
         iCountry.Visibility = Windows.Visibility.Collapsed

@@ -10,6 +10,8 @@ Partial Public NotInheritable Class User_Bands
 #Region "Reset Data on User_Bands"
 
     Private Sub ConfirmAndResetInputs(ByVal e As Object, ByVal [as] As RoutedEventArgs) Handles chkEnable360.Unchecked
+        ' The load unticks the box for a normal band; that change asks nothing.
+        If _isLoading Then Return
         ' Both cultures are set on the UI thread before the message and title are read, and they
         ' stay set on this thread after the handler returns.
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(bye(322118496), True)
