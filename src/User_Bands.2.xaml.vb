@@ -14,8 +14,8 @@ Partial Public NotInheritable Class User_Bands
 		' The culture change stays on this thread after the handler returns.
 		Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR", True)
 		Thread.CurrentThread.CurrentUICulture = New CultureInfo("fr-FR", True)
-		' Any exception ends the reset silently, keeping whatever fields were already changed and
-		' showing no message.
+		' Any exception ends the reset, keeping whatever fields were already changed, and shows
+		' its message.
 		Try
 		' One combo item is not counted, so 50 items still allow a new band (49 < 50) and 51 items
 		' refuse it.
@@ -131,8 +131,9 @@ Partial Public NotInheritable Class User_Bands
 			PopulateBandList()
 			' Emptied after PopulateBandList, so lMembertype ends with no items.
 			lMembertype.Items.Clear()
-			' The placeholder is added last and selected, so it counts toward the limit on the
-			' next click.
+			' A placeholder left by an earlier click is dropped, so only one is listed. It is added
+			' last and selected, so it counts toward the limit on the next click.
+			lBands.Items.Remove("New Band")
 			lBands.Items.Add("New Band")
 			lBands.SelectedItem = lBands.Items(lBands.Items.Count - 1)
 			lBands.Focus()
@@ -141,6 +142,7 @@ Partial Public NotInheritable Class User_Bands
             MsgBox("No more than 50 bands allowed.")
 		End If
 		Catch ex As Exception
+			MsgBox(ex.Message)
 		End Try
 	End Sub
 		

@@ -14,8 +14,8 @@ Partial Public NotInheritable Class User_Bands
         Dim j As Integer = 0
         Dim y As Integer = 0
         Dim i As Integer = 0
-        ' Any exception ends the removal without a message. Slots cleared before the throw stay
-        ' cleared, and the combo keeps the band.
+        ' Any exception ends the removal and shows its message. Slots cleared before the throw
+        ' stay cleared, and the combo keeps the band.
         Try
             ' When the selection equals this fixed entry, only that entry is dropped from the
             ' combo. No band slot or member record is touched.
@@ -396,6 +396,7 @@ Partial Public NotInheritable Class User_Bands
                 End If
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             j = Nothing
             i = Nothing

@@ -330,10 +330,11 @@ Partial Public NotInheritable Class User_Bands
                     ' Logo lookup. It scans entries 0 to 300 of TextList3 for the name in
                     ' TextList40 of this band, skipping empty entries. Both sides are upper-cased
                     ' and then proper-cased, so the match ignores letter case. The picture path
-                    ' comes from TextList4 at the same index. When nothing matches, iCountry is
+                    ' comes from TextList4 at the same index. A band with no stored name hides the
+                    ' picture at the first non-empty entry. When nothing matches, iCountry is
                     ' not touched here.
                     For n = 0 To 300
-                        If Not GlobalState.TextList3(n) = String.Empty AndAlso StrConv(GlobalState.TextList3(n).ToUpper(), VbStrConv.ProperCase) = StrConv(GlobalState.TextList40(i).ToUpper(), VbStrConv.ProperCase) Then
+                        If Not GlobalState.TextList3(n) = String.Empty AndAlso (GlobalState.TextList40(i) = Nothing OrElse StrConv(GlobalState.TextList3(n).ToUpper(), VbStrConv.ProperCase) = StrConv(GlobalState.TextList40(i).ToUpper(), VbStrConv.ProperCase)) Then
                             If GlobalState.TextList40(i) = Nothing Then
                                 iCountry.Source = Nothing
                                 iCountry.Visibility = Windows.Visibility.Collapsed
@@ -343,8 +344,8 @@ Partial Public NotInheritable Class User_Bands
                                 ' from running a second time on it.
                                 imgB.BeginInit()
                                 ' The stored path must be absolute. A relative entry throws here,
-                                ' which ends the whole fill in the Catch, leaving later fields as
-                                ' they were set so far.
+                                ' which ends the whole fill in the Catch with its message, leaving
+                                ' later fields as they were set so far.
                                 imgB.UriSource = New Uri(GlobalState.TextList4(n), UriKind.Absolute)
                                 imgB.EndInit()
                                 ' Fill stretches the picture to the control's size without keeping
@@ -360,12 +361,12 @@ Partial Public NotInheritable Class User_Bands
                     PopulateBandList()
                     lMembertype.Items.Clear()
                     ' _isLoading stays True while lists and selections are set below, so other
-                    ' code can tell these changes come from loading. It is set back to False only
-                    ' at the end of a matched row.
+                    ' code can tell these changes come from loading. It is set back to False at
+                    ' the end of a matched row, or in the Catch when the fill fails.
                     _isLoading = True
-                    ' Slots 0 to 5 of the three text arrays are cleared. Then a band whose
-                    ' cboBandType entry does not match keeps none of the previous band's slot
-                    ' texts.
+                    ' Slots 0 to 5 of the three text arrays, and slot 6 of the two that the load
+                    ' fills, are cleared. Then a band whose cboBandType entry does not match keeps
+                    ' none of the previous band's slot texts.
                     SlotTextsOne(0) = String.Empty
                     SlotTextsOne(1) = String.Empty
                     SlotTextsOne(2) = String.Empty
@@ -384,6 +385,8 @@ Partial Public NotInheritable Class User_Bands
                     SlotTextsThree(3) = String.Empty
                     SlotTextsThree(4) = String.Empty
                     SlotTextsThree(5) = String.Empty
+                    SlotTextsOne(6) = String.Empty
+                    SlotTextsThree(6) = String.Empty
                     ' Remembers which stored row the panel is showing.
                     _pendingIndex = i
                     txtBandName.Text = GlobalState.TextList36(i)
@@ -612,6 +615,8 @@ Partial Public NotInheritable Class User_Bands
                 Next
             End If
         Catch ex As Exception
+            _isLoading = False
+            MsgBox(ex.Message)
         Finally
             i = 0
             n = 0
