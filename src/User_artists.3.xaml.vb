@@ -750,7 +750,7 @@ Partial Public NotInheritable Class User_artists
             _totalArtistsLabel.Content = LocalizedStrings.bye(321919502) & artistCount
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             x = 0
             y = 0

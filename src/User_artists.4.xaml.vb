@@ -6,10 +6,10 @@ Partial Public NotInheritable Class User_artists
     Inherits UserControl
 
     ''' <summary>
-    ''' This runs on every KeyDown in the control, and each run clears and rebuilds both boxes from
+    ''' This runs on load and on a new artist, and each run clears and rebuilds both boxes from
     ''' the same 40 slots. The two boxes always end up with identical items in the same order.
     ''' </summary>
-    Private Sub PopulateArtistBoxes() Handles Me.KeyDown
+    Private Sub PopulateArtistBoxes()
         ' This culture drives the CDate parse at the end of InitializeFilterControls, so it must
         ' be set before any date text is converted. Passing True lets the user's own regional
         ' overrides apply on top of the named culture.

@@ -194,6 +194,8 @@ Partial Public NotInheritable Class User_artists
                 _marriedComboBox.SelectedIndex = -1
                 _sexualityComboBox.SelectedIndex = 0 'this needs to always be normal
                 _legendCheckBox.IsChecked = False
+                _countryImage.Source = Nothing
+                _countryImage.Visibility = Visibility.Collapsed
                 ' CDate parses this text with the thread culture set at the top of the handler.
                 _relationshipDatePicker.DisplayDateStart = CDate(LocalizedStrings.bye(321938046))
                 _relationshipDatePicker.DisplayDateStart = CDate(LocalizedStrings.bye(321938046))
@@ -365,9 +367,9 @@ Partial Public NotInheritable Class User_artists
                             ' match regardless of letter case. The picture path is read from
                             ' TextList4 at the same index as the matching name in TextList3. The
                             ' scan is limited to indexes 0 to 300.
-                            If GlobalState.TextList3(itemIndex) <> String.Empty AndAlso StrConv(GlobalState.TextList3(itemIndex).ToUpper, VbStrConv.ProperCase) = StrConv(GlobalState.TextList13(artistIndex).ToUpper, VbStrConv.ProperCase) Then
-                                ' Only reached when a picture name has already matched. With no
-                                ' stored name, the picture is hidden and its source dropped.
+                            If GlobalState.TextList3(itemIndex) <> String.Empty AndAlso (GlobalState.TextList13(artistIndex) = Nothing OrElse StrConv(GlobalState.TextList3(itemIndex).ToUpper, VbStrConv.ProperCase) = StrConv(GlobalState.TextList13(artistIndex).ToUpper, VbStrConv.ProperCase)) Then
+                                ' With no stored name, the picture is hidden and its source
+                                ' dropped.
                                 If GlobalState.TextList13(artistIndex) = Nothing Then
                                     _countryImage.Source = Nothing
                                     _countryImage.Visibility = Visibility.Collapsed
@@ -849,6 +851,7 @@ Partial Public NotInheritable Class User_artists
             End If
 
         Catch er As Exception
+            MsgBox(er.Message)
         Finally
 
         End Try

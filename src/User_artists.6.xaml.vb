@@ -22,8 +22,8 @@ Partial Public NotInheritable Class User_artists
         Dim plitem() As String = Nothing
 
         Try
-            ' The reset appends one entry to _artistsList on every call, so it refuses once the
-            ' list reaches 2000 items and shows a message instead.
+            ' The reset keeps one new entry in _artistsList, so it refuses once the list reaches
+            ' 2000 items and shows a message instead.
             If _artistsList.Items.Count < 2000 Then
                 '----------------------------------------CLEAR ALL FIELDS IN ARTISTS TAB--------------------------------------------------
                 cPersonal.Visibility = Windows.Visibility.Visible
@@ -139,8 +139,10 @@ Partial Public NotInheritable Class User_artists
                     End If
                 Next
 
-                ' The new entry is selected after the SelectedIndex = 0 set earlier, so it ends up
-                ' as the final selection.
+                ' An entry left by an earlier click is dropped, so only one is listed. The new entry
+                ' is selected after the SelectedIndex = 0 set earlier, so it ends up as the final
+                ' selection.
+                _artistsList.Items.Remove(LocalizedStrings.GetString(321937960))
                 _artistsList.Items.Add(LocalizedStrings.GetString(321937960))
                 _artistsList.SelectedIndex = _artistsList.Items.Count - 1
                 _artistsList.ScrollIntoView(_artistsList.Items(_artistsList.Items.Count - 1))
@@ -152,6 +154,7 @@ Partial Public NotInheritable Class User_artists
                 MsgBox(LocalizedStrings.GetString(321937944))
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             counter = 0
             counter2 = 0

@@ -7,7 +7,7 @@ Partial Public Class User_artists
 
     ''' <summary>
     ''' Handler that writes TextUtilities.Calculate of _fromEuropeUpDown and _toEuropeUpDown into every
-    ''' field below. The catch block swallows any exception, so a failure part way leaves earlier
+    ''' field below. The catch block shows any exception's message; a failure part way leaves earlier
     ''' fields with the new text and later ones with their old text.
     ''' </summary>
     Private Sub RecalculateInputTexts(sender As System.Object, e As System.Windows.RoutedEventArgs) Handles _europeRandomButton.Click
@@ -65,7 +65,7 @@ Partial Public Class User_artists
                 Me._montenegroUpDown().Text = Str(CInt(TextUtilities.Calculate(CType(Me._fromEuropeUpDown().Value, Integer), CType(Me._toEuropeUpDown().Value, Integer))))
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

@@ -28,8 +28,8 @@ Partial Public NotInheritable Class User_artists
         Dim intQ As Integer = 0
         Dim bSelectedIndex As Boolean = False
 
-        ' Any exception is caught here. Writes made before it stay in place, and the lists not yet
-        ' reached are left unchanged.
+        ' Any exception is caught here and its message shown. Writes made before it stay in place,
+        ' and the lists not yet reached are left unchanged.
         Try
 
             Dim sSelectedValue As String = sValue
@@ -124,6 +124,7 @@ Partial Public NotInheritable Class User_artists
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             intQ = 0
             bSelectedIndex = Nothing
@@ -278,6 +279,7 @@ Partial Public NotInheritable Class User_artists
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             intQ = 0
             bSelectedIndex = Nothing
