@@ -5,11 +5,11 @@
 ''' without naming the module.
 ''' </summary>
 <Global.Microsoft.VisualBasic.HideModuleName()> _
-Module ApplicationServices2
-    Private s_computer As New Providers.ThreadSafeProvider(Of Global.Microsoft.VisualBasic.Devices.Computer)
-    Private s_user As New Providers.ThreadSafeProvider(Of Global.Microsoft.VisualBasic.ApplicationServices.User)
-    Private s_windows As New Providers.ThreadSafeProvider(Of MainWindowHolder)
-    Private s_log As New Providers.ThreadSafeProvider(Of Global.Microsoft.VisualBasic.Logging.Log)
+Module MyWpfExtension
+    Private s_computer As New My.ThreadSafeObjectProvider(Of Global.Microsoft.VisualBasic.Devices.Computer)
+    Private s_user As New My.ThreadSafeObjectProvider(Of Global.Microsoft.VisualBasic.ApplicationServices.User)
+    Private s_windows As New My.ThreadSafeObjectProvider(Of MainWindowHolder)
+    Private s_log As New My.ThreadSafeObjectProvider(Of Global.Microsoft.VisualBasic.Logging.Log)
 
     <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Never)> _
     Friend NotInheritable Class MainWindowHolder
