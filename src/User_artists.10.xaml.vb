@@ -1,6 +1,0 @@
-Imports Xceed.Wpf.Toolkit
-
-Partial Public NotInheritable Class User_artists
-    Inherits System.Windows.Controls.UserControl
-
-End Class
