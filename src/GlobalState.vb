@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Every member of a module is Shared, so each field below exists once per process and every thread
 ''' and window reads and writes the same copy. Field initializers run in the order written when the
-''' module is first initialized. That means the KeyText call runs before any array here is
+''' module is first initialized. That means the LocalizedStrings call of ApplicationName runs before any array here is
 ''' allocated. If that call throws, the module fails with a TypeInitializationException, and none of
 ''' these fields can be read afterwards. [SyncLock] is bracketed only because SyncLock is a Visual
 ''' Basic keyword. The object serializes nothing by itself: only blocks that lock this same instance
@@ -18,7 +18,7 @@ Module GlobalState
     '***                   Contains declaration of variables
     '******************************************************************************************************
 
-    Public KeyText As String = LocalizedStrings.bye(321973829)         '** Application name
+    Public ApplicationName As String = LocalizedStrings.bye(321973829)         '** Application name
 
     '*********************
     '** OPERATING SYSTEM

@@ -20,9 +20,9 @@ Module TextUtilities
         ''' "A".
         ''' </summary>
         Public Overloads Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
-            Dim CompareType As IComparer
-            CompareType = New System.Collections.CaseInsensitiveComparer()
-            Return CompareType.Compare(y, x)
+            Dim comparer As IComparer
+            comparer = New System.Collections.CaseInsensitiveComparer()
+            Return comparer.Compare(y, x)
         End Function
     End Class
     ''' <summary>
