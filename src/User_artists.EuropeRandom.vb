@@ -10,7 +10,7 @@ Partial Public Class User_artists
     ''' field below. The catch block shows any exception's message; a failure part way leaves earlier
     ''' fields with the new text and later ones with their old text.
     ''' </summary>
-    Private Sub RecalculateInputTexts(sender As System.Object, e As System.Windows.RoutedEventArgs) Handles _europeRandomButton.Click
+    Private Sub EuropeRandom_Click(sender As System.Object, e As System.Windows.RoutedEventArgs) Handles _europeRandomButton.Click
         Try
             ' Until the control is loaded the handler does nothing, so changes raised before then
             ' leave the fields as they are.

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class User_artists
 
 #Region "REGION 81 - EVENTS"
 
-    Private Sub ResetSearchForm(e As Object, s As RoutedEventArgs) Handles _newArtistButton.Click
+    Private Sub NewArtist_Click(e As Object, s As RoutedEventArgs) Handles _newArtistButton.Click
         ' Both the culture and the UI culture of the current thread are set, so the Date-to-text
         ' conversion for _artistDatePicker below is formatted with this culture.
         Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(LocalizedStrings.GetString(322118496), True)
@@ -84,12 +84,12 @@ Partial Public NotInheritable Class User_artists
                 _superstarCheckBox.IsChecked = False
                 _oneHitWonderCheckBox.IsChecked = False
 
-                ResetSocialIcons(e, s)
-                ResetSocialThumbnails(e, s)
-                ClearSocialUrlBoxes(e, s)
-                ClearSocialSiteCheckboxes(e, s)
-                ClearSocialFeedCheckboxes(e, s)
-                ClearSocialExtras(e, s)
+                ResetAfricaReputation(e, s)
+                ResetAsiaReputation(e, s)
+                ResetOceaniaReputation(e, s)
+                ResetEuropeReputation(e, s)
+                ResetNorthAmericaReputation(e, s)
+                ResetSouthAmericaReputation(e, s)
 
                 _i360AlbumsUpDown.Text = LocalizedStrings.GetString(321937994)
                 _i360AlbumsRemainingUpDown.Text = LocalizedStrings.GetString(321937994)
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class User_artists
                 _artistsList.SelectedIndex = _artistsList.Items.Count - 1
                 _artistsList.ScrollIntoView(_artistsList.Items(_artistsList.Items.Count - 1))
 
-                PopulateArtistBoxes()
+                PopulateLabelBoxes()
                 _artistsList.Focus()
                 _artistsList.Focus()
             Else
@@ -161,13 +161,13 @@ Partial Public NotInheritable Class User_artists
         End Try
     End Sub
 
-    Private Sub ApplyFilters(e As Object, s As RoutedEventArgs) Handles Me.Loaded
+    Private Sub User_artists_Loaded(e As Object, s As RoutedEventArgs) Handles Me.Loaded
         ' The filter controls are initialised before the filter box and the artist lists are
         ' filled from them.
-        InitializeFilterControls()
-        PopulateFilterBox()
-        PopulateArtistBoxes()
-        ' This is the same panel state that ResetSearchForm sets: only cPersonal is visible.
+        InitializeComboBoxes()
+        PopulateBandBox()
+        PopulateLabelBoxes()
+        ' This is the same panel state that NewArtist_Click sets: only cPersonal is visible.
         ' Keep the two lists of panels in step.
         cPersonal.Visibility = Windows.Visibility.Visible
         _reputationCanvas.Visibility = Windows.Visibility.Collapsed
@@ -183,13 +183,13 @@ Partial Public NotInheritable Class User_artists
         ' load.
         _isFilterApplied = True
         PopulateArtistList(_isFilterApplied, String.Empty, _isDirty, _isLocationFilterSet)
-        RefreshSearchResults()
+        PopulateRelationshipBox()
         ' _isLoading becomes False only after the artist list and the search results have been
         ' refreshed.
         _isLoading = False
     End Sub
 
-    Private Sub ResetSocialIcons(sender As Object, e As RoutedEventArgs) Handles _africaMinButton.Click
+    Private Sub ResetAfricaReputation(sender As Object, e As RoutedEventArgs) Handles _africaMinButton.Click
         _nigeriaUpDown.Text = LocalizedStrings.GetString(321938021)
         _ethiopiaUpDown.Text = LocalizedStrings.GetString(321938021)
         _egyptUpDown.Text = LocalizedStrings.GetString(321938021)
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class User_artists
         _southSudanUpDown.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ResetSocialThumbnails(sender As Object, e As RoutedEventArgs) Handles _asiaMinButton.Click
+    Private Sub ResetAsiaReputation(sender As Object, e As RoutedEventArgs) Handles _asiaMinButton.Click
         _chinaUpDown.Text = LocalizedStrings.GetString(321938021)
         _indiaUpDown.Text = LocalizedStrings.GetString(321938021)
         _indonesiaUpDown.Text = LocalizedStrings.GetString(321938021)
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class User_artists
         _omanUpDown.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ClearSocialUrlBoxes(sender As Object, e As RoutedEventArgs) Handles _oceaniaMinButton.Click
+    Private Sub ResetOceaniaReputation(sender As Object, e As RoutedEventArgs) Handles _oceaniaMinButton.Click
         _australiaUpDown.Text = LocalizedStrings.GetString(321938021)
         _papuaNewGuineaUpDown.Text = LocalizedStrings.GetString(321938021)
         _newZealandUpDown.Text = LocalizedStrings.GetString(321938021)
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class User_artists
         _tongaUpDown.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ClearSocialSiteCheckboxes(sender As Object, e As RoutedEventArgs) Handles _europeMinButton.Click
+    Private Sub ResetEuropeReputation(sender As Object, e As RoutedEventArgs) Handles _europeMinButton.Click
         _germanyUpDown.Text = LocalizedStrings.GetString(321938021)
         _franceUpDown.Text = LocalizedStrings.GetString(321938021)
         _unitedKingdomUpDown.Text = LocalizedStrings.GetString(321938021)
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class User_artists
         _montenegroUpDown.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ClearSocialFeedCheckboxes(sender As Object, e As RoutedEventArgs) Handles _northAmericaMinButton.Click
+    Private Sub ResetNorthAmericaReputation(sender As Object, e As RoutedEventArgs) Handles _northAmericaMinButton.Click
         _unitedStatesUpDown.Text = LocalizedStrings.GetString(321938021)
         _mexicoUpDown.Text = LocalizedStrings.GetString(321938021)
         _canadaUpDown.Text = LocalizedStrings.GetString(321938021)
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class User_artists
         _barbadosUpDown.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ClearSocialExtras(sender As Object, e As RoutedEventArgs) Handles _southAmericaMinButton.Click
+    Private Sub ResetSouthAmericaReputation(sender As Object, e As RoutedEventArgs) Handles _southAmericaMinButton.Click
         _brazilUpDown.Text = LocalizedStrings.GetString(321938021)
         _colombiaUpDown.Text = LocalizedStrings.GetString(321938021)
         _argentinaUpDown.Text = LocalizedStrings.GetString(321938021)
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class User_artists
 
     Private Sub EndRelationship_Click(sender As Object, e As RoutedEventArgs) Handles _endRelationshipButton.Click
         If Not IsLoadedArtistSelected() Then Return
-        ReleaseEntry(_loadCounter, GlobalState.TextList35(_loadCounter))
+        ClearPartnerRelationship(_loadCounter, GlobalState.TextList35(_loadCounter))
         GlobalState.TextList35(_loadCounter) = String.Empty
         GlobalState.StampList11(_loadCounter) = Nothing
         GlobalState.FlagList36(_loadCounter) = False
@@ -417,12 +417,12 @@ Partial Public NotInheritable Class User_artists
         If Not IsLoadedArtistSelected() Then Return
         ' The old partner is released first when the partner changed.
         If GlobalState.TextList35(_loadCounter) <> CStr(_relationshipComboBox.SelectedItem) Then
-            ReleaseEntry(_loadCounter, GlobalState.TextList35(_loadCounter))
+            ClearPartnerRelationship(_loadCounter, GlobalState.TextList35(_loadCounter))
         End If
         GlobalState.TextList35(_loadCounter) = CStr(_relationshipComboBox.SelectedItem)
         GlobalState.StampList11(_loadCounter) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
         GlobalState.FlagList36(_loadCounter) = (_marriedComboBox.SelectedIndex = 1)
-        StoreEntry(_loadCounter, CStr(_relationshipComboBox.SelectedItem))
+        SetPartnerRelationship(_loadCounter, CStr(_relationshipComboBox.SelectedItem))
     End Sub
 
 #End Region

@@ -9,8 +9,8 @@ Partial Public NotInheritable Class User_artists
     ''' This runs on load and on a new artist, and each run clears and rebuilds both boxes from
     ''' the same 40 slots. The two boxes always end up with identical items in the same order.
     ''' </summary>
-    Private Sub PopulateArtistBoxes()
-        ' This culture drives the CDate parse at the end of InitializeFilterControls, so it must
+    Private Sub PopulateLabelBoxes()
+        ' This culture drives the CDate parse at the end of InitializeComboBoxes, so it must
         ' be set before any date text is converted. Passing True lets the user's own regional
         ' overrides apply on top of the named culture.
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class User_artists
         End Try
     End Sub
 
-    Private Sub PopulateFilterBox()
+    Private Sub PopulateBandBox()
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
 
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class User_artists
 
                 _whatBandComboBox.Items.Clear()
                 ' Reads slots 0 to 50 inclusive, which is 51 entries. Empty or Nothing entries are
-                ' skipped, as in the artist boxes.
+                ' skipped, as in the label boxes.
                 For iLoop1 = 0 To 50
                     If GlobalState.TextList36(iLoop1) <> String.Empty Then
                         _whatBandComboBox.Items.Add(GlobalState.TextList36(iLoop1))
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class User_artists
     ''' The culture is not set here, so this runs under whatever culture the thread already has.
     ''' Nothing happens until _artistsList has a selection and the control has loaded.
     ''' </summary>
-    Private Sub RefreshSearchResults()
+    Private Sub PopulateRelationshipBox()
         Dim iLoop1 As Integer = 0
 
         Try
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class User_artists
                 Next
                 ' Both boxes end with no selection, so no earlier choice survives the refill.
                 ' _marriedComboBox is reset although its items are filled in
-                ' InitializeFilterControls.
+                ' InitializeComboBoxes.
                 _relationshipComboBox.SelectedIndex = -1
                 _marriedComboBox.SelectedIndex = -1
             End If
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class User_artists
         End Try
     End Sub
 
-    Private Sub InitializeFilterControls()
+    Private Sub InitializeComboBoxes()
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
         Dim iLoop As Integer = 0
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class User_artists
 
                 _genderComboBox.Items.Clear()
                 ' These are the same two texts as _filterGenderComboBox, without the blank, so index i
-                ' here is index i + 1 there. RefreshSearchResults compares the selected text
+                ' here is index i + 1 there. PopulateRelationshipBox compares the selected text
                 ' against joined name pairs.
                 _genderComboBox.Items.Add(LocalizedStrings.GetText(321919728))
                 _genderComboBox.Items.Add(LocalizedStrings.GetText(321919727))

@@ -391,7 +391,7 @@ Partial Public NotInheritable Class User_artists
 
                         ' Only the assignments between here and the reset further down run with
                         ' _isLoading True. The NumberTable fields above, the list of other
-                        ' performers and RefreshSearchResults below all run with it False.
+                        ' performers and PopulateRelationshipBox below all run with it False.
                         _isLoading = True
                         txtFirstname.Text = GlobalState.TextList10(artistIndex)
                         _surnameTextBox.Text = GlobalState.TextList11(artistIndex)
@@ -815,7 +815,7 @@ Partial Public NotInheritable Class User_artists
                         Next
                         ' Runs after _importStatsComboBox has been rebuilt and with _isLoading already
                         ' False.
-                        RefreshSearchResults()
+                        PopulateRelationshipBox()
                         ' _marriedComboBox is set before the _relationshipComboBox lookup and may be
                         ' overwritten by it. With FlagList36 False, the final index is 0 if
                         ' TextList35 matches an item and -1 if it does not. With FlagList36 True,

@@ -19,7 +19,7 @@ Partial Public NotInheritable Class User_artists
     ''' Clears the text link, date and flag of the first entry whose key equals sValue. The four
     ''' lists are tried in a fixed order.
     ''' </summary>
-    Private Sub ReleaseEntry(ByVal e As Integer, ByVal sValue As String)
+    Private Sub ClearPartnerRelationship(ByVal e As Integer, ByVal sValue As String)
 
         ' The culture stays set on the calling thread after this method returns.
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.bye(322118496), True)
@@ -134,9 +134,9 @@ Partial Public NotInheritable Class User_artists
 
     ''' <summary>
     ''' Links the first entry whose key equals sValue to record e, then stores the picked date and
-    ''' status in it. The four lists are tried in the same order as in ReleaseEntry.
+    ''' status in it. The four lists are tried in the same order as in ClearPartnerRelationship.
     ''' </summary>
-    Private Sub StoreEntry(ByVal e As Integer, ByVal sValue As String)
+    Private Sub SetPartnerRelationship(ByVal e As Integer, ByVal sValue As String)
 
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.bye(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.bye(322118496), True)
