@@ -91,10 +91,10 @@ Partial Public NotInheritable Class User_artists
 
                 'Order by Artist Choice
                 If listAll = True Then
-                    ' When listAll is set, every stored name is shown: ascending when _isDirty is
-                    ' set, descending when _isLocationFilterSet is set, and in catalogue order
+                    ' When listAll is set, every stored name is shown: ascending when _sortAscending is
+                    ' set, descending when _sortDescending is set, and in catalogue order
                     ' when neither is set.
-                    If _isDirty And Not _isLocationFilterSet Then
+                    If _sortAscending And Not _sortDescending Then
                         ' Array.Sort reorders only artistNames. The group, state, country and mood
                         ' arrays keep their old positions, so no step that reads them by index can
                         ' run after this sort. Nothing sorts before every string, so the
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class User_artists
                             End If
                         Next
 
-                    ElseIf Not _isDirty And _isLocationFilterSet Then
+                    ElseIf Not _sortAscending And _sortDescending Then
                         Array.Sort(artistNames)
                         ' Reading the ascending result from 2000 down gives descending order, and
                         ' the blank slots fall at the tail, where they are skipped. For example,
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class User_artists
                             End If
                         Next
 
-                    ElseIf Not _isDirty And Not _isLocationFilterSet Then
+                    ElseIf Not _sortAscending And Not _sortDescending Then
                         ' No sort happens here, so the order is the catalogue order with blank
                         ' rows skipped.
                         For x = 0 To 2000
@@ -711,7 +711,7 @@ Partial Public NotInheritable Class User_artists
                     End If
 
                     'Order by Artist Choice
-                    If _isDirty And Not _isLocationFilterSet Then
+                    If _sortAscending And Not _sortDescending Then
                         ' In the filtered path, sorting comes only after every filter, because the
                         ' sort moves names alone and would break the index link to the other
                         ' arrays.
@@ -724,7 +724,7 @@ Partial Public NotInheritable Class User_artists
                             End If
                         Next
 
-                    ElseIf Not _isDirty And _isLocationFilterSet Then
+                    ElseIf Not _sortAscending And _sortDescending Then
                         Array.Sort(artistNames)
                         For x = 2000 To 0 Step -1
                             If artistNames(x) <> String.Empty Then
@@ -733,7 +733,7 @@ Partial Public NotInheritable Class User_artists
                             End If
                         Next
 
-                    ElseIf Not _isDirty And Not _isLocationFilterSet Then
+                    ElseIf Not _sortAscending And Not _sortDescending Then
                         For x = 0 To 2000
                             If artistNames(x) <> String.Empty Then
                                 _artistsList.Items.Add(artistNames(x))

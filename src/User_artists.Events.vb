@@ -179,10 +179,10 @@ Partial Public NotInheritable Class User_artists
         _artNAmericaCanvas.Visibility = Windows.Visibility.Collapsed
         _artSAmericaCanvas.Visibility = Windows.Visibility.Collapsed
         _artistsList.Focus()
-        ' The flag is set before the call so that PopulateArtistList builds the filtered list on
+        ' The flag is set before the call so that PopulateArtistList builds the full list on
         ' load.
-        _isFilterApplied = True
-        PopulateArtistList(_isFilterApplied, String.Empty, _isDirty, _isLocationFilterSet)
+        _listAllArtists = True
+        PopulateArtistList(_listAllArtists, String.Empty, _sortAscending, _sortDescending)
         PopulateRelationshipBox()
         ' _isLoading becomes False only after the artist list and the search results have been
         ' refreshed.
@@ -361,16 +361,16 @@ Partial Public NotInheritable Class User_artists
     End Sub
 
     Private Sub NameSearch_Click(sender As Object, e As RoutedEventArgs) Handles bNameSearch.Click
-        _isFilterApplied = False
-        PopulateArtistList(False, _nameSearchTextBox.Text, _isDirty, _isLocationFilterSet)
+        _listAllArtists = False
+        PopulateArtistList(False, _nameSearchTextBox.Text, _sortAscending, _sortDescending)
     End Sub
 
     Private Sub ApplyFilter_Click(sender As Object, e As RoutedEventArgs) Handles _applyFilterButton.Click
         ' An empty search text makes PopulateArtistList run the combo and range filters; the box is
         ' emptied too, so that ABC and ZYX keep the filter.
         _nameSearchTextBox.Text = String.Empty
-        _isFilterApplied = False
-        PopulateArtistList(False, String.Empty, _isDirty, _isLocationFilterSet)
+        _listAllArtists = False
+        PopulateArtistList(False, String.Empty, _sortAscending, _sortDescending)
     End Sub
 
     Private Sub FilterReset_Click(sender As Object, e As RoutedEventArgs) Handles _filterResetButton.Click
@@ -380,34 +380,34 @@ Partial Public NotInheritable Class User_artists
         _filterAbility1ComboBox.SelectedIndex = 0
         _filterAbility2ComboBox.SelectedIndex = 0
         _nameSearchTextBox.Text = String.Empty
-        _isFilterApplied = True
-        PopulateArtistList(_isFilterApplied, String.Empty, _isDirty, _isLocationFilterSet)
+        _listAllArtists = True
+        PopulateArtistList(_listAllArtists, String.Empty, _sortAscending, _sortDescending)
     End Sub
 
     ' The two order flags are never both True: PopulateArtistList lists nothing then.
     Private Sub Abc_Click(sender As Object, e As RoutedEventArgs) Handles _abcButton.Click
-        _isDirty = True
-        _isLocationFilterSet = False
-        PopulateArtistList(_isFilterApplied, _nameSearchTextBox.Text, _isDirty, _isLocationFilterSet)
+        _sortAscending = True
+        _sortDescending = False
+        PopulateArtistList(_listAllArtists, _nameSearchTextBox.Text, _sortAscending, _sortDescending)
     End Sub
 
     Private Sub Zyx_Click(sender As Object, e As RoutedEventArgs) Handles _zyxButton.Click
-        _isDirty = False
-        _isLocationFilterSet = True
-        PopulateArtistList(_isFilterApplied, _nameSearchTextBox.Text, _isDirty, _isLocationFilterSet)
+        _sortAscending = False
+        _sortDescending = True
+        PopulateArtistList(_listAllArtists, _nameSearchTextBox.Text, _sortAscending, _sortDescending)
     End Sub
 
-    ' True when the selected list item is the artist at _loadCounter, by LoadSelectedArtist's key.
+    ' True when the selected list item is the artist at _loadedArtistIndex, by LoadSelectedArtist's key.
     Private Function IsLoadedArtistSelected() As Boolean
-        Return GlobalState.TextList10(_loadCounter) <> String.Empty AndAlso GlobalState.TextList10(_loadCounter) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(_loadCounter) = CStr(_artistsList.SelectedItem)
+        Return GlobalState.TextList10(_loadedArtistIndex) <> String.Empty AndAlso GlobalState.TextList10(_loadedArtistIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(_loadedArtistIndex) = CStr(_artistsList.SelectedItem)
     End Function
 
     Private Sub EndRelationship_Click(sender As Object, e As RoutedEventArgs) Handles _endRelationshipButton.Click
         If Not IsLoadedArtistSelected() Then Return
-        ClearPartnerRelationship(_loadCounter, GlobalState.TextList35(_loadCounter))
-        GlobalState.TextList35(_loadCounter) = String.Empty
-        GlobalState.StampList11(_loadCounter) = Nothing
-        GlobalState.FlagList36(_loadCounter) = False
+        ClearPartnerRelationship(_loadedArtistIndex, GlobalState.TextList35(_loadedArtistIndex))
+        GlobalState.TextList35(_loadedArtistIndex) = String.Empty
+        GlobalState.StampList11(_loadedArtistIndex) = Nothing
+        GlobalState.FlagList36(_loadedArtistIndex) = False
         _relationshipComboBox.SelectedIndex = -1
         _relationshipDatePicker.SelectedDate = Nothing
         _marriedComboBox.SelectedIndex = -1
@@ -416,13 +416,13 @@ Partial Public NotInheritable Class User_artists
     Private Sub Save_Click(sender As Object, e As RoutedEventArgs) Handles _saveButton.Click
         If Not IsLoadedArtistSelected() Then Return
         ' The old partner is released first when the partner changed.
-        If GlobalState.TextList35(_loadCounter) <> CStr(_relationshipComboBox.SelectedItem) Then
-            ClearPartnerRelationship(_loadCounter, GlobalState.TextList35(_loadCounter))
+        If GlobalState.TextList35(_loadedArtistIndex) <> CStr(_relationshipComboBox.SelectedItem) Then
+            ClearPartnerRelationship(_loadedArtistIndex, GlobalState.TextList35(_loadedArtistIndex))
         End If
-        GlobalState.TextList35(_loadCounter) = CStr(_relationshipComboBox.SelectedItem)
-        GlobalState.StampList11(_loadCounter) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
-        GlobalState.FlagList36(_loadCounter) = (_marriedComboBox.SelectedIndex = 1)
-        SetPartnerRelationship(_loadCounter, CStr(_relationshipComboBox.SelectedItem))
+        GlobalState.TextList35(_loadedArtistIndex) = CStr(_relationshipComboBox.SelectedItem)
+        GlobalState.StampList11(_loadedArtistIndex) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
+        GlobalState.FlagList36(_loadedArtistIndex) = (_marriedComboBox.SelectedIndex = 1)
+        SetPartnerRelationship(_loadedArtistIndex, CStr(_relationshipComboBox.SelectedItem))
     End Sub
 
 #End Region

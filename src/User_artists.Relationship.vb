@@ -9,7 +9,7 @@ Imports System.Windows.Threading
 Partial Public NotInheritable Class User_artists
     Inherits UserControl
 
-    Private _loadCounter As Integer = 0
+    Private _loadedArtistIndex As Integer = 0
 
     Public Sub New()
         InitializeComponent()

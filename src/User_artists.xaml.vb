@@ -14,9 +14,9 @@ Partial Public NotInheritable Class User_artists
     ''' empty key alike; a plain equality test against "" does too in VB, but Is Nothing does not.
     ''' </summary>
     Private _selectedArtistKey As String
-    Private _isDirty As Boolean
-    Private _isLocationFilterSet As Boolean
-    Private _isFilterApplied As Boolean
+    Private _sortAscending As Boolean
+    Private _sortDescending As Boolean
+    Private _listAllArtists As Boolean
 
     ''' <summary>
     ''' Every control field here is WithEvents. Assigning a different control to one of these fields
