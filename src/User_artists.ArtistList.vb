@@ -7,8 +7,8 @@ Partial Public NotInheritable Class User_artists
 
     ''' <summary>
     ''' Rebuilds _artistsList from the catalogue in GlobalState and updates _totalArtistsLabel. With
-    ''' listAll set, every artist is listed. Otherwise either the name search or the group, state,
-    ''' country and mood range filters narrow the rows, and then the same ordering rules apply.
+    ''' listAll set, every artist is listed. Otherwise either the name search or the gender, genre,
+    ''' continent and score range filters narrow the rows, and then the same ordering rules apply.
     ''' </summary>
     Private Sub PopulateArtistList(listAll As Boolean, searchText As String, unusedFlag1 As Boolean, unusedFlag2 As Boolean)
         ' The culture is set on the thread and never restored, so it stays in force for all later
@@ -21,11 +21,11 @@ Partial Public NotInheritable Class User_artists
         Dim y As Integer = 0
         ' A bound of 2000 gives 2001 slots, indices 0 to 2000, which matches the catalogue range
         ' read below. Every slot starts as Nothing.
-        Dim artistNames(2000), artistGroups(2000), artistStates(2000), artistCountries(2000) As String
+        Dim artistNames(2000), artistGenders(2000), artistGenres(2000), artistContinents(2000) As String
 
-        Dim mood01(2000), mood02(2000), mood03(2000), mood04(2000), mood05(2000), mood06(2000),
-            mood07(2000), mood08(2000), mood09(2000), mood10(2000), mood11(2000), mood12(2000),
-            mood13(2000), mood14(2000), mood15(2000), mood16(2000), mood17(2000), mood18(2000), mood19(2000) As Integer
+        Dim score01(2000), score02(2000), score03(2000), score04(2000), score05(2000), score06(2000),
+            score07(2000), score08(2000), score09(2000), score10(2000), score11(2000), score12(2000),
+            score13(2000), score14(2000), score15(2000), score16(2000), score17(2000), score18(2000), score19(2000) As Integer
         Dim artistCount As Integer = 0
         Dim searchKey As String = String.Empty
 
@@ -57,30 +57,30 @@ Partial Public NotInheritable Class User_artists
                                 ' search pass rebuilds this same string in upper case to find a
                                 ' slot, so both places must compose it the same way.
                                 artistNames(y) = GlobalState.TextList10(x) + LocalizedStrings.bye(322123214) + GlobalState.TextList11(x)
-                                artistGroups(y) = GlobalState.TextList14(x)
-                                artistStates(y) = GlobalState.TextList16(x)
-                                artistCountries(y) = GlobalState.TextList12(x)
-                                ' mood01 through mood19 take NumberList6 through NumberList24 in
-                                ' order, and the mood range Case blocks rely on that mapping.
-                                mood01(y) = GlobalState.NumberList6(x)
-                                mood02(y) = GlobalState.NumberList7(x)
-                                mood03(y) = GlobalState.NumberList8(x)
-                                mood04(y) = GlobalState.NumberList9(x)
-                                mood05(y) = GlobalState.NumberList10(x)
-                                mood06(y) = GlobalState.NumberList11(x)
-                                mood07(y) = GlobalState.NumberList12(x)
-                                mood08(y) = GlobalState.NumberList13(x)
-                                mood09(y) = GlobalState.NumberList14(x)
-                                mood10(y) = GlobalState.NumberList15(x)
-                                mood11(y) = GlobalState.NumberList16(x)
-                                mood12(y) = GlobalState.NumberList17(x)
-                                mood13(y) = GlobalState.NumberList18(x)
-                                mood14(y) = GlobalState.NumberList19(x)
-                                mood15(y) = GlobalState.NumberList20(x)
-                                mood16(y) = GlobalState.NumberList21(x)
-                                mood17(y) = GlobalState.NumberList22(x)
-                                mood18(y) = GlobalState.NumberList23(x)
-                                mood19(y) = GlobalState.NumberList24(x)
+                                artistGenders(y) = GlobalState.TextList14(x)
+                                artistGenres(y) = GlobalState.TextList16(x)
+                                artistContinents(y) = GlobalState.TextList12(x)
+                                ' score01 through score19 take NumberList6 through NumberList24 in
+                                ' order, and the score range Case blocks rely on that mapping.
+                                score01(y) = GlobalState.NumberList6(x)
+                                score02(y) = GlobalState.NumberList7(x)
+                                score03(y) = GlobalState.NumberList8(x)
+                                score04(y) = GlobalState.NumberList9(x)
+                                score05(y) = GlobalState.NumberList10(x)
+                                score06(y) = GlobalState.NumberList11(x)
+                                score07(y) = GlobalState.NumberList12(x)
+                                score08(y) = GlobalState.NumberList13(x)
+                                score09(y) = GlobalState.NumberList14(x)
+                                score10(y) = GlobalState.NumberList15(x)
+                                score11(y) = GlobalState.NumberList16(x)
+                                score12(y) = GlobalState.NumberList17(x)
+                                score13(y) = GlobalState.NumberList18(x)
+                                score14(y) = GlobalState.NumberList19(x)
+                                score15(y) = GlobalState.NumberList20(x)
+                                score16(y) = GlobalState.NumberList21(x)
+                                score17(y) = GlobalState.NumberList22(x)
+                                score18(y) = GlobalState.NumberList23(x)
+                                score19(y) = GlobalState.NumberList24(x)
                                 Exit Do
                             End If
                             y += 1
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class User_artists
                     ' set, descending when _sortDescending is set, and in catalogue order
                     ' when neither is set.
                     If _sortAscending And Not _sortDescending Then
-                        ' Array.Sort reorders only artistNames. The group, state, country and mood
+                        ' Array.Sort reorders only artistNames. The gender, genre, continent and score
                         ' arrays keep their old positions, so no step that reads them by index can
                         ' run after this sort. Nothing sorts before every string, so the
                         ' unassigned slots collect at the front and the empty test skips them.
@@ -134,10 +134,10 @@ Partial Public NotInheritable Class User_artists
 
                     End If
 
-                    'order by Band Search
+                    'order by Name Search
                 ElseIf listAll = False Then
-                    ' A non-empty search takes the place of every dropdown filter. The group,
-                    ' state, country and mood range filters apply only when searchText is empty.
+                    ' A non-empty search takes the place of every dropdown filter. The gender,
+                    ' genre, continent and score range filters apply only when searchText is empty.
                     If searchText <> String.Empty Then
                         artistCount = 0
                         For x = 0 To 2000
@@ -166,108 +166,108 @@ Partial Public NotInheritable Class User_artists
                         Next
 
                     Else
-                        'order by Group
+                        'order by Gender
                         If CStr(_filterGenderComboBox.SelectedItem) <> String.Empty Then
-                            ' This branch is reached only with a group selected; with no
+                            ' This branch is reached only with a gender selected; with no
                             ' selection, CStr gives a value that compares equal to String.Empty
-                            ' and the pass is skipped. The group, state and country passes are
+                            ' and the pass is skipped. The gender, genre and continent passes are
                             ' cumulative and only ever remove rows. Blanking the name is what
                             ' drops the row; the other fields are cleared with it.
                             For y = 0 To 2000
-                                If Not artistNames(y) = String.Empty And Not artistGroups(y) = CStr(_filterGenderComboBox.SelectedItem) Then
+                                If Not artistNames(y) = String.Empty And Not artistGenders(y) = CStr(_filterGenderComboBox.SelectedItem) Then
                                     artistNames(y) = String.Empty
-                                    artistGroups(y) = String.Empty
-                                    artistStates(y) = String.Empty
-                                    artistCountries(y) = String.Empty
-                                    mood01(y) = 0
-                                    mood02(y) = 0
-                                    mood03(y) = 0
-                                    mood04(y) = 0
-                                    mood05(y) = 0
-                                    mood06(y) = 0
-                                    mood07(y) = 0
-                                    mood08(y) = 0
-                                    mood09(y) = 0
-                                    mood10(y) = 0
-                                    mood11(y) = 0
-                                    mood12(y) = 0
-                                    mood13(y) = 0
-                                    mood14(y) = 0
-                                    mood15(y) = 0
-                                    mood16(y) = 0
-                                    mood17(y) = 0
-                                    mood18(y) = 0
-                                    mood19(y) = 0
+                                    artistGenders(y) = String.Empty
+                                    artistGenres(y) = String.Empty
+                                    artistContinents(y) = String.Empty
+                                    score01(y) = 0
+                                    score02(y) = 0
+                                    score03(y) = 0
+                                    score04(y) = 0
+                                    score05(y) = 0
+                                    score06(y) = 0
+                                    score07(y) = 0
+                                    score08(y) = 0
+                                    score09(y) = 0
+                                    score10(y) = 0
+                                    score11(y) = 0
+                                    score12(y) = 0
+                                    score13(y) = 0
+                                    score14(y) = 0
+                                    score15(y) = 0
+                                    score16(y) = 0
+                                    score17(y) = 0
+                                    score18(y) = 0
+                                    score19(y) = 0
                                 End If
                             Next
                         End If
 
                         If CStr(_filterGenreComboBox.SelectedItem) <> String.Empty Then
-                            ' The state filter follows the same rule as the group filter and
-                            ' narrows whatever the group pass left.
+                            ' The genre filter follows the same rule as the gender filter and
+                            ' narrows whatever the gender pass left.
                             For y = 0 To 2000
-                                If Not artistNames(y) = String.Empty And Not artistStates(y) = CStr(_filterGenreComboBox.SelectedItem) Then
+                                If Not artistNames(y) = String.Empty And Not artistGenres(y) = CStr(_filterGenreComboBox.SelectedItem) Then
                                     artistNames(y) = String.Empty
-                                    artistGroups(y) = String.Empty
-                                    artistStates(y) = String.Empty
-                                    artistCountries(y) = String.Empty
-                                    mood01(y) = 0
-                                    mood02(y) = 0
-                                    mood03(y) = 0
-                                    mood04(y) = 0
-                                    mood05(y) = 0
-                                    mood06(y) = 0
-                                    mood07(y) = 0
-                                    mood08(y) = 0
-                                    mood09(y) = 0
-                                    mood10(y) = 0
-                                    mood11(y) = 0
-                                    mood12(y) = 0
-                                    mood13(y) = 0
-                                    mood14(y) = 0
-                                    mood15(y) = 0
-                                    mood16(y) = 0
-                                    mood17(y) = 0
-                                    mood18(y) = 0
-                                    mood19(y) = 0
+                                    artistGenders(y) = String.Empty
+                                    artistGenres(y) = String.Empty
+                                    artistContinents(y) = String.Empty
+                                    score01(y) = 0
+                                    score02(y) = 0
+                                    score03(y) = 0
+                                    score04(y) = 0
+                                    score05(y) = 0
+                                    score06(y) = 0
+                                    score07(y) = 0
+                                    score08(y) = 0
+                                    score09(y) = 0
+                                    score10(y) = 0
+                                    score11(y) = 0
+                                    score12(y) = 0
+                                    score13(y) = 0
+                                    score14(y) = 0
+                                    score15(y) = 0
+                                    score16(y) = 0
+                                    score17(y) = 0
+                                    score18(y) = 0
+                                    score19(y) = 0
                                 End If
                             Next
                         End If
 
                         If CStr(_filterContinentComboBox.SelectedItem) <> String.Empty Then
-                            ' The country filter follows the same rule and narrows whatever the
-                            ' group and state passes left.
+                            ' The continent filter follows the same rule and narrows whatever the
+                            ' gender and genre passes left.
                             For y = 0 To 2000
-                                If Not artistNames(y) = String.Empty And Not artistCountries(y) = CStr(_filterContinentComboBox.SelectedItem) Then
+                                If Not artistNames(y) = String.Empty And Not artistContinents(y) = CStr(_filterContinentComboBox.SelectedItem) Then
                                     artistNames(y) = String.Empty
-                                    artistGroups(y) = String.Empty
-                                    artistStates(y) = String.Empty
-                                    artistCountries(y) = String.Empty
-                                    mood01(y) = 0
-                                    mood02(y) = 0
-                                    mood03(y) = 0
-                                    mood04(y) = 0
-                                    mood05(y) = 0
-                                    mood06(y) = 0
-                                    mood07(y) = 0
-                                    mood08(y) = 0
-                                    mood09(y) = 0
-                                    mood10(y) = 0
-                                    mood11(y) = 0
-                                    mood12(y) = 0
-                                    mood13(y) = 0
-                                    mood14(y) = 0
-                                    mood15(y) = 0
-                                    mood16(y) = 0
-                                    mood17(y) = 0
-                                    mood18(y) = 0
-                                    mood19(y) = 0
+                                    artistGenders(y) = String.Empty
+                                    artistGenres(y) = String.Empty
+                                    artistContinents(y) = String.Empty
+                                    score01(y) = 0
+                                    score02(y) = 0
+                                    score03(y) = 0
+                                    score04(y) = 0
+                                    score05(y) = 0
+                                    score06(y) = 0
+                                    score07(y) = 0
+                                    score08(y) = 0
+                                    score09(y) = 0
+                                    score10(y) = 0
+                                    score11(y) = 0
+                                    score12(y) = 0
+                                    score13(y) = 0
+                                    score14(y) = 0
+                                    score15(y) = 0
+                                    score16(y) = 0
+                                    score17(y) = 0
+                                    score18(y) = 0
+                                    score19(y) = 0
                                 End If
                             Next
                         End If
 
                         If CStr(_filterAbility1ComboBox.SelectedItem) <> String.Empty Then
-                            ' The selected mood name chooses one of the 19 score columns. A name
+                            ' The selected score name chooses one of the 19 score columns. A name
                             ' that matches no Case leaves the list unfiltered. The low bound is
                             ' read from _filterAbility1AUpDown and the high bound from _filterAbility1BUpDown.
                             Select Case CStr(_filterAbility1ComboBox.SelectedItem)
@@ -284,7 +284,7 @@ Partial Public NotInheritable Class User_artists
                                             ' the list empty, because it was cleared at the start
                                             ' and nothing has been added yet, and leaves the count
                                             ' label unchanged.
-                                            If mood01(y) >= CInt(_filterAbility1AUpDown.Text) And mood01(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score01(y) >= CInt(_filterAbility1AUpDown.Text) And score01(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919784)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood02(y) >= CInt(_filterAbility1AUpDown.Text) And mood02(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score02(y) >= CInt(_filterAbility1AUpDown.Text) And score02(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919768)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood03(y) >= CInt(_filterAbility1AUpDown.Text) And mood03(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score03(y) >= CInt(_filterAbility1AUpDown.Text) And score03(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -317,7 +317,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919754)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood04(y) >= CInt(_filterAbility1AUpDown.Text) And mood04(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score04(y) >= CInt(_filterAbility1AUpDown.Text) And score04(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919748)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood05(y) >= CInt(_filterAbility1AUpDown.Text) And mood05(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score05(y) >= CInt(_filterAbility1AUpDown.Text) And score05(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919991)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood06(y) >= CInt(_filterAbility1AUpDown.Text) And mood06(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score06(y) >= CInt(_filterAbility1AUpDown.Text) And score06(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -350,7 +350,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919960)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood07(y) >= CInt(_filterAbility1AUpDown.Text) And mood07(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score07(y) >= CInt(_filterAbility1AUpDown.Text) And score07(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919945)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood08(y) >= CInt(_filterAbility1AUpDown.Text) And mood08(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score08(y) >= CInt(_filterAbility1AUpDown.Text) And score08(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -372,7 +372,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919923)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood09(y) >= CInt(_filterAbility1AUpDown.Text) And mood09(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score09(y) >= CInt(_filterAbility1AUpDown.Text) And score09(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919906)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood10(y) >= CInt(_filterAbility1AUpDown.Text) And mood10(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score10(y) >= CInt(_filterAbility1AUpDown.Text) And score10(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919891)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood11(y) >= CInt(_filterAbility1AUpDown.Text) And mood11(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score11(y) >= CInt(_filterAbility1AUpDown.Text) And score11(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -405,7 +405,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919885)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood12(y) >= CInt(_filterAbility1AUpDown.Text) And mood12(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score12(y) >= CInt(_filterAbility1AUpDown.Text) And score12(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919615)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood13(y) >= CInt(_filterAbility1AUpDown.Text) And mood13(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score13(y) >= CInt(_filterAbility1AUpDown.Text) And score13(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919595)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood14(y) >= CInt(_filterAbility1AUpDown.Text) And mood14(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score14(y) >= CInt(_filterAbility1AUpDown.Text) And score14(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919580)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood15(y) >= CInt(_filterAbility1AUpDown.Text) And mood15(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score15(y) >= CInt(_filterAbility1AUpDown.Text) And score15(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -449,7 +449,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919567)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood16(y) >= CInt(_filterAbility1AUpDown.Text) And mood16(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score16(y) >= CInt(_filterAbility1AUpDown.Text) And score16(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919538)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood17(y) >= CInt(_filterAbility1AUpDown.Text) And mood17(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score17(y) >= CInt(_filterAbility1AUpDown.Text) And score17(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919532)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood18(y) >= CInt(_filterAbility1AUpDown.Text) And mood18(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score18(y) >= CInt(_filterAbility1AUpDown.Text) And score18(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -482,7 +482,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919517)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood19(y) >= CInt(_filterAbility1AUpDown.Text) And mood19(y) <= CInt(_filterAbility1BUpDown.Text) Then
+                                            If score19(y) >= CInt(_filterAbility1AUpDown.Text) And score19(y) <= CInt(_filterAbility1BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -500,7 +500,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919805)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood01(y) >= CInt(_filterAbility2AUpDown.Text) And mood01(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score01(y) >= CInt(_filterAbility2AUpDown.Text) And score01(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -511,7 +511,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919784)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood02(y) >= CInt(_filterAbility2AUpDown.Text) And mood02(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score02(y) >= CInt(_filterAbility2AUpDown.Text) And score02(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -522,7 +522,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919768)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood03(y) >= CInt(_filterAbility2AUpDown.Text) And mood03(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score03(y) >= CInt(_filterAbility2AUpDown.Text) And score03(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -533,7 +533,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919754)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood04(y) >= CInt(_filterAbility2AUpDown.Text) And mood04(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score04(y) >= CInt(_filterAbility2AUpDown.Text) And score04(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -544,7 +544,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919748)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood05(y) >= CInt(_filterAbility2AUpDown.Text) And mood05(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score05(y) >= CInt(_filterAbility2AUpDown.Text) And score05(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -555,7 +555,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919991)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood06(y) >= CInt(_filterAbility2AUpDown.Text) And mood06(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score06(y) >= CInt(_filterAbility2AUpDown.Text) And score06(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -566,7 +566,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919960)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood07(y) >= CInt(_filterAbility2AUpDown.Text) And mood07(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score07(y) >= CInt(_filterAbility2AUpDown.Text) And score07(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -577,7 +577,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919945)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood08(y) >= CInt(_filterAbility2AUpDown.Text) And mood08(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score08(y) >= CInt(_filterAbility2AUpDown.Text) And score08(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -588,7 +588,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919923)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood09(y) >= CInt(_filterAbility2AUpDown.Text) And mood09(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score09(y) >= CInt(_filterAbility2AUpDown.Text) And score09(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -599,7 +599,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919906)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood10(y) >= CInt(_filterAbility2AUpDown.Text) And mood10(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score10(y) >= CInt(_filterAbility2AUpDown.Text) And score10(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -610,7 +610,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919891)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood11(y) >= CInt(_filterAbility2AUpDown.Text) And mood11(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score11(y) >= CInt(_filterAbility2AUpDown.Text) And score11(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -621,7 +621,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919885)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood12(y) >= CInt(_filterAbility2AUpDown.Text) And mood12(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score12(y) >= CInt(_filterAbility2AUpDown.Text) And score12(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -632,7 +632,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919615)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood13(y) >= CInt(_filterAbility2AUpDown.Text) And mood13(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score13(y) >= CInt(_filterAbility2AUpDown.Text) And score13(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -643,7 +643,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919595)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood14(y) >= CInt(_filterAbility2AUpDown.Text) And mood14(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score14(y) >= CInt(_filterAbility2AUpDown.Text) And score14(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -654,7 +654,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919580)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood15(y) >= CInt(_filterAbility2AUpDown.Text) And mood15(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score15(y) >= CInt(_filterAbility2AUpDown.Text) And score15(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -665,7 +665,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919567)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood16(y) >= CInt(_filterAbility2AUpDown.Text) And mood16(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score16(y) >= CInt(_filterAbility2AUpDown.Text) And score16(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -676,7 +676,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919538)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood17(y) >= CInt(_filterAbility2AUpDown.Text) And mood17(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score17(y) >= CInt(_filterAbility2AUpDown.Text) And score17(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -687,7 +687,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919532)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood18(y) >= CInt(_filterAbility2AUpDown.Text) And mood18(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score18(y) >= CInt(_filterAbility2AUpDown.Text) And score18(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -698,7 +698,7 @@ Partial Public NotInheritable Class User_artists
                                 Case LocalizedStrings.bye(321919517)
                                     For y = 0 To 2000
                                         If artistNames(y) <> String.Empty Then
-                                            If mood19(y) >= CInt(_filterAbility2AUpDown.Text) And mood19(y) <= CInt(_filterAbility2BUpDown.Text) Then
+                                            If score19(y) >= CInt(_filterAbility2AUpDown.Text) And score19(y) <= CInt(_filterAbility2BUpDown.Text) Then
                                                 Continue For
                                             Else
                                                 artistNames(y) = String.Empty
@@ -755,28 +755,28 @@ Partial Public NotInheritable Class User_artists
             x = 0
             y = 0
             artistNames = Nothing
-            artistGroups = Nothing
-            artistStates = Nothing
-            artistCountries = Nothing
-            mood01 = Nothing
-            mood02 = Nothing
-            mood03 = Nothing
-            mood04 = Nothing
-            mood05 = Nothing
-            mood06 = Nothing
-            mood07 = Nothing
-            mood08 = Nothing
-            mood09 = Nothing
-            mood10 = Nothing
-            mood11 = Nothing
-            mood12 = Nothing
-            mood13 = Nothing
-            mood14 = Nothing
-            mood15 = Nothing
-            mood16 = Nothing
-            mood17 = Nothing
-            mood18 = Nothing
-            mood19 = Nothing
+            artistGenders = Nothing
+            artistGenres = Nothing
+            artistContinents = Nothing
+            score01 = Nothing
+            score02 = Nothing
+            score03 = Nothing
+            score04 = Nothing
+            score05 = Nothing
+            score06 = Nothing
+            score07 = Nothing
+            score08 = Nothing
+            score09 = Nothing
+            score10 = Nothing
+            score11 = Nothing
+            score12 = Nothing
+            score13 = Nothing
+            score14 = Nothing
+            score15 = Nothing
+            score16 = Nothing
+            score17 = Nothing
+            score18 = Nothing
+            score19 = Nothing
         End Try
 
     End Sub

@@ -11,14 +11,14 @@ Partial Public NotInheritable Class User_artists
 
 #Region "REGION 81 - EVENTS"
 
-    Private Sub NewArtist_Click(e As Object, s As RoutedEventArgs) Handles _newArtistButton.Click
+    Private Sub NewArtist_Click(sender As Object, e As RoutedEventArgs) Handles _newArtistButton.Click
         ' Both the culture and the UI culture of the current thread are set, so the Date-to-text
         ' conversion for _artistDatePicker below is formatted with this culture.
         Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(LocalizedStrings.GetString(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(LocalizedStrings.GetString(322118496), True)
 
         Dim counter As Integer = Nothing
-        Dim counter2 As Integer = Nothing
+        Dim artistIndex As Integer = Nothing
         Dim plitem() As String = Nothing
 
         Try
@@ -84,12 +84,12 @@ Partial Public NotInheritable Class User_artists
                 _superstarCheckBox.IsChecked = False
                 _oneHitWonderCheckBox.IsChecked = False
 
-                ResetAfricaReputation(e, s)
-                ResetAsiaReputation(e, s)
-                ResetOceaniaReputation(e, s)
-                ResetEuropeReputation(e, s)
-                ResetNorthAmericaReputation(e, s)
-                ResetSouthAmericaReputation(e, s)
+                ResetAfricaReputation(sender, e)
+                ResetAsiaReputation(sender, e)
+                ResetOceaniaReputation(sender, e)
+                ResetEuropeReputation(sender, e)
+                ResetNorthAmericaReputation(sender, e)
+                ResetSouthAmericaReputation(sender, e)
 
                 _i360AlbumsUpDown.Text = LocalizedStrings.GetString(321937994)
                 _i360AlbumsRemainingUpDown.Text = LocalizedStrings.GetString(321937994)
@@ -131,11 +131,11 @@ Partial Public NotInheritable Class User_artists
                 _importStatsComboBox.Items.Clear()
 
                 'Populate the list of artist
-                For counter2 = 0 To 2000
+                For artistIndex = 0 To 2000
                     ' Blank names are skipped. TextList11 is read at the same index as TextList10,
                     ' so the two lists must stay parallel.
-                    If GlobalState.TextList10(counter2) <> String.Empty Then
-                        _importStatsComboBox.Items.Add(GlobalState.TextList10(counter2) & LocalizedStrings.GetString(322123214) & GlobalState.TextList11(counter2))
+                    If GlobalState.TextList10(artistIndex) <> String.Empty Then
+                        _importStatsComboBox.Items.Add(GlobalState.TextList10(artistIndex) & LocalizedStrings.GetString(322123214) & GlobalState.TextList11(artistIndex))
                     End If
                 Next
 
@@ -157,11 +157,11 @@ Partial Public NotInheritable Class User_artists
             MsgBox(ex.Message)
         Finally
             counter = 0
-            counter2 = 0
+            artistIndex = 0
         End Try
     End Sub
 
-    Private Sub User_artists_Loaded(e As Object, s As RoutedEventArgs) Handles Me.Loaded
+    Private Sub User_artists_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
         ' The filter controls are initialised before the filter box and the artist lists are
         ' filled from them.
         InitializeComboBoxes()

@@ -17,7 +17,7 @@ Partial Public NotInheritable Class User_artists
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
         '--- Reset Lists ---
 
-        Dim iLoop As Integer = 0
+        Dim labelIndex As Integer = 0
 
         ' Any exception is swallowed, including an index past the end of TextList97. The boxes
         ' then keep whatever was added before the failure.
@@ -29,14 +29,14 @@ Partial Public NotInheritable Class User_artists
                 _normalLabelsComboBox.Items.Clear()
                 _labels360ComboBox.Items.Clear()
 
-                For iLoop = 0 To 39
+                For labelIndex = 0 To 39
                     ' Empty slots are skipped, so a box index does not equal a slot index. For
                     ' example, if slot 2 is empty, slot 3 appears at box index 2. VB string
                     ' comparison treats Nothing as equal to String.Empty, so Nothing slots are
                     ' skipped too.
-                    If (GlobalState.TextList97(iLoop)) <> String.Empty Then
-                        _normalLabelsComboBox.Items.Add(GlobalState.TextList97(iLoop))
-                        _labels360ComboBox.Items.Add(GlobalState.TextList97(iLoop))
+                    If (GlobalState.TextList97(labelIndex)) <> String.Empty Then
+                        _normalLabelsComboBox.Items.Add(GlobalState.TextList97(labelIndex))
+                        _labels360ComboBox.Items.Add(GlobalState.TextList97(labelIndex))
                     End If
                 Next
 
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class User_artists
 
         Catch ex As Exception
         Finally
-            iLoop = 0
+            labelIndex = 0
         End Try
     End Sub
 
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class User_artists
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
 
         '--- reset list ---
-        Dim iLoop1 As Integer = 0
+        Dim bandIndex As Integer = 0
 
         Try
             If (Me.IsLoaded) Then
@@ -61,9 +61,9 @@ Partial Public NotInheritable Class User_artists
                 _whatBandComboBox.Items.Clear()
                 ' Reads slots 0 to 50 inclusive, which is 51 entries. Empty or Nothing entries are
                 ' skipped, as in the label boxes.
-                For iLoop1 = 0 To 50
-                    If GlobalState.TextList36(iLoop1) <> String.Empty Then
-                        _whatBandComboBox.Items.Add(GlobalState.TextList36(iLoop1))
+                For bandIndex = 0 To 50
+                    If GlobalState.TextList36(bandIndex) <> String.Empty Then
+                        _whatBandComboBox.Items.Add(GlobalState.TextList36(bandIndex))
 
                     End If
                 Next
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class User_artists
         Catch ex As Exception
 
         Finally
-            iLoop1 = 0
+            bandIndex = 0
         End Try
 
     End Sub
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class User_artists
     ''' Nothing happens until _artistsList has a selection and the control has loaded.
     ''' </summary>
     Private Sub PopulateRelationshipBox()
-        Dim iLoop1 As Integer = 0
+        Dim slotIndex As Integer = 0
 
         Try
             If _artistsList.SelectedIndex > -1 And Me.IsLoaded Then
@@ -91,32 +91,32 @@ Partial Public NotInheritable Class User_artists
 
                 ' The four loops scan 2001 + 3001 + 501 + 501 = 6004 slots in all. Items appear in
                 ' that order, joined pairs first, and the same text from two lists is added twice.
-                For iLoop1 = 0 To 2000
+                For slotIndex = 0 To 2000
                     ' Each entry joins TextList10 and TextList11 at the same index with a
                     ' localized separator, so the two lists must stay parallel. Only the
                     ' TextList10 half is checked for empty, so an entry with an empty TextList11
                     ' still shows as the name plus the separator. The joined text equal to the
                     ' current _artistsList selection is left out. The check is Not (joined =
                     ' selection), because & binds tighter than =.
-                    If GlobalState.TextList10(iLoop1) <> String.Empty And Not GlobalState.TextList10(iLoop1) & LocalizedStrings.GetText(322123214) & GlobalState.TextList11(iLoop1) = CStr(_artistsList.SelectedItem) Then
-                        _relationshipComboBox.Items.Add(GlobalState.TextList10(iLoop1) & LocalizedStrings.GetText(322123214) & GlobalState.TextList11(iLoop1))
+                    If GlobalState.TextList10(slotIndex) <> String.Empty And Not GlobalState.TextList10(slotIndex) & LocalizedStrings.GetText(322123214) & GlobalState.TextList11(slotIndex) = CStr(_artistsList.SelectedItem) Then
+                        _relationshipComboBox.Items.Add(GlobalState.TextList10(slotIndex) & LocalizedStrings.GetText(322123214) & GlobalState.TextList11(slotIndex))
                     End If
                 Next
-                For iLoop1 = 0 To 3000
-                    If GlobalState.TextList153(iLoop1) <> String.Empty Then
-                        _relationshipComboBox.Items.Add(GlobalState.TextList153(iLoop1))
-                    End If
-                Next
-
-                For iLoop1 = 0 To 500
-                    If GlobalState.TextList73(iLoop1) <> String.Empty Then
-                        _relationshipComboBox.Items.Add(GlobalState.TextList73(iLoop1))
+                For slotIndex = 0 To 3000
+                    If GlobalState.TextList153(slotIndex) <> String.Empty Then
+                        _relationshipComboBox.Items.Add(GlobalState.TextList153(slotIndex))
                     End If
                 Next
 
-                For iLoop1 = 0 To 500
-                    If GlobalState.TextList57(iLoop1) <> String.Empty Then
-                        _relationshipComboBox.Items.Add(GlobalState.TextList57(iLoop1))
+                For slotIndex = 0 To 500
+                    If GlobalState.TextList73(slotIndex) <> String.Empty Then
+                        _relationshipComboBox.Items.Add(GlobalState.TextList73(slotIndex))
+                    End If
+                Next
+
+                For slotIndex = 0 To 500
+                    If GlobalState.TextList57(slotIndex) <> String.Empty Then
+                        _relationshipComboBox.Items.Add(GlobalState.TextList57(slotIndex))
                     End If
                 Next
                 ' Both boxes end with no selection, so no earlier choice survives the refill.
@@ -129,14 +129,14 @@ Partial Public NotInheritable Class User_artists
 
         Catch ex As Exception
         Finally
-            iLoop1 = 0
+            slotIndex = 0
         End Try
     End Sub
 
     Private Sub InitializeComboBoxes()
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetText(322118496), True)
-        Dim iLoop As Integer = 0
+        Dim index As Integer = 0
 
         Try
             If Me.IsLoaded Then
@@ -254,10 +254,10 @@ Partial Public NotInheritable Class User_artists
                 ' The copy must come after every _language1ComboBox add, so that _language2ComboBox and
                 ' _language3ComboBox receive the same 114 items in the same order, blank included. An
                 ' option added to _language1ComboBox after this loop would not reach the other two.
-                For iLoop = 0 To _language1ComboBox.Items.Count - 1
-                    _language2ComboBox.Items.Add(_language1ComboBox.Items(iLoop))
-                    _language3ComboBox.Items.Add(_language1ComboBox.Items(iLoop))
-                Next iLoop
+                For index = 0 To _language1ComboBox.Items.Count - 1
+                    _language2ComboBox.Items.Add(_language1ComboBox.Items(index))
+                    _language3ComboBox.Items.Add(_language1ComboBox.Items(index))
+                Next index
 
                 _genreComboBox.Items.Clear()
                 ' Unlike _filterGenreComboBox, this box gets no leading blank, so its theme indexes
@@ -330,9 +330,9 @@ Partial Public NotInheritable Class User_artists
                 _hiatusReasonComboBox.Items.Clear()
                 ' Reads slots 0 to 20 inclusive, which is 21 entries. There is no leading blank,
                 ' and empty slots are skipped, so box indexes shift past them.
-                For iLoop = 0 To 20
-                    If GlobalState.TextList279(iLoop) <> String.Empty Then
-                        _hiatusReasonComboBox.Items.Add(GlobalState.TextList279(iLoop))
+                For index = 0 To 20
+                    If GlobalState.TextList279(index) <> String.Empty Then
+                        _hiatusReasonComboBox.Items.Add(GlobalState.TextList279(index))
                     End If
                 Next
 
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class User_artists
 
         Catch ex As Exception
         Finally
-            iLoop = 0
+            index = 0
         End Try
     End Sub
 End Class

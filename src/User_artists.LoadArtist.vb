@@ -850,8 +850,8 @@ Partial Public NotInheritable Class User_artists
                 Next
             End If
 
-        Catch er As Exception
-            MsgBox(er.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
