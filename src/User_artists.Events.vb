@@ -17,9 +17,7 @@ Partial Public NotInheritable Class User_artists
         Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(LocalizedStrings.GetString(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(LocalizedStrings.GetString(322118496), True)
 
-        Dim counter As Integer = Nothing
         Dim artistIndex As Integer = Nothing
-        Dim plitem() As String = Nothing
 
         Try
             ' The reset keeps one new entry in _artistsList, so it refuses once the list reaches
@@ -156,7 +154,6 @@ Partial Public NotInheritable Class User_artists
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            counter = 0
             artistIndex = 0
         End Try
     End Sub

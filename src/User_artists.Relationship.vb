@@ -32,11 +32,8 @@ Partial Public NotInheritable Class User_artists
         ' and the lists not yet reached are left unchanged.
         Try
 
-            Dim sSelectedValue As String = partnerKey
-
-
             ' An empty value changes nothing in any list.
-            If sSelectedValue <> String.Empty Then
+            If partnerKey <> String.Empty Then
 
                 partnerFound = False
 
@@ -48,7 +45,7 @@ Partial Public NotInheritable Class User_artists
                         ' This list matches on a combined key. Parts "X" and "Y" give "X", then
                         ' the separator text, then "Y". The other lists compare the value
                         ' directly.
-                        If GlobalState.TextList10(partnerIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(partnerIndex) = sSelectedValue Then
+                        If GlobalState.TextList10(partnerIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(partnerIndex) = partnerKey Then
                             partnerFound = True
                             GlobalState.TextList35(partnerIndex) = String.Empty
                             GlobalState.StampList11(partnerIndex) = Nothing
@@ -68,7 +65,7 @@ Partial Public NotInheritable Class User_artists
                     For partnerIndex = 0 To 500 Step 1
 
                         If GlobalState.TextList73(partnerIndex) <> String.Empty Then
-                            If GlobalState.TextList73(partnerIndex) = sSelectedValue Then
+                            If GlobalState.TextList73(partnerIndex) = partnerKey Then
                                 partnerFound = True
                                 GlobalState.TextList78(partnerIndex) = String.Empty
                                 GlobalState.StampList28(partnerIndex) = Nothing
@@ -87,7 +84,7 @@ Partial Public NotInheritable Class User_artists
                     For partnerIndex = 0 To 500 Step 1
 
                         If GlobalState.TextList57(partnerIndex) <> String.Empty Then
-                            If GlobalState.TextList57(partnerIndex) = sSelectedValue Then
+                            If GlobalState.TextList57(partnerIndex) = partnerKey Then
                                 partnerFound = True
                                 GlobalState.TextList62(partnerIndex) = String.Empty
                                 GlobalState.StampList26(partnerIndex) = Nothing
@@ -107,7 +104,7 @@ Partial Public NotInheritable Class User_artists
                     For partnerIndex = 0 To 3000 Step 1
 
                         If GlobalState.TextList153(partnerIndex) <> String.Empty Then
-                            If GlobalState.TextList153(partnerIndex) = sSelectedValue Then
+                            If GlobalState.TextList153(partnerIndex) = partnerKey Then
                                 partnerFound = True
                                 GlobalState.TextList161(partnerIndex) = String.Empty
                                 GlobalState.StampList38(partnerIndex) = Nothing
@@ -146,14 +143,12 @@ Partial Public NotInheritable Class User_artists
 
         Try
 
-            Dim sSelectedValue As String = partnerKey
-
-            If sSelectedValue <> String.Empty Then
+            If partnerKey <> String.Empty Then
                 partnerFound = False
 
                 For partnerIndex = 0 To 2000 Step 1
                     If GlobalState.TextList10(partnerIndex) <> String.Empty Then
-                        If GlobalState.TextList10(partnerIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(partnerIndex) = sSelectedValue Then
+                        If GlobalState.TextList10(partnerIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(partnerIndex) = partnerKey Then
 
                             partnerFound = True
 
@@ -162,11 +157,11 @@ Partial Public NotInheritable Class User_artists
                             GlobalState.TextList35(partnerIndex) = GlobalState.TextList10(artistIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(artistIndex)
                             ' With no date picked, GetValueOrDefault gives Nothing, and that clears
                             ' the stored date.
-                            GlobalState.StampList11(partnerIndex) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
+                            GlobalState.StampList11(partnerIndex) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
 
                             ' Index -1 (nothing picked) and 0 both store False, and 1 stores True.
                             ' Any higher index leaves the existing flag unchanged.
-                            Select Case _marriedComboBox().SelectedIndex
+                            Select Case _marriedComboBox.SelectedIndex
                                 Case -1
                                     GlobalState.FlagList36(partnerIndex) = False
                                 Case 0
@@ -189,14 +184,14 @@ Partial Public NotInheritable Class User_artists
                     For partnerIndex = 0 To 500 Step 1
 
                         If GlobalState.TextList73(partnerIndex) <> String.Empty Then
-                            If GlobalState.TextList73(partnerIndex) = sSelectedValue Then
+                            If GlobalState.TextList73(partnerIndex) = partnerKey Then
 
                                 partnerFound = True
 
                                 GlobalState.TextList78(partnerIndex) = GlobalState.TextList10(artistIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(artistIndex)
-                                GlobalState.StampList28(partnerIndex) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
+                                GlobalState.StampList28(partnerIndex) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
 
-                                Select Case _marriedComboBox().SelectedIndex
+                                Select Case _marriedComboBox.SelectedIndex
                                     Case -1
                                         GlobalState.FlagList68(partnerIndex) = False
                                     Case 0
@@ -220,14 +215,14 @@ Partial Public NotInheritable Class User_artists
                     For partnerIndex = 0 To 500 Step 1
 
                         If GlobalState.TextList57(partnerIndex) <> String.Empty Then
-                            If GlobalState.TextList57(partnerIndex) = sSelectedValue Then
+                            If GlobalState.TextList57(partnerIndex) = partnerKey Then
 
                                 partnerFound = True
 
                                 GlobalState.TextList62(partnerIndex) = GlobalState.TextList10(artistIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(artistIndex)
-                                GlobalState.StampList26(partnerIndex) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
+                                GlobalState.StampList26(partnerIndex) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
 
-                                Select Case _marriedComboBox().SelectedIndex
+                                Select Case _marriedComboBox.SelectedIndex
                                     Case -1
                                         GlobalState.FlagList67(partnerIndex) = False
                                     Case 0
@@ -251,14 +246,14 @@ Partial Public NotInheritable Class User_artists
                     For partnerIndex = 0 To 3000 Step 1
 
                         If GlobalState.TextList153(partnerIndex) <> String.Empty Then
-                            If GlobalState.TextList153(partnerIndex) = sSelectedValue Then
+                            If GlobalState.TextList153(partnerIndex) = partnerKey Then
 
                                 partnerFound = True
 
                                 GlobalState.TextList161(partnerIndex) = GlobalState.TextList10(artistIndex) & LocalizedStrings.bye(322123214) & GlobalState.TextList11(artistIndex)
-                                GlobalState.StampList38(partnerIndex) = _relationshipDatePicker().SelectedDate.GetValueOrDefault()
+                                GlobalState.StampList38(partnerIndex) = _relationshipDatePicker.SelectedDate.GetValueOrDefault()
 
-                                Select Case _marriedComboBox().SelectedIndex
+                                Select Case _marriedComboBox.SelectedIndex
                                     Case -1
                                         GlobalState.FlagList73(partnerIndex) = False
                                     Case 0
