@@ -5,11 +5,7 @@ Imports System.Windows.Controls
 Partial Public NotInheritable Class User_artists
     Inherits UserControl
 
-    ' ---------------------------------------------------------------------------
-    ' FLAGS AND COUNTERS
-    ' ---------------------------------------------------------------------------
-
-#Region "REGION 81 - EVENTS"
+#Region "Events"
 
     Private Sub NewArtist_Click(sender As Object, e As RoutedEventArgs) Handles _newArtistButton.Click
         ' Both the culture and the UI culture of the current thread are set, so the Date-to-text
