@@ -28,7 +28,7 @@ Module TextUtilities
     ''' <summary>
     ''' A random whole number from lowest to highest, both included, in either order.
     ''' </summary>
-    Public Function Calculate(lowest As Integer, highest As Integer) As Integer
+    Public Function RandomBetween(lowest As Integer, highest As Integer) As Integer
         If lowest > highest Then Return MyRandomNumberGenerator.Next(highest, lowest + 1)
         Return MyRandomNumberGenerator.Next(lowest, highest + 1)
     End Function
