@@ -337,12 +337,12 @@ Partial Public NotInheritable Class User_Bands
                     iPotentialRating.Text = LocalizedStrings.GetString(321938021)
                     chkSuperstar.IsChecked = False
                     chk1HitWonder.IsChecked = False
-                    Band_Main_Lock(sender, e)
-                    Band_TTT_Lock(sender, e)
-                    Band_End_2_Start(sender, e)
-                    Bands_End_3_Start(sender, e)
-                    Band_No_Change(sender, e)
-                    Band_Values_Change(sender, e)
+                    ResetAfricaReputation(sender, e)
+                    ResetAsiaReputation(sender, e)
+                    ResetOceaniaReputation(sender, e)
+                    ResetEuropeReputation(sender, e)
+                    ResetNAmericaReputation(sender, e)
+                    ResetSAmericaReputation(sender, e)
                     iAlbums.Text = LocalizedStrings.GetString(321937994)
                     iAlbumsRemaining.Text = LocalizedStrings.GetString(321937994)
                     iRoyalty.Text = LocalizedStrings.GetString(321937994)
@@ -386,11 +386,11 @@ Partial Public NotInheritable Class User_Bands
                     i360_TourRate.Text = String.Empty
                     iFacebook.Text = LocalizedStrings.GetString(321937994)
                     iTwitter.Text = LocalizedStrings.GetString(321937994)
-                    ' The list is emptied, the filter combo is rebuilt, the window is redrawn with
-                    ' True, and the first filter entry is selected, in that order.
+                    ' The list is emptied, the type combo is rebuilt, the bands are listed with
+                    ' True, and the first type entry is selected, in that order.
                     lMembertype.Items.Clear()
-                    PopulateBandList()
-                    mappedBandsWindow(True, String.Empty)
+                    PopulateBandTypes()
+                    ListBands(True, String.Empty)
                     cboBandType.SelectedIndex = 0
                     Exit Sub
                 End If
@@ -409,7 +409,7 @@ Partial Public NotInheritable Class User_Bands
     ''' index 0 right after a refill. Clearing first keeps repeated calls from adding duplicates, so
     ''' the combo always ends with exactly these 20 entries.
     ''' </summary>
-    Private Sub PopulateBandList()
+    Private Sub PopulateBandTypes()
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         cboBandType.Items.Clear()
@@ -439,29 +439,29 @@ Partial Public NotInheritable Class User_Bands
     ''' Switches the panel to show all bands. State flags are reset, the member controls are hidden
     ''' and the help text is shown.
     ''' </summary>
-    Private Sub ShowBandPanel(ByVal sender As Object, ByVal e As RoutedEventArgs) Handles Me.Loaded
+    Private Sub OnLoaded(ByVal sender As Object, ByVal e As RoutedEventArgs) Handles Me.Loaded
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
-        ' This runs before the window is redrawn, so the redraw below sees whatever it sets up.
-        mappedBands()
+        ' This runs before the bands are listed, so the listing below sees whatever it sets up.
+        PopulateChoiceCombos()
         _isDirty = True
         _isFiltering = False
         _isEditMode = False
-        ' _isDirty was just set to True, so the window is always drawn with True here.
-        mappedBandsWindow(_isDirty, String.Empty)
+        ' _isDirty was just set to True, so the list is always drawn with True here.
+        ListBands(_isDirty, String.Empty)
         availableMembersCombo().Visibility = Visibility.Collapsed
         bBandMembers().Visibility = Visibility.Collapsed
         bandHelpText().Visibility = Visibility.Visible
-        ' The filter combo is hidden but still refilled below, so it already holds its 20 entries
+        ' The type combo is hidden but still refilled below, so it already holds its 20 entries
         ' when it is shown again.
         cboBandType.Visibility = Visibility.Collapsed
-        PopulateBandList()
+        PopulateBandTypes()
         ' _isLoading is cleared only after the refill, so its earlier value stays in force during
         ' every change made above.
         _isLoading = False
     End Sub
 
-    Private Sub Bands_Available_1()
+    Private Sub PopulateLabelCombos()
         If Me.IsLoaded Then
             cboNormal_Labels.Items.Clear()
             cbo360Labels.Items.Clear()
@@ -474,7 +474,7 @@ Partial Public NotInheritable Class User_Bands
         End If
     End Sub
 
-    Private Sub mappedBands()
+    Private Sub PopulateChoiceCombos()
         cboContinent.Items.Clear()
         cboContinent.Items.Add(LocalizedStrings.GetText(322121491))
         cboContinent.Items.Add(LocalizedStrings.GetText(322119043))
@@ -493,10 +493,10 @@ Partial Public NotInheritable Class User_Bands
         cboLanguage3.Items.Clear()
         cboLanguage3.Items.Add(String.Empty)
         TextUtilities.Languages_GetNames(cboLanguage3)
-        Bands_Available_1()
+        PopulateLabelCombos()
     End Sub
 
-    Private Sub mappedBandsWindow(listAll As Boolean, searchText As String)
+    Private Sub ListBands(listAll As Boolean, searchText As String)
         If Me.IsLoaded Then
             lBands.Items.Clear()
             For n As Integer = 0 To 50

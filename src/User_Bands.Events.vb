@@ -86,7 +86,7 @@ Partial Public NotInheritable Class User_Bands
     End Sub
 
 
-    Private Sub ShowFirstSliderValues(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles sAfricaSlider.ValueChanged
+    Private Sub ApplyAfricaSlider(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles sAfricaSlider.ValueChanged
         Try
             ' ValueChanged can fire while the view is still being built. Until Loaded, no field is
             ' updated, so the slider's starting value is not copied by this handler.
@@ -129,9 +129,9 @@ Partial Public NotInheritable Class User_Bands
         End Try
     End Sub
 
-    Private Sub ShowSecondSliderValues(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles SAsiaSlider.ValueChanged
+    Private Sub ApplyAsiaSlider(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles SAsiaSlider.ValueChanged
         Try
-            ' This handler follows the same Loaded rule as the first slider, so nothing is copied
+            ' This handler follows the same Loaded rule as the Africa slider, so nothing is copied
             ' before the view is loaded.
             If Me.IsLoaded = True Then
                 ' The same rounding applies here. Every field gets the same rounded value, so 7.6
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class User_Bands
         End Try
     End Sub
 
-    Private Sub Band_Main_Lock(sender As Object, e As RoutedEventArgs) Handles bAfricaMin.Click
+    Private Sub ResetAfricaReputation(sender As Object, e As RoutedEventArgs) Handles bAfricaMin.Click
         iNigeria.Text = LocalizedStrings.GetString(321938021)
         iEthiopia.Text = LocalizedStrings.GetString(321938021)
         iEgypt.Text = LocalizedStrings.GetString(321938021)
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class User_Bands
         iSouthSudan.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub Band_TTT_Lock(sender As Object, e As RoutedEventArgs) Handles bAsiaMin.Click
+    Private Sub ResetAsiaReputation(sender As Object, e As RoutedEventArgs) Handles bAsiaMin.Click
         iChina.Text = LocalizedStrings.GetString(321938021)
         iIndia.Text = LocalizedStrings.GetString(321938021)
         iIndonesia.Text = LocalizedStrings.GetString(321938021)
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class User_Bands
         iOman.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub Band_End_2_Start(sender As Object, e As RoutedEventArgs) Handles bOceaniaMin.Click
+    Private Sub ResetOceaniaReputation(sender As Object, e As RoutedEventArgs) Handles bOceaniaMin.Click
         iAustralia.Text = LocalizedStrings.GetString(321938021)
         iPapuaNewGuinea.Text = LocalizedStrings.GetString(321938021)
         iNewZealand.Text = LocalizedStrings.GetString(321938021)
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class User_Bands
         iTonga.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub Bands_End_3_Start(sender As Object, e As RoutedEventArgs) Handles bEuropeMin.Click
+    Private Sub ResetEuropeReputation(sender As Object, e As RoutedEventArgs) Handles bEuropeMin.Click
         iGermany.Text = LocalizedStrings.GetString(321938021)
         iFrance.Text = LocalizedStrings.GetString(321938021)
         iUnitedKingdom.Text = LocalizedStrings.GetString(321938021)
@@ -301,7 +301,7 @@ Partial Public NotInheritable Class User_Bands
         iMontenegro.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub Band_No_Change(sender As Object, e As RoutedEventArgs) Handles bNAmericaMin.Click
+    Private Sub ResetNAmericaReputation(sender As Object, e As RoutedEventArgs) Handles bNAmericaMin.Click
         iUnitedStates.Text = LocalizedStrings.GetString(321938021)
         iMexico.Text = LocalizedStrings.GetString(321938021)
         iCanada.Text = LocalizedStrings.GetString(321938021)
@@ -321,7 +321,7 @@ Partial Public NotInheritable Class User_Bands
         iBarbados.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub Band_Values_Change(sender As Object, e As RoutedEventArgs) Handles bSAmericaMin.Click
+    Private Sub ResetSAmericaReputation(sender As Object, e As RoutedEventArgs) Handles bSAmericaMin.Click
         iBrazil.Text = LocalizedStrings.GetString(321938021)
         iColombia.Text = LocalizedStrings.GetString(321938021)
         iArgentina.Text = LocalizedStrings.GetString(321938021)

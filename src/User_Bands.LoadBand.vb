@@ -358,7 +358,7 @@ Partial Public NotInheritable Class User_Bands
                             Exit For
                         End If
                     Next
-                    PopulateBandList()
+                    PopulateBandTypes()
                     lMembertype.Items.Clear()
                     ' _isLoading stays True while lists and selections are set below, so other
                     ' code can tell these changes come from loading. It is set back to False at

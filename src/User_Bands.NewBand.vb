@@ -10,7 +10,7 @@ Partial Public NotInheritable Class User_Bands
 		InitializeComponent()
 	End Sub
 	
-	Private Sub OnNewItemClick(sender As Object, e As System.Windows.RoutedEventArgs) Handles bNewBand.Click
+	Private Sub OnNewBandClick(sender As Object, e As System.Windows.RoutedEventArgs) Handles bNewBand.Click
 		' The culture change stays on this thread after the handler returns.
 		Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR", True)
 		Thread.CurrentThread.CurrentUICulture = New CultureInfo("fr-FR", True)
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class User_Bands
 		' One combo item is not counted, so 50 items still allow a new band (49 < 50) and 51 items
 		' refuse it.
 		If Me.lBands.Items.Count -1 < 50 Then 
-			Bands_Available_1()
+			PopulateLabelCombos()
 			Me.bandHelpText.Visibility = Windows.Visibility.Visible
 			Me.bBandMembers.Visibility = Windows.Visibility.Collapsed
 			cContracts.Visibility = Windows.Visibility.Collapsed
@@ -59,12 +59,12 @@ Partial Public NotInheritable Class User_Bands
 			iPotentialRating.Text = "0°"
 			chkSuperstar.IsChecked = False
 			chk1HitWonder.IsChecked = False
-			Band_Main_Lock(sender, e) 
-			Band_TTT_Lock(sender, e) 
-			Band_End_2_Start(sender, e)
-			Bands_End_3_Start(sender, e)
-			Band_No_Change(sender, e) 
-			Band_Values_Change(sender, e)
+			ResetAfricaReputation(sender, e) 
+			ResetAsiaReputation(sender, e) 
+			ResetOceaniaReputation(sender, e)
+			ResetEuropeReputation(sender, e)
+			ResetNAmericaReputation(sender, e) 
+			ResetSAmericaReputation(sender, e)
 			iAlbums.Text = "00000"
 			iAlbumsRemaining.Text = "00000"
 			iRoyalty.Text = "00000"
@@ -128,8 +128,8 @@ Partial Public NotInheritable Class User_Bands
 			SlotTextsThree(5) = String.Empty
 			iFacebook.Text = "00000"
 			iTwitter.Text = "00000"
-			PopulateBandList()
-			' Emptied after PopulateBandList, so lMembertype ends with no items.
+			PopulateBandTypes()
+			' Emptied after PopulateBandTypes, so lMembertype ends with no items.
 			lMembertype.Items.Clear()
 			' A placeholder left by an earlier click is dropped, so only one is listed. It is added
 			' last and selected, so it counts toward the limit on the next click.
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class User_Bands
 			lBands.Items.Add("New Band")
 			lBands.SelectedItem = lBands.Items(lBands.Items.Count - 1)
 			lBands.Focus()
-			Bands_Available_1()
+			PopulateLabelCombos()
 		Else
             MsgBox("No more than 50 bands allowed.")
 		End If
