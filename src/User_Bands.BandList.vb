@@ -444,11 +444,11 @@ Partial Public NotInheritable Class User_Bands
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         ' This runs before the bands are listed, so the listing below sees whatever it sets up.
         PopulateChoiceCombos()
-        _isDirty = True
+        _listAllBands = True
         _isFiltering = False
         _isEditMode = False
-        ' _isDirty was just set to True, so the list is always drawn with True here.
-        ListBands(_isDirty, String.Empty)
+        ' _listAllBands was just set to True, so the list is always drawn with True here.
+        ListBands(_listAllBands, String.Empty)
         availableMembersCombo().Visibility = Visibility.Collapsed
         bBandMembers().Visibility = Visibility.Collapsed
         bandHelpText().Visibility = Visibility.Visible

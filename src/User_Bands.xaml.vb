@@ -14,7 +14,7 @@ Partial Public NotInheritable Class User_Bands
     ''' <summary>
     ''' This also starts at 0, not at -1.
     ''' </summary>
-    Dim _pendingIndex As Integer
+    Dim _shownBandIndex As Integer
     Dim _filterIndex As Integer
     ''' <summary>
     ''' Class-level Dim fields are Private. These four Boolean flags all start False, so any
@@ -23,11 +23,11 @@ Partial Public NotInheritable Class User_Bands
     Dim _isLoading As Boolean
     Dim _isFiltering As Boolean
     Dim _isEditMode As Boolean
-    Dim _isDirty As Boolean
+    Dim _listAllBands As Boolean
     ''' <summary>
     ''' Int32, starting at 0, with a maximum of 2,147,483,647.
     ''' </summary>
-    Dim _rowCount As Integer
+    Dim _bandRow As Integer
 
 #End Region
 
