@@ -11,7 +11,7 @@ Partial Public NotInheritable Class User_Bands
         ' culture's settings.
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
-        Dim j As Integer = 0
+        Dim bandIndex As Integer = 0
         Dim y As Integer = 0
         Dim i As Integer = 0
         ' Any exception ends the removal and shows its message. Slots cleared before the throw
@@ -26,8 +26,8 @@ Partial Public NotInheritable Class User_Bands
             ' Band slots are scanned from 50 down to 0. The first slot whose name equals the
             ' selection is cleared and the method then exits, so if two slots hold the same name
             ' only the higher one is removed.
-            For j = 50 To 0 Step -1
-                If GlobalState.TextList36(j) = CStr(lBands.SelectedItem) Then
+            For bandIndex = 50 To 0 Step -1
+                If GlobalState.TextList36(bandIndex) = CStr(lBands.SelectedItem) Then
                     ' Member slots are visited from 2000 down to 0. Every member that points at
                     ' this band gets its band fields reset.
                     For y = 2000 To 0 Step -1
@@ -36,9 +36,9 @@ Partial Public NotInheritable Class User_Bands
                         ' well.
                         If GlobalState.TextList10(y) = "" Then Continue For
                         ' Members are linked to a band by name, not by slot index. This compare
-                        ' must run while TextList36(j) still holds the name, which is why that
+                        ' must run while TextList36(bandIndex) still holds the name, which is why that
                         ' field is set to Nothing only after this loop.
-                        If GlobalState.TextList17(y) = GlobalState.TextList36(j) Then
+                        If GlobalState.TextList17(y) = GlobalState.TextList36(bandIndex) Then
                             GlobalState.TextList17(y) = String.Empty
                             GlobalState.FlagList3(y) = False
                             GlobalState.NumberList56(y) = 0
@@ -58,246 +58,246 @@ Partial Public NotInheritable Class User_Bands
                             GlobalState.WideList7(y) = TextUtilities.ReadRecordValue(1, y, LocalizedStrings.GetString(321916262), 0, 0, 0, 0)
                         End If
                     Next
-                    ' From here on, every per-band array at index j is reset. Any per-band array
+                    ' From here on, every per-band array at index bandIndex is reset. Any per-band array
                     ' added elsewhere must be reset here too, or a band that later reuses this
                     ' slot inherits its old value.
-                    GlobalState.WideList96(j) = 0
-                    GlobalState.WideList97(j) = 0
-                    GlobalState.WideList98(j) = 0
-                    GlobalState.WideList99(j) = 0
+                    GlobalState.WideList96(bandIndex) = 0
+                    GlobalState.WideList97(bandIndex) = 0
+                    GlobalState.WideList98(bandIndex) = 0
+                    GlobalState.WideList99(bandIndex) = 0
                     ' The name is cleared only after the member loop has used it. The combo entry
                     ' is removed separately below.
-                    GlobalState.TextList36(j) = Nothing
-                    GlobalState.TextList37(j) = Nothing
-                    GlobalState.NumberList92(j) = 0
-                    GlobalState.FlagList40(j) = False
-                    GlobalState.TextList38(j) = Nothing
-                    GlobalState.TextList39(j) = Nothing
-                    GlobalState.TextList40(j) = Nothing
+                    GlobalState.TextList36(bandIndex) = Nothing
+                    GlobalState.TextList37(bandIndex) = Nothing
+                    GlobalState.NumberList92(bandIndex) = 0
+                    GlobalState.FlagList40(bandIndex) = False
+                    GlobalState.TextList38(bandIndex) = Nothing
+                    GlobalState.TextList39(bandIndex) = Nothing
+                    GlobalState.TextList40(bandIndex) = Nothing
                     ' Inner bounds are inclusive and must match each table's second dimension. For
                     ' example, 0 To 6 clears 7 cells and 0 To 5 clears 6.
                     For y = 0 To 6
-                        GlobalState.TextTable12(j, y) = Nothing
-                        GlobalState.TextTable13(j, y) = Nothing
+                        GlobalState.TextTable12(bandIndex, y) = Nothing
+                        GlobalState.TextTable13(bandIndex, y) = Nothing
                     Next
-                    GlobalState.TextList41(j) = Nothing
-                    GlobalState.NumberList93(j) = 0
-                    GlobalState.NumberList94(j) = 0
-                    GlobalState.NumberList95(j) = 0
-                    GlobalState.NumberList96(j) = 0
-                    GlobalState.NumberList97(j) = 0
-                    GlobalState.NumberList98(j) = 0
-                    GlobalState.NumberList99(j) = 0
-                    GlobalState.NumberList100(j) = 0
-                    GlobalState.NumberList101(j) = 0
-                    GlobalState.NumberList102(j) = 0
-                    GlobalState.NumberList103(j) = 0
-                    GlobalState.NumberList104(j) = 0
-                    GlobalState.NumberList105(j) = 0
-                    GlobalState.NumberList106(j) = 0
-                    GlobalState.NumberList107(j) = 0
-                    GlobalState.NumberList108(j) = 0
-                    GlobalState.NumberList109(j) = 0
-                    GlobalState.NumberList110(j) = 0
-                    GlobalState.NumberList111(j) = 0
-                    GlobalState.NumberList112(j) = 0
-                    GlobalState.NumberList113(j) = 0
-                    GlobalState.NumberList114(j) = 0
-                    GlobalState.NumberList115(j) = 0
-                    GlobalState.NumberList116(j) = 0
-                    GlobalState.NumberList117(j) = 0
-                    GlobalState.NumberList118(j) = 0
-                    GlobalState.NumberList119(j) = 0
-                    GlobalState.NumberList120(j) = 0
-                    GlobalState.NumberList121(j) = 0
-                    GlobalState.NumberList122(j) = 0
-                    GlobalState.NumberList123(j) = 0
-                    GlobalState.NumberList124(j) = 0
-                    GlobalState.NumberList125(j) = 0
-                    GlobalState.NumberList126(j) = 0
-                    GlobalState.FlagList41(j) = False
+                    GlobalState.TextList41(bandIndex) = Nothing
+                    GlobalState.NumberList93(bandIndex) = 0
+                    GlobalState.NumberList94(bandIndex) = 0
+                    GlobalState.NumberList95(bandIndex) = 0
+                    GlobalState.NumberList96(bandIndex) = 0
+                    GlobalState.NumberList97(bandIndex) = 0
+                    GlobalState.NumberList98(bandIndex) = 0
+                    GlobalState.NumberList99(bandIndex) = 0
+                    GlobalState.NumberList100(bandIndex) = 0
+                    GlobalState.NumberList101(bandIndex) = 0
+                    GlobalState.NumberList102(bandIndex) = 0
+                    GlobalState.NumberList103(bandIndex) = 0
+                    GlobalState.NumberList104(bandIndex) = 0
+                    GlobalState.NumberList105(bandIndex) = 0
+                    GlobalState.NumberList106(bandIndex) = 0
+                    GlobalState.NumberList107(bandIndex) = 0
+                    GlobalState.NumberList108(bandIndex) = 0
+                    GlobalState.NumberList109(bandIndex) = 0
+                    GlobalState.NumberList110(bandIndex) = 0
+                    GlobalState.NumberList111(bandIndex) = 0
+                    GlobalState.NumberList112(bandIndex) = 0
+                    GlobalState.NumberList113(bandIndex) = 0
+                    GlobalState.NumberList114(bandIndex) = 0
+                    GlobalState.NumberList115(bandIndex) = 0
+                    GlobalState.NumberList116(bandIndex) = 0
+                    GlobalState.NumberList117(bandIndex) = 0
+                    GlobalState.NumberList118(bandIndex) = 0
+                    GlobalState.NumberList119(bandIndex) = 0
+                    GlobalState.NumberList120(bandIndex) = 0
+                    GlobalState.NumberList121(bandIndex) = 0
+                    GlobalState.NumberList122(bandIndex) = 0
+                    GlobalState.NumberList123(bandIndex) = 0
+                    GlobalState.NumberList124(bandIndex) = 0
+                    GlobalState.NumberList125(bandIndex) = 0
+                    GlobalState.NumberList126(bandIndex) = 0
+                    GlobalState.FlagList41(bandIndex) = False
                     For y = 0 To 5
-                        GlobalState.TextTable14(j, y) = Nothing
+                        GlobalState.TextTable14(bandIndex, y) = Nothing
                     Next
-                    GlobalState.NumberList128(j) = 0
-                    GlobalState.FlagList42(j) = False
-                    GlobalState.NumberList129(j) = 0
-                    GlobalState.NumberList130(j) = 0
-                    GlobalState.NumberList131(j) = 0
-                    GlobalState.NumberList132(j) = 0
-                    GlobalState.NumberList133(j) = 0
-                    GlobalState.NumberList134(j) = 0
-                    GlobalState.NumberList135(j) = 0
-                    GlobalState.NumberList136(j) = 0
-                    GlobalState.NumberList137(j) = 0
-                    GlobalState.NumberList138(j) = 0
+                    GlobalState.NumberList128(bandIndex) = 0
+                    GlobalState.FlagList42(bandIndex) = False
+                    GlobalState.NumberList129(bandIndex) = 0
+                    GlobalState.NumberList130(bandIndex) = 0
+                    GlobalState.NumberList131(bandIndex) = 0
+                    GlobalState.NumberList132(bandIndex) = 0
+                    GlobalState.NumberList133(bandIndex) = 0
+                    GlobalState.NumberList134(bandIndex) = 0
+                    GlobalState.NumberList135(bandIndex) = 0
+                    GlobalState.NumberList136(bandIndex) = 0
+                    GlobalState.NumberList137(bandIndex) = 0
+                    GlobalState.NumberList138(bandIndex) = 0
                     For y = 0 To 28
-                        GlobalState.NumberTable15(j, y) = 0
+                        GlobalState.NumberTable15(bandIndex, y) = 0
                     Next
                     For y = 0 To 35
-                        GlobalState.NumberTable16(j, y) = 0
+                        GlobalState.NumberTable16(bandIndex, y) = 0
                     Next
                     For y = 0 To 8
-                        GlobalState.NumberTable17(j, y) = 0
+                        GlobalState.NumberTable17(bandIndex, y) = 0
                     Next
                     For y = 0 To 38
-                        GlobalState.NumberTable18(j, y) = 0
+                        GlobalState.NumberTable18(bandIndex, y) = 0
                     Next
                     For y = 0 To 16
-                        GlobalState.NumberTable19(j, y) = 0
+                        GlobalState.NumberTable19(bandIndex, y) = 0
                     Next
                     For y = 0 To 9
-                        GlobalState.NumberTable20(j, y) = 0
+                        GlobalState.NumberTable20(bandIndex, y) = 0
                     Next
                     For y = 0 To 11
-                        GlobalState.NumberTable21(j, y) = 0
-                        GlobalState.NumberTable22(j, y) = 0
-                        GlobalState.NumberTable23(j, y) = 0
-                        GlobalState.NumberTable24(j, y) = 0
-                        GlobalState.NumberTable25(j, y) = 0
-                        GlobalState.NumberTable26(j, y) = 0
+                        GlobalState.NumberTable21(bandIndex, y) = 0
+                        GlobalState.NumberTable22(bandIndex, y) = 0
+                        GlobalState.NumberTable23(bandIndex, y) = 0
+                        GlobalState.NumberTable24(bandIndex, y) = 0
+                        GlobalState.NumberTable25(bandIndex, y) = 0
+                        GlobalState.NumberTable26(bandIndex, y) = 0
                     Next
-                    GlobalState.NumberList139(j) = 0
-                    GlobalState.NumberList140(j) = 0
-                    GlobalState.NumberList141(j) = 0
-                    GlobalState.WideList54(j) = 0
-                    GlobalState.NumberList142(j) = 0
-                    GlobalState.WideList55(j) = 0
-                    GlobalState.NumberList143(j) = 0
-                    GlobalState.WideList56(j) = 0
-                    GlobalState.StampList16(j) = Nothing
-                    GlobalState.FlagList43(j) = False
-                    GlobalState.TextList42(j) = Nothing
-                    GlobalState.TextList43(j) = Nothing
-                    GlobalState.WideList57(j) = 0
-                    GlobalState.WideList58(j) = 0
-                    GlobalState.FlagList44(j) = False
-                    GlobalState.NumberList144(j) = 0
-                    GlobalState.FlagList45(j) = False
-                    GlobalState.NumberList145(j) = 0
-                    GlobalState.FlagList46(j) = False
-                    GlobalState.WideList59(j) = 0
-                    GlobalState.NumberList146(j) = 0
-                    GlobalState.NumberList147(j) = 0
-                    GlobalState.WideList60(j) = 0
-                    GlobalState.WideList61(j) = 0
-                    GlobalState.NumberList148(j) = 0
+                    GlobalState.NumberList139(bandIndex) = 0
+                    GlobalState.NumberList140(bandIndex) = 0
+                    GlobalState.NumberList141(bandIndex) = 0
+                    GlobalState.WideList54(bandIndex) = 0
+                    GlobalState.NumberList142(bandIndex) = 0
+                    GlobalState.WideList55(bandIndex) = 0
+                    GlobalState.NumberList143(bandIndex) = 0
+                    GlobalState.WideList56(bandIndex) = 0
+                    GlobalState.StampList16(bandIndex) = Nothing
+                    GlobalState.FlagList43(bandIndex) = False
+                    GlobalState.TextList42(bandIndex) = Nothing
+                    GlobalState.TextList43(bandIndex) = Nothing
+                    GlobalState.WideList57(bandIndex) = 0
+                    GlobalState.WideList58(bandIndex) = 0
+                    GlobalState.FlagList44(bandIndex) = False
+                    GlobalState.NumberList144(bandIndex) = 0
+                    GlobalState.FlagList45(bandIndex) = False
+                    GlobalState.NumberList145(bandIndex) = 0
+                    GlobalState.FlagList46(bandIndex) = False
+                    GlobalState.WideList59(bandIndex) = 0
+                    GlobalState.NumberList146(bandIndex) = 0
+                    GlobalState.NumberList147(bandIndex) = 0
+                    GlobalState.WideList60(bandIndex) = 0
+                    GlobalState.WideList61(bandIndex) = 0
+                    GlobalState.NumberList148(bandIndex) = 0
                     For y = 0 To 5
-                        GlobalState.WideTable13(j, y) = 0
+                        GlobalState.WideTable13(bandIndex, y) = 0
                     Next
-                    GlobalState.NumberList149(j) = 0
+                    GlobalState.NumberList149(bandIndex) = 0
                     For y = 0 To 5
-                        GlobalState.WideTable14(j, y) = 0
+                        GlobalState.WideTable14(bandIndex, y) = 0
                     Next
-                    GlobalState.NumberList150(j) = 0
+                    GlobalState.NumberList150(bandIndex) = 0
                     For y = 0 To 5
-                        GlobalState.WideTable15(j, y) = 0
-                        GlobalState.WideTable16(j, y) = 0
-                        GlobalState.WideTable17(j, y) = 0
+                        GlobalState.WideTable15(bandIndex, y) = 0
+                        GlobalState.WideTable16(bandIndex, y) = 0
+                        GlobalState.WideTable17(bandIndex, y) = 0
                     Next
-                    GlobalState.NumberList151(j) = 0
-                    GlobalState.NumberList152(j) = 0
-                    GlobalState.StampList17(j) = Nothing
-                    GlobalState.StampList18(j) = Nothing
+                    GlobalState.NumberList151(bandIndex) = 0
+                    GlobalState.NumberList152(bandIndex) = 0
+                    GlobalState.StampList17(bandIndex) = Nothing
+                    GlobalState.StampList18(bandIndex) = Nothing
                     For y = 0 To 5
-                        GlobalState.WideTable18(j, y) = 0
-                        GlobalState.WideTable19(j, y) = 0
-                        GlobalState.WideTable20(j, y) = 0
-                        GlobalState.WideTable21(j, y) = 0
-                        GlobalState.WideTable22(j, y) = 0
-                        GlobalState.WideTable23(j, y) = 0
+                        GlobalState.WideTable18(bandIndex, y) = 0
+                        GlobalState.WideTable19(bandIndex, y) = 0
+                        GlobalState.WideTable20(bandIndex, y) = 0
+                        GlobalState.WideTable21(bandIndex, y) = 0
+                        GlobalState.WideTable22(bandIndex, y) = 0
+                        GlobalState.WideTable23(bandIndex, y) = 0
                     Next
-                    GlobalState.WideList62(j) = 0
-                    GlobalState.WideList63(j) = 0
-                    GlobalState.WideList64(j) = 0
-                    GlobalState.WideList65(j) = 0
-                    GlobalState.WideList66(j) = 0
-                    GlobalState.WideList67(j) = 0
-                    GlobalState.WideList68(j) = 0
-                    GlobalState.WideList69(j) = 0
-                    GlobalState.WideList70(j) = 0
-                    GlobalState.WideList71(j) = 0
-                    GlobalState.WideList72(j) = 0
-                    GlobalState.WideList73(j) = 0
-                    GlobalState.WideList74(j) = 0
-                    GlobalState.WideList75(j) = 0
-                    GlobalState.WideList76(j) = 0
-                    GlobalState.WideList77(j) = 0
-                    GlobalState.WideList78(j) = 0
-                    GlobalState.WideList79(j) = 0
-                    GlobalState.WideList80(j) = 0
-                    GlobalState.WideList81(j) = 0
-                    GlobalState.WideList82(j) = 0
-                    GlobalState.WideList83(j) = 0
-                    GlobalState.WideList84(j) = 0
-                    GlobalState.WideList85(j) = 0
-                    GlobalState.WideList86(j) = 0
-                    GlobalState.WideList87(j) = 0
-                    GlobalState.WideList88(j) = 0
-                    GlobalState.WideList89(j) = 0
-                    GlobalState.WideList90(j) = 0
-                    GlobalState.WideList91(j) = 0
-                    GlobalState.TextList44(j) = Nothing
-                    GlobalState.WideList92(j) = 0
-                    GlobalState.FlagList47(j) = False
-                    GlobalState.TextList45(j) = Nothing
-                    GlobalState.NumberList153(j) = 0
-                    GlobalState.NumberList154(j) = 0
-                    GlobalState.NumberList155(j) = 0
-                    GlobalState.NumberList156(j) = 0
-                    GlobalState.TextList46(j) = Nothing
-                    GlobalState.TextList47(j) = Nothing
-                    GlobalState.NumberList157(j) = 0
-                    GlobalState.NumberList158(j) = 0
-                    GlobalState.TextList48(j) = Nothing
-                    GlobalState.FlagList48(j) = False
-                    GlobalState.FlagList49(j) = False
-                    GlobalState.NumberList159(j) = 0
-                    GlobalState.TextList49(j) = Nothing
-                    GlobalState.NumberList160(j) = 0
-                    GlobalState.NumberList161(j) = 0
-                    GlobalState.FlagList50(j) = False
-                    GlobalState.FlagList51(j) = False
-                    GlobalState.FlagList52(j) = False
-                    GlobalState.NumberList162(j) = 0
-                    GlobalState.WideList93(j) = 0
-                    GlobalState.WideList94(j) = 0
-                    GlobalState.WideList95(j) = 0
-                    GlobalState.FlagList53(j) = False
-                    GlobalState.TextList50(j) = Nothing
-                    GlobalState.StampList19(j) = Nothing
+                    GlobalState.WideList62(bandIndex) = 0
+                    GlobalState.WideList63(bandIndex) = 0
+                    GlobalState.WideList64(bandIndex) = 0
+                    GlobalState.WideList65(bandIndex) = 0
+                    GlobalState.WideList66(bandIndex) = 0
+                    GlobalState.WideList67(bandIndex) = 0
+                    GlobalState.WideList68(bandIndex) = 0
+                    GlobalState.WideList69(bandIndex) = 0
+                    GlobalState.WideList70(bandIndex) = 0
+                    GlobalState.WideList71(bandIndex) = 0
+                    GlobalState.WideList72(bandIndex) = 0
+                    GlobalState.WideList73(bandIndex) = 0
+                    GlobalState.WideList74(bandIndex) = 0
+                    GlobalState.WideList75(bandIndex) = 0
+                    GlobalState.WideList76(bandIndex) = 0
+                    GlobalState.WideList77(bandIndex) = 0
+                    GlobalState.WideList78(bandIndex) = 0
+                    GlobalState.WideList79(bandIndex) = 0
+                    GlobalState.WideList80(bandIndex) = 0
+                    GlobalState.WideList81(bandIndex) = 0
+                    GlobalState.WideList82(bandIndex) = 0
+                    GlobalState.WideList83(bandIndex) = 0
+                    GlobalState.WideList84(bandIndex) = 0
+                    GlobalState.WideList85(bandIndex) = 0
+                    GlobalState.WideList86(bandIndex) = 0
+                    GlobalState.WideList87(bandIndex) = 0
+                    GlobalState.WideList88(bandIndex) = 0
+                    GlobalState.WideList89(bandIndex) = 0
+                    GlobalState.WideList90(bandIndex) = 0
+                    GlobalState.WideList91(bandIndex) = 0
+                    GlobalState.TextList44(bandIndex) = Nothing
+                    GlobalState.WideList92(bandIndex) = 0
+                    GlobalState.FlagList47(bandIndex) = False
+                    GlobalState.TextList45(bandIndex) = Nothing
+                    GlobalState.NumberList153(bandIndex) = 0
+                    GlobalState.NumberList154(bandIndex) = 0
+                    GlobalState.NumberList155(bandIndex) = 0
+                    GlobalState.NumberList156(bandIndex) = 0
+                    GlobalState.TextList46(bandIndex) = Nothing
+                    GlobalState.TextList47(bandIndex) = Nothing
+                    GlobalState.NumberList157(bandIndex) = 0
+                    GlobalState.NumberList158(bandIndex) = 0
+                    GlobalState.TextList48(bandIndex) = Nothing
+                    GlobalState.FlagList48(bandIndex) = False
+                    GlobalState.FlagList49(bandIndex) = False
+                    GlobalState.NumberList159(bandIndex) = 0
+                    GlobalState.TextList49(bandIndex) = Nothing
+                    GlobalState.NumberList160(bandIndex) = 0
+                    GlobalState.NumberList161(bandIndex) = 0
+                    GlobalState.FlagList50(bandIndex) = False
+                    GlobalState.FlagList51(bandIndex) = False
+                    GlobalState.FlagList52(bandIndex) = False
+                    GlobalState.NumberList162(bandIndex) = 0
+                    GlobalState.WideList93(bandIndex) = 0
+                    GlobalState.WideList94(bandIndex) = 0
+                    GlobalState.WideList95(bandIndex) = 0
+                    GlobalState.FlagList53(bandIndex) = False
+                    GlobalState.TextList50(bandIndex) = Nothing
+                    GlobalState.StampList19(bandIndex) = Nothing
                     For y = 0 To 5
-                        GlobalState.FlagTable2(j, y) = False
-                        GlobalState.TextTable16(j, y) = Nothing
-                        GlobalState.StampTable2(j, y) = Nothing
-                        GlobalState.WideTable24(j, y) = 0
+                        GlobalState.FlagTable2(bandIndex, y) = False
+                        GlobalState.TextTable16(bandIndex, y) = Nothing
+                        GlobalState.StampTable2(bandIndex, y) = Nothing
+                        GlobalState.WideTable24(bandIndex, y) = 0
                     Next
-                    GlobalState.FlagList54(j) = False
-                    GlobalState.FlagList55(j) = False
-                    GlobalState.FlagList56(j) = False
-                    GlobalState.FlagList57(j) = False
-                    GlobalState.FlagList58(j) = False
-                    GlobalState.FlagList59(j) = False
-                    GlobalState.TextList51(j) = Nothing
-                    GlobalState.NumberList163(j) = 0
-                    GlobalState.NumberList164(j) = 0
-                    GlobalState.NumberList165(j) = 0
-                    GlobalState.TextList52(j) = Nothing
-                    GlobalState.TextList53(j) = Nothing
+                    GlobalState.FlagList54(bandIndex) = False
+                    GlobalState.FlagList55(bandIndex) = False
+                    GlobalState.FlagList56(bandIndex) = False
+                    GlobalState.FlagList57(bandIndex) = False
+                    GlobalState.FlagList58(bandIndex) = False
+                    GlobalState.FlagList59(bandIndex) = False
+                    GlobalState.TextList51(bandIndex) = Nothing
+                    GlobalState.NumberList163(bandIndex) = 0
+                    GlobalState.NumberList164(bandIndex) = 0
+                    GlobalState.NumberList165(bandIndex) = 0
+                    GlobalState.TextList52(bandIndex) = Nothing
+                    GlobalState.TextList53(bandIndex) = Nothing
                     For y = 0 To 3
-                        GlobalState.TextTable17(j, y) = Nothing
+                        GlobalState.TextTable17(bandIndex, y) = Nothing
                     Next
-                    GlobalState.FlagList60(j) = False
-                    GlobalState.FlagList61(j) = False
-                    GlobalState.NumberList166(j) = 0
+                    GlobalState.FlagList60(bandIndex) = False
+                    GlobalState.FlagList61(bandIndex) = False
+                    GlobalState.NumberList166(bandIndex) = 0
                     For y = 0 To 3
-                        GlobalState.TextTable18(j, y) = Nothing
-                        GlobalState.TextTable19(j, y) = Nothing
-                        GlobalState.TextTable20(j, y) = Nothing
+                        GlobalState.TextTable18(bandIndex, y) = Nothing
+                        GlobalState.TextTable19(bandIndex, y) = Nothing
+                        GlobalState.TextTable20(bandIndex, y) = Nothing
                     Next
                     For y = 0 To 9
-                        GlobalState.TextTable21(j, y) = Nothing
-                        GlobalState.TextTable22(j, y) = Nothing
+                        GlobalState.TextTable21(bandIndex, y) = Nothing
+                        GlobalState.TextTable22(bandIndex, y) = Nothing
                     Next
 
                     ' The entry is removed by SelectedIndex, so this must run before SelectedIndex
@@ -398,7 +398,7 @@ Partial Public NotInheritable Class User_Bands
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            j = Nothing
+            bandIndex = Nothing
             i = Nothing
             y = Nothing
         End Try

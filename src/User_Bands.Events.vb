@@ -9,32 +9,32 @@ Partial Public NotInheritable Class User_Bands
 
 #Region "Reset Data on User_Bands"
 
-    Private Sub ConfirmAndResetInputs(ByVal e As Object, ByVal [as] As RoutedEventArgs) Handles chkEnable360.Unchecked
+    Private Sub ConfirmAndResetInputs(ByVal sender As Object, ByVal e As RoutedEventArgs) Handles chkEnable360.Unchecked
         ' The load unticks the box for a normal band; that change asks nothing.
         If _isLoading Then Return
         ' Both cultures are set on the UI thread before the message and title are read, and they
         ' stay set on this thread after the handler returns.
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(bye(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(bye(322118496), True)
-        Dim TopMsg As String = Nothing
-        Dim ClickBut As MsgBoxResult
-        Dim ChooseIcon As MsgBoxStyle
-        Dim TopTitle As String = Nothing
+        Dim message As String = Nothing
+        Dim answer As MsgBoxResult
+        Dim boxStyle As MsgBoxStyle
+        Dim title As String = Nothing
 
-        ChooseIcon = vb.MsgBoxStyle.OkOnly
-        ClickBut = Nothing
+        boxStyle = vb.MsgBoxStyle.OkOnly
+        answer = Nothing
 
         ' An exception ends the reset where it happens, and any fields already changed keep their
         ' new state.
         Try
-            TopMsg = bye(321940667)
+            message = bye(321940667)
             ' DefaultButton2 makes No the default, so pressing Enter on the prompt leaves every
             ' field as it is.
-            ChooseIcon = vb.MsgBoxStyle.YesNo Or vb.MsgBoxStyle.Question Or vb.MsgBoxStyle.DefaultButton2
-            TopTitle = bye(321918566)
-            ClickBut = vb.MsgBox(TopMsg, ChooseIcon, TopTitle)
+            boxStyle = vb.MsgBoxStyle.YesNo Or vb.MsgBoxStyle.Question Or vb.MsgBoxStyle.DefaultButton2
+            title = bye(321918566)
+            answer = vb.MsgBox(message, boxStyle, title)
             ' Any answer other than Yes changes nothing.
-            If ClickBut = vb.MsgBoxResult.Yes Then
+            If answer = vb.MsgBoxResult.Yes Then
                 iAlbums.Text = String.Empty
                 iAlbumsRemaining.Text = String.Empty
                 iRoyalty.Text = String.Empty
@@ -78,15 +78,15 @@ Partial Public NotInheritable Class User_Bands
             End If
         Catch ex As Exception
         Finally
-            TopMsg = Nothing
-            TopTitle = Nothing
-            ChooseIcon = vb.MsgBoxStyle.OkOnly
-            ClickBut = Nothing
+            message = Nothing
+            title = Nothing
+            boxStyle = vb.MsgBoxStyle.OkOnly
+            answer = Nothing
         End Try
     End Sub
 
 
-    Private Sub ApplyAfricaSlider(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles sAfricaSlider.ValueChanged
+    Private Sub ApplyAfricaSlider(ByVal sender As Object, ByVal e As RoutedPropertyChangedEventArgs(Of Double)) Handles sAfricaSlider.ValueChanged
         Try
             ' ValueChanged can fire while the view is still being built. Until Loaded, no field is
             ' updated, so the slider's starting value is not copied by this handler.
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class User_Bands
         End Try
     End Sub
 
-    Private Sub ApplyAsiaSlider(ByVal e As Object, ByVal [as] As RoutedPropertyChangedEventArgs(Of Double)) Handles SAsiaSlider.ValueChanged
+    Private Sub ApplyAsiaSlider(ByVal sender As Object, ByVal e As RoutedPropertyChangedEventArgs(Of Double)) Handles SAsiaSlider.ValueChanged
         Try
             ' This handler follows the same Loaded rule as the Africa slider, so nothing is copied
             ' before the view is loaded.

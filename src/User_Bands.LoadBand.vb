@@ -14,10 +14,10 @@ Partial Public NotInheritable Class User_Bands
         ' culture.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(LocalizedStrings.GetText(322118496), True)
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(LocalizedStrings.GetText(322118496), True)
-        Dim i, j, k, n, w, x, y, z As Integer
-        i = 0
-        n = 0
-        Dim imgB As New Windows.Media.Imaging.BitmapImage
+        Dim bandIndex, j, k, itemIndex, w, x, y, z As Integer
+        bandIndex = 0
+        itemIndex = 0
+        Dim flagImage As New Windows.Media.Imaging.BitmapImage
         Try
             ' Nothing is changed when no item is selected (index -1) or the selected item is empty
             ' text; the panel keeps what it already shows.
@@ -168,11 +168,11 @@ Partial Public NotInheritable Class User_Bands
                 ' Only rows 0 to 50 are searched. The first row whose name equals the selection
                 ' wins, because the loop ends with Exit For after filling. A duplicate name
                 ' further down is never shown.
-                For i = 0 To 50
-                    If Not GlobalState.TextList36(i) = CStr(lBands.SelectedItem) Then Continue For
-                    ' _bandRow and i hold the same row here; the tables are read through
-                    ' _bandRow and the lists through i.
-                    _bandRow = i
+                For bandIndex = 0 To 50
+                    If Not GlobalState.TextList36(bandIndex) = CStr(lBands.SelectedItem) Then Continue For
+                    ' _bandRow and bandIndex hold the same row here; the tables are read through
+                    ' _bandRow and the lists through bandIndex.
+                    _bandRow = bandIndex
                     ' NumberTable19 columns 0 to 16 go to iUnitedStates to iBarbados, one box per column
                     ' in the order below.
                     iUnitedStates.Text = GlobalState.NumberTable19(_bandRow, 0)
@@ -327,32 +327,32 @@ Partial Public NotInheritable Class User_Bands
                     iTunisia.Text = GlobalState.NumberTable15(_bandRow, 26)
                     iRwanda.Text = GlobalState.NumberTable15(_bandRow, 27)
                     iSouthSudan.Text = GlobalState.NumberTable15(_bandRow, 28)
-                    ' Logo lookup. It scans entries 0 to 300 of TextList3 for the name in
+                    ' Flag lookup. It scans entries 0 to 300 of TextList3 for the name in
                     ' TextList40 of this band, skipping empty entries. Both sides are upper-cased
                     ' and then proper-cased, so the match ignores letter case. The picture path
                     ' comes from TextList4 at the same index. A band with no stored name hides the
                     ' picture at the first non-empty entry. When nothing matches, iCountry is
                     ' not touched here.
-                    For n = 0 To 300
-                        If Not GlobalState.TextList3(n) = String.Empty AndAlso (GlobalState.TextList40(i) = Nothing OrElse StrConv(GlobalState.TextList3(n).ToUpper(), VbStrConv.ProperCase) = StrConv(GlobalState.TextList40(i).ToUpper(), VbStrConv.ProperCase)) Then
-                            If GlobalState.TextList40(i) = Nothing Then
+                    For itemIndex = 0 To 300
+                        If Not GlobalState.TextList3(itemIndex) = String.Empty AndAlso (GlobalState.TextList40(bandIndex) = Nothing OrElse StrConv(GlobalState.TextList3(itemIndex).ToUpper(), VbStrConv.ProperCase) = StrConv(GlobalState.TextList40(bandIndex).ToUpper(), VbStrConv.ProperCase)) Then
+                            If GlobalState.TextList40(bandIndex) = Nothing Then
                                 iCountry.Source = Nothing
                                 iCountry.Visibility = Windows.Visibility.Collapsed
                             Else
-                                ' UriSource only takes effect between BeginInit and EndInit. imgB
+                                ' UriSource only takes effect between BeginInit and EndInit. flagImage
                                 ' is created once per call, and the Exit For below keeps BeginInit
                                 ' from running a second time on it.
-                                imgB.BeginInit()
+                                flagImage.BeginInit()
                                 ' The stored path must be absolute. A relative entry throws here,
                                 ' which ends the whole fill in the Catch with its message, leaving
                                 ' later fields as they were set so far.
-                                imgB.UriSource = New Uri(GlobalState.TextList4(n), UriKind.Absolute)
-                                imgB.EndInit()
+                                flagImage.UriSource = New Uri(GlobalState.TextList4(itemIndex), UriKind.Absolute)
+                                flagImage.EndInit()
                                 ' Fill stretches the picture to the control's size without keeping
                                 ' its aspect ratio.
                                 iCountry.Stretch = Windows.Media.Stretch.Fill
-                                iCountry.Source = imgB
-                                iCountry.ToolTip = GlobalState.TextList40(i)
+                                iCountry.Source = flagImage
+                                iCountry.ToolTip = GlobalState.TextList40(bandIndex)
                                 iCountry.Visibility = Windows.Visibility.Visible
                             End If
                             Exit For
@@ -388,31 +388,31 @@ Partial Public NotInheritable Class User_Bands
                     SlotTextsOne(6) = String.Empty
                     SlotTextsThree(6) = String.Empty
                     ' Remembers which stored row the panel is showing.
-                    _shownBandIndex = i
-                    txtBandName.Text = GlobalState.TextList36(i)
+                    _shownBandIndex = bandIndex
+                    txtBandName.Text = GlobalState.TextList36(bandIndex)
                     ' ILive, IRecording and iAbility get their list values here. They are not the
                     ' contract boxes of the mode block below: with FlagList46 False, iAdvance becomes
                     ' WideList54. With True, iAdvance is emptied and i360_AlbumMarketing and
                     ' i360_TourMarketing become WideList60 and WideList61.
-                    ILive.Text = GlobalState.NumberList93(i)
-                    IRecording.Text = GlobalState.NumberList94(i)
-                    iAbility.Text = GlobalState.NumberList95(i)
-                    iDancing.Text = GlobalState.NumberList96(i)
-                    iLearning.Text = GlobalState.NumberList97(i)
-                    iResponsibility.Text = GlobalState.NumberList98(i)
-                    iConfidence.Text = GlobalState.NumberList99(i)
-                    iProfessionalism.Text = GlobalState.NumberList100(i)
-                    iPatience.Text = GlobalState.NumberList101(i)
-                    iCreativity.Text = GlobalState.NumberList102(i)
-                    iFashion.Text = GlobalState.NumberList103(i)
-                    iEgotism.Text = GlobalState.NumberList104(i)
-                    iGreed.Text = GlobalState.NumberList105(i)
-                    iRebelliousness.Text = GlobalState.NumberList106(i)
-                    iCharisma.Text = GlobalState.NumberList107(i)
-                    iAdaptability.Text = GlobalState.NumberList108(i)
-                    iVisual.Text = GlobalState.NumberList109(i)
+                    ILive.Text = GlobalState.NumberList93(bandIndex)
+                    IRecording.Text = GlobalState.NumberList94(bandIndex)
+                    iAbility.Text = GlobalState.NumberList95(bandIndex)
+                    iDancing.Text = GlobalState.NumberList96(bandIndex)
+                    iLearning.Text = GlobalState.NumberList97(bandIndex)
+                    iResponsibility.Text = GlobalState.NumberList98(bandIndex)
+                    iConfidence.Text = GlobalState.NumberList99(bandIndex)
+                    iProfessionalism.Text = GlobalState.NumberList100(bandIndex)
+                    iPatience.Text = GlobalState.NumberList101(bandIndex)
+                    iCreativity.Text = GlobalState.NumberList102(bandIndex)
+                    iFashion.Text = GlobalState.NumberList103(bandIndex)
+                    iEgotism.Text = GlobalState.NumberList104(bandIndex)
+                    iGreed.Text = GlobalState.NumberList105(bandIndex)
+                    iRebelliousness.Text = GlobalState.NumberList106(bandIndex)
+                    iCharisma.Text = GlobalState.NumberList107(bandIndex)
+                    iAdaptability.Text = GlobalState.NumberList108(bandIndex)
+                    iVisual.Text = GlobalState.NumberList109(bandIndex)
 
-                    Select Case GlobalState.TextList39(i)
+                    Select Case GlobalState.TextList39(bandIndex)
                         Case LocalizedStrings.GetText(322121491)
                             cboContinent.SelectedIndex = 0
                         Case LocalizedStrings.GetText(322119043)
@@ -430,42 +430,42 @@ Partial Public NotInheritable Class User_Bands
                     ' cboCountry is refilled from the band's TextList39 text before its stored
                     ' entry is looked up. So the selection is searched only among the items valid
                     ' for that text.
-                    TextUtilities.FillItems(cboCountry, GlobalState.TextList39(i))
+                    TextUtilities.FillItems(cboCountry, GlobalState.TextList39(bandIndex))
                     ' Selects the item equal to TextList40; if none is equal, the list stays
                     ' without a selection.
-                    For n = 0 To cboCountry.Items.Count - 1
-                        If CType(cboCountry.Items(n), String) = GlobalState.TextList40(i) Then
-                            cboCountry.SelectedIndex = n
+                    For itemIndex = 0 To cboCountry.Items.Count - 1
+                        If CType(cboCountry.Items(itemIndex), String) = GlobalState.TextList40(bandIndex) Then
+                            cboCountry.SelectedIndex = itemIndex
                             Exit For
                         End If
                     Next
                     ' An empty stored option selects the first entry. A non-empty option with no
                     ' matching item leaves the combo's current selection as it was. The same rule
                     ' holds for cboLanguage2 and cboLanguage3.
-                    If Not GlobalState.TextTable17(i, 0) = String.Empty Then
-                        For n = 0 To cboLanguage1.Items.Count - 1
-                            If CType(cboLanguage1.Items(n), String) = GlobalState.TextTable17(i, 0) Then
-                                cboLanguage1.SelectedIndex = n
+                    If Not GlobalState.TextTable17(bandIndex, 0) = String.Empty Then
+                        For itemIndex = 0 To cboLanguage1.Items.Count - 1
+                            If CType(cboLanguage1.Items(itemIndex), String) = GlobalState.TextTable17(bandIndex, 0) Then
+                                cboLanguage1.SelectedIndex = itemIndex
                                 Exit For
                             End If
                         Next
                     Else
                         cboLanguage1.SelectedIndex = 0
                     End If
-                    If Not GlobalState.TextTable17(i, 1) = String.Empty Then
-                        For n = 0 To cboLanguage2.Items.Count - 1
-                            If CType(cboLanguage2.Items(n), String) = GlobalState.TextTable17(i, 1) Then
-                                cboLanguage2.SelectedIndex = n
+                    If Not GlobalState.TextTable17(bandIndex, 1) = String.Empty Then
+                        For itemIndex = 0 To cboLanguage2.Items.Count - 1
+                            If CType(cboLanguage2.Items(itemIndex), String) = GlobalState.TextTable17(bandIndex, 1) Then
+                                cboLanguage2.SelectedIndex = itemIndex
                                 Exit For
                             End If
                         Next
                     Else
                         cboLanguage2.SelectedIndex = 0
                     End If
-                    If Not GlobalState.TextTable17(i, 2) = String.Empty Then
-                        For n = 0 To cboLanguage3.Items.Count - 1
-                            If CType(cboLanguage3.Items(n), String) = GlobalState.TextTable17(i, 2) Then
-                                cboLanguage3.SelectedIndex = n
+                    If Not GlobalState.TextTable17(bandIndex, 2) = String.Empty Then
+                        For itemIndex = 0 To cboLanguage3.Items.Count - 1
+                            If CType(cboLanguage3.Items(itemIndex), String) = GlobalState.TextTable17(bandIndex, 2) Then
+                                cboLanguage3.SelectedIndex = itemIndex
                                 Exit For
                             End If
                         Next
@@ -474,29 +474,29 @@ Partial Public NotInheritable Class User_Bands
                     End If
                     ' Unlike the language combos, cboGenre has no fallback for an empty or
                     ' unknown value; its selection simply stays unchanged.
-                    For n = 0 To cboGenre.Items.Count - 1
-                        If CType(cboGenre.Items(n), String) = GlobalState.TextList37(i) Then
-                            cboGenre.SelectedIndex = n
+                    For itemIndex = 0 To cboGenre.Items.Count - 1
+                        If CType(cboGenre.Items(itemIndex), String) = GlobalState.TextList37(bandIndex) Then
+                            cboGenre.SelectedIndex = itemIndex
                             Exit For
                         End If
                     Next
-                    If GlobalState.FlagList50(i) = True Then
+                    If GlobalState.FlagList50(bandIndex) = True Then
                         chkSuperstar.IsChecked = True
-                    ElseIf GlobalState.FlagList50(i) = False Then
+                    ElseIf GlobalState.FlagList50(bandIndex) = False Then
                         chkSuperstar.IsChecked = False
                     End If
-                    If GlobalState.FlagList51(i) = True Then
+                    If GlobalState.FlagList51(bandIndex) = True Then
                         chk1HitWonder.IsChecked = True
-                    ElseIf GlobalState.FlagList51(i) = False Then
+                    ElseIf GlobalState.FlagList51(bandIndex) = False Then
                         chk1HitWonder.IsChecked = False
                     End If
                     ' The mode block below does not touch these two fields; it fills iSignon and
                     ' i360_Lumpsum.
-                    iCurrentRating.Text = GlobalState.NumberList160(i)
-                    iPotentialRating.Text = GlobalState.NumberList161(i)
-                    If GlobalState.FlagList46(i) = True Then
+                    iCurrentRating.Text = GlobalState.NumberList160(bandIndex)
+                    iPotentialRating.Text = GlobalState.NumberList161(bandIndex)
+                    If GlobalState.FlagList46(bandIndex) = True Then
                         chkEnable360.IsChecked = True
-                    ElseIf GlobalState.FlagList46(i) = False Then
+                    ElseIf GlobalState.FlagList46(bandIndex) = False Then
                         chkEnable360.IsChecked = False
                     End If
                     ' FlagList46 picks which of two field groups is live. When False, the group of
@@ -504,7 +504,7 @@ Partial Public NotInheritable Class User_Bands
                     ' cbo360Labels and bClearlabels2 is disabled and emptied. The group of iAlbums,
                     ' iAlbumsRemaining, iRoyalty, iTourRate, iAdvance and iSignon then gets the values.
                     ' When True, the groups swap. This block only disables controls; nothing here enables the other group again.
-                    If GlobalState.FlagList46(i) = False Then
+                    If GlobalState.FlagList46(bandIndex) = False Then
                         i360_Albums.IsEnabled = False
                         i360_AlbumsRemaining.IsEnabled = False
                         i360_Royalty.IsEnabled = False
@@ -520,16 +520,16 @@ Partial Public NotInheritable Class User_Bands
                         ' NumberList139 and NumberList140 feed iAlbums and iAlbumsRemaining in this
                         ' mode and i360_Albums and i360_AlbumsRemaining in the other. The same stored value always
                         ' appears in whichever pair is enabled.
-                        iAlbums.Text = GlobalState.NumberList139(i)
-                        iAlbumsRemaining.Text = GlobalState.NumberList140(i)
-                        iRoyalty.Text = GlobalState.NumberList141(i)
+                        iAlbums.Text = GlobalState.NumberList139(bandIndex)
+                        iAlbumsRemaining.Text = GlobalState.NumberList140(bandIndex)
+                        iRoyalty.Text = GlobalState.NumberList141(bandIndex)
                         ' In this mode iSignon shows WideList55 and iAdvance shows WideList54;
                         ' iCurrentRating and ILive keep the NumberList160 and NumberList93 values set
                         ' earlier.
-                        iSignon.Text = GlobalState.WideList55(i)
-                        iTourRate.Text = GlobalState.NumberList143(i)
-                        iAdvance.Text = GlobalState.WideList54(i)
-                    ElseIf GlobalState.FlagList46(i) = True Then
+                        iSignon.Text = GlobalState.WideList55(bandIndex)
+                        iTourRate.Text = GlobalState.NumberList143(bandIndex)
+                        iAdvance.Text = GlobalState.WideList54(bandIndex)
+                    ElseIf GlobalState.FlagList46(bandIndex) = True Then
                         iAlbums.Text = String.Empty
                         iAlbumsRemaining.Text = String.Empty
                         iRoyalty.Text = String.Empty
@@ -544,67 +544,67 @@ Partial Public NotInheritable Class User_Bands
                         iAdvance.IsEnabled = False
                         cboNormal_Labels.IsEnabled = False
                         bClearlabels1.IsEnabled = False
-                        i360_Albums.Text = GlobalState.NumberList139(i)
-                        i360_AlbumsRemaining.Text = GlobalState.NumberList140(i)
-                        i360_Royalty.Text = GlobalState.NumberList147(i)
+                        i360_Albums.Text = GlobalState.NumberList139(bandIndex)
+                        i360_AlbumsRemaining.Text = GlobalState.NumberList140(bandIndex)
+                        i360_Royalty.Text = GlobalState.NumberList147(bandIndex)
                         ' In this mode i360_Lumpsum shows WideList59; iPotentialRating keeps the
                         ' NumberList161 value set earlier.
-                        i360_Lumpsum.Text = GlobalState.WideList59(i)
-                        i360_TourRate.Text = GlobalState.NumberList146(i)
-                        i360_AlbumMarketing.Text = GlobalState.WideList60(i)
-                        i360_TourMarketing.Text = GlobalState.WideList61(i)
+                        i360_Lumpsum.Text = GlobalState.WideList59(bandIndex)
+                        i360_TourRate.Text = GlobalState.NumberList146(bandIndex)
+                        i360_AlbumMarketing.Text = GlobalState.WideList60(bandIndex)
+                        i360_TourMarketing.Text = GlobalState.WideList61(bandIndex)
                     End If
                     ' When FlagList40 is True, TextList38 is selected in the combo of the group
                     ' that is enabled: cbo360Labels for FlagList46 True, cboNormal_Labels otherwise.
                     ' When FlagList40 is False, both combos are left with no selection.
-                    If GlobalState.FlagList40(i) = True Then
-                        If GlobalState.FlagList46(i) = True Then
-                            For n = 0 To cbo360Labels.Items.Count - 1
-                                If CType(cbo360Labels.Items(n), String) = GlobalState.TextList38(i) Then
-                                    cbo360Labels.SelectedIndex = n
+                    If GlobalState.FlagList40(bandIndex) = True Then
+                        If GlobalState.FlagList46(bandIndex) = True Then
+                            For itemIndex = 0 To cbo360Labels.Items.Count - 1
+                                If CType(cbo360Labels.Items(itemIndex), String) = GlobalState.TextList38(bandIndex) Then
+                                    cbo360Labels.SelectedIndex = itemIndex
                                     Exit For
                                 End If
                             Next
-                        ElseIf Not GlobalState.FlagList46(i) = True Then
-                            For n = 0 To cboNormal_Labels.Items.Count - 1
-                                If CType(cboNormal_Labels.Items(n), String) = GlobalState.TextList38(i) Then
-                                    cboNormal_Labels.SelectedIndex = n
+                        ElseIf Not GlobalState.FlagList46(bandIndex) = True Then
+                            For itemIndex = 0 To cboNormal_Labels.Items.Count - 1
+                                If CType(cboNormal_Labels.Items(itemIndex), String) = GlobalState.TextList38(bandIndex) Then
+                                    cboNormal_Labels.SelectedIndex = itemIndex
                                     Exit For
                                 End If
                             Next
                         End If
-                    ElseIf GlobalState.FlagList40(i) = False Then
+                    ElseIf GlobalState.FlagList40(bandIndex) = False Then
                         cbo360Labels.SelectedIndex = -1
                         cboNormal_Labels.SelectedIndex = -1
                     End If
                     ' Slot texts are loaded only when TextList41 equals an item of cboBandType.
                     ' SlotTextsOne and SlotTextsThree both get columns 0 to 6 of TextTable12, and
                     ' SlotTextsTwo gets columns 0 to 5 of TextTable13.
-                    For n = 0 To cboBandType.Items.Count - 1
-                        If CType(cboBandType.Items(n), String) = GlobalState.TextList41(i) Then
-                            SlotTextsThree(0) = GlobalState.TextTable12(i, 0)
-                            SlotTextsThree(1) = GlobalState.TextTable12(i, 1)
-                            SlotTextsThree(2) = GlobalState.TextTable12(i, 2)
-                            SlotTextsThree(3) = GlobalState.TextTable12(i, 3)
-                            SlotTextsThree(4) = GlobalState.TextTable12(i, 4)
-                            SlotTextsThree(5) = GlobalState.TextTable12(i, 5)
-                            SlotTextsThree(6) = GlobalState.TextTable12(i, 6)
-                            SlotTextsOne(0) = GlobalState.TextTable12(i, 0)
-                            SlotTextsOne(1) = GlobalState.TextTable12(i, 1)
-                            SlotTextsOne(2) = GlobalState.TextTable12(i, 2)
-                            SlotTextsOne(3) = GlobalState.TextTable12(i, 3)
-                            SlotTextsOne(4) = GlobalState.TextTable12(i, 4)
-                            SlotTextsOne(5) = GlobalState.TextTable12(i, 5)
-                            SlotTextsOne(6) = GlobalState.TextTable12(i, 6)
-                            SlotTextsTwo(0) = GlobalState.TextTable13(i, 0)
-                            SlotTextsTwo(1) = GlobalState.TextTable13(i, 1)
-                            SlotTextsTwo(2) = GlobalState.TextTable13(i, 2)
-                            SlotTextsTwo(3) = GlobalState.TextTable13(i, 3)
-                            SlotTextsTwo(4) = GlobalState.TextTable13(i, 4)
-                            SlotTextsTwo(5) = GlobalState.TextTable13(i, 5)
+                    For itemIndex = 0 To cboBandType.Items.Count - 1
+                        If CType(cboBandType.Items(itemIndex), String) = GlobalState.TextList41(bandIndex) Then
+                            SlotTextsThree(0) = GlobalState.TextTable12(bandIndex, 0)
+                            SlotTextsThree(1) = GlobalState.TextTable12(bandIndex, 1)
+                            SlotTextsThree(2) = GlobalState.TextTable12(bandIndex, 2)
+                            SlotTextsThree(3) = GlobalState.TextTable12(bandIndex, 3)
+                            SlotTextsThree(4) = GlobalState.TextTable12(bandIndex, 4)
+                            SlotTextsThree(5) = GlobalState.TextTable12(bandIndex, 5)
+                            SlotTextsThree(6) = GlobalState.TextTable12(bandIndex, 6)
+                            SlotTextsOne(0) = GlobalState.TextTable12(bandIndex, 0)
+                            SlotTextsOne(1) = GlobalState.TextTable12(bandIndex, 1)
+                            SlotTextsOne(2) = GlobalState.TextTable12(bandIndex, 2)
+                            SlotTextsOne(3) = GlobalState.TextTable12(bandIndex, 3)
+                            SlotTextsOne(4) = GlobalState.TextTable12(bandIndex, 4)
+                            SlotTextsOne(5) = GlobalState.TextTable12(bandIndex, 5)
+                            SlotTextsOne(6) = GlobalState.TextTable12(bandIndex, 6)
+                            SlotTextsTwo(0) = GlobalState.TextTable13(bandIndex, 0)
+                            SlotTextsTwo(1) = GlobalState.TextTable13(bandIndex, 1)
+                            SlotTextsTwo(2) = GlobalState.TextTable13(bandIndex, 2)
+                            SlotTextsTwo(3) = GlobalState.TextTable13(bandIndex, 3)
+                            SlotTextsTwo(4) = GlobalState.TextTable13(bandIndex, 4)
+                            SlotTextsTwo(5) = GlobalState.TextTable13(bandIndex, 5)
                             ' The arrays are filled before the selection changes, so code that
                             ' reacts to this selection change already sees this band's texts.
-                            cboBandType.SelectedIndex = n
+                            cboBandType.SelectedIndex = itemIndex
                             Exit For
                         End If
                     Next
@@ -618,8 +618,8 @@ Partial Public NotInheritable Class User_Bands
             _isLoading = False
             MsgBox(ex.Message)
         Finally
-            i = 0
-            n = 0
+            bandIndex = 0
+            itemIndex = 0
             j = 0
             k = 0
             w = 0
@@ -628,7 +628,7 @@ Partial Public NotInheritable Class User_Bands
             z = 0
             ' This only drops the local reference; iCountry.Source still holds the picture if one
             ' was assigned.
-            imgB = Nothing
+            flagImage = Nothing
         End Try
     End Sub
 
