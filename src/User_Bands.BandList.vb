@@ -449,9 +449,9 @@ Partial Public NotInheritable Class User_Bands
         _isEditMode = False
         ' _listAllBands was just set to True, so the list is always drawn with True here.
         ListBands(_listAllBands, String.Empty)
-        availableMembersCombo().Visibility = Visibility.Collapsed
-        bBandMembers().Visibility = Visibility.Collapsed
-        bandHelpText().Visibility = Visibility.Visible
+        availableMembersCombo.Visibility = Visibility.Collapsed
+        bBandMembers.Visibility = Visibility.Collapsed
+        bandHelpText.Visibility = Visibility.Visible
         ' The type combo is hidden but still refilled below, so it already holds its 20 entries
         ' when it is shown again.
         cboBandType.Visibility = Visibility.Collapsed
