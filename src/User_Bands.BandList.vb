@@ -13,7 +13,6 @@ Partial Public NotInheritable Class User_Bands
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         Dim bandIndex As Integer = 0
         Dim y As Integer = 0
-        Dim i As Integer = 0
         ' Any exception ends the removal and shows its message. Slots cleared before the throw
         ' stay cleared, and the combo keeps the band.
         Try
@@ -397,10 +396,6 @@ Partial Public NotInheritable Class User_Bands
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
-            bandIndex = Nothing
-            i = Nothing
-            y = Nothing
         End Try
     End Sub
 

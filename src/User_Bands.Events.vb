@@ -21,9 +21,6 @@ Partial Public NotInheritable Class User_Bands
         Dim boxStyle As MsgBoxStyle
         Dim title As String = Nothing
 
-        boxStyle = vb.MsgBoxStyle.OkOnly
-        answer = Nothing
-
         ' An exception ends the reset where it happens, and any fields already changed keep their
         ' new state.
         Try
@@ -77,11 +74,6 @@ Partial Public NotInheritable Class User_Bands
                 iAlbums.Focus()
             End If
         Catch ex As Exception
-        Finally
-            message = Nothing
-            title = Nothing
-            boxStyle = vb.MsgBoxStyle.OkOnly
-            answer = Nothing
         End Try
     End Sub
 

@@ -14,9 +14,7 @@ Partial Public NotInheritable Class User_Bands
         ' culture.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(LocalizedStrings.GetText(322118496), True)
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(LocalizedStrings.GetText(322118496), True)
-        Dim bandIndex, j, k, itemIndex, w, x, y, z As Integer
-        bandIndex = 0
-        itemIndex = 0
+        Dim bandIndex, itemIndex As Integer
         Dim flagImage As New Windows.Media.Imaging.BitmapImage
         Try
             ' Nothing is changed when no item is selected (index -1) or the selected item is empty
@@ -617,18 +615,6 @@ Partial Public NotInheritable Class User_Bands
         Catch ex As Exception
             _isLoading = False
             MsgBox(ex.Message)
-        Finally
-            bandIndex = 0
-            itemIndex = 0
-            j = 0
-            k = 0
-            w = 0
-            x = 0
-            y = 0
-            z = 0
-            ' This only drops the local reference; iCountry.Source still holds the picture if one
-            ' was assigned.
-            flagImage = Nothing
         End Try
     End Sub
 
