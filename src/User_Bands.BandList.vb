@@ -340,8 +340,8 @@ Partial Public NotInheritable Class User_Bands
                     ResetAsiaReputation(sender, e)
                     ResetOceaniaReputation(sender, e)
                     ResetEuropeReputation(sender, e)
-                    ResetNAmericaReputation(sender, e)
-                    ResetSAmericaReputation(sender, e)
+                    ResetNorthAmericaReputation(sender, e)
+                    ResetSouthAmericaReputation(sender, e)
                     iAlbums.Text = LocalizedStrings.GetString(321937994)
                     iAlbumsRemaining.Text = LocalizedStrings.GetString(321937994)
                     iRoyalty.Text = LocalizedStrings.GetString(321937994)
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class User_Bands
                     ' True, and the first type entry is selected, in that order.
                     lMembertype.Items.Clear()
                     PopulateBandTypes()
-                    ListBands(True, String.Empty)
+                    PopulateBandList(True, String.Empty)
                     cboBandType.SelectedIndex = 0
                     Exit Sub
                 End If
@@ -438,12 +438,12 @@ Partial Public NotInheritable Class User_Bands
         Thread.CurrentThread.CurrentCulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(LocalizedStrings.GetString(322118496), True)
         ' This runs before the bands are listed, so the listing below sees whatever it sets up.
-        PopulateChoiceCombos()
+        InitializeComboBoxes()
         _listAllBands = True
         _isFiltering = False
         _isEditMode = False
         ' _listAllBands was just set to True, so the list is always drawn with True here.
-        ListBands(_listAllBands, String.Empty)
+        PopulateBandList(_listAllBands, String.Empty)
         availableMembersCombo.Visibility = Visibility.Collapsed
         bBandMembers.Visibility = Visibility.Collapsed
         bandHelpText.Visibility = Visibility.Visible
@@ -456,7 +456,7 @@ Partial Public NotInheritable Class User_Bands
         _isLoading = False
     End Sub
 
-    Private Sub PopulateLabelCombos()
+    Private Sub PopulateLabelBoxes()
         If Me.IsLoaded Then
             cboNormal_Labels.Items.Clear()
             cbo360Labels.Items.Clear()
@@ -469,7 +469,7 @@ Partial Public NotInheritable Class User_Bands
         End If
     End Sub
 
-    Private Sub PopulateChoiceCombos()
+    Private Sub InitializeComboBoxes()
         cboContinent.Items.Clear()
         cboContinent.Items.Add(LocalizedStrings.GetText(322121491))
         cboContinent.Items.Add(LocalizedStrings.GetText(322119043))
@@ -488,10 +488,10 @@ Partial Public NotInheritable Class User_Bands
         cboLanguage3.Items.Clear()
         cboLanguage3.Items.Add(String.Empty)
         TextUtilities.Languages_GetNames(cboLanguage3)
-        PopulateLabelCombos()
+        PopulateLabelBoxes()
     End Sub
 
-    Private Sub ListBands(listAll As Boolean, searchText As String)
+    Private Sub PopulateBandList(listAll As Boolean, searchText As String)
         If Me.IsLoaded Then
             lBands.Items.Clear()
             For n As Integer = 0 To 50

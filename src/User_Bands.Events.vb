@@ -293,7 +293,7 @@ Partial Public NotInheritable Class User_Bands
         iMontenegro.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ResetNAmericaReputation(sender As Object, e As RoutedEventArgs) Handles bNAmericaMin.Click
+    Private Sub ResetNorthAmericaReputation(sender As Object, e As RoutedEventArgs) Handles bNAmericaMin.Click
         iUnitedStates.Text = LocalizedStrings.GetString(321938021)
         iMexico.Text = LocalizedStrings.GetString(321938021)
         iCanada.Text = LocalizedStrings.GetString(321938021)
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class User_Bands
         iBarbados.Text = LocalizedStrings.GetString(321938021)
     End Sub
 
-    Private Sub ResetSAmericaReputation(sender As Object, e As RoutedEventArgs) Handles bSAmericaMin.Click
+    Private Sub ResetSouthAmericaReputation(sender As Object, e As RoutedEventArgs) Handles bSAmericaMin.Click
         iBrazil.Text = LocalizedStrings.GetString(321938021)
         iColombia.Text = LocalizedStrings.GetString(321938021)
         iArgentina.Text = LocalizedStrings.GetString(321938021)

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class User_Bands
 		' One combo item is not counted, so 50 items still allow a new band (49 < 50) and 51 items
 		' refuse it.
 		If Me.lBands.Items.Count -1 < 50 Then 
-			PopulateLabelCombos()
+			PopulateLabelBoxes()
 			Me.bandHelpText.Visibility = Windows.Visibility.Visible
 			Me.bBandMembers.Visibility = Windows.Visibility.Collapsed
 			cContracts.Visibility = Windows.Visibility.Collapsed
@@ -63,8 +63,8 @@ Partial Public NotInheritable Class User_Bands
 			ResetAsiaReputation(sender, e) 
 			ResetOceaniaReputation(sender, e)
 			ResetEuropeReputation(sender, e)
-			ResetNAmericaReputation(sender, e) 
-			ResetSAmericaReputation(sender, e)
+			ResetNorthAmericaReputation(sender, e) 
+			ResetSouthAmericaReputation(sender, e)
 			iAlbums.Text = "00000"
 			iAlbumsRemaining.Text = "00000"
 			iRoyalty.Text = "00000"
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class User_Bands
 			lBands.Items.Add("New Band")
 			lBands.SelectedItem = lBands.Items(lBands.Items.Count - 1)
 			lBands.Focus()
-			PopulateLabelCombos()
+			PopulateLabelBoxes()
 		Else
             MsgBox("No more than 50 bands allowed.")
 		End If
